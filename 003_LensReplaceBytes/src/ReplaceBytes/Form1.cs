@@ -163,7 +163,7 @@ namespace ReplaceBytes {
                 // Jumps to the next occurrence of the first marker byte at or after k, then checks
                 // the rest of the pattern in place.
                 i = Array.IndexOf(FBuf, getBytes[0], k);
-                if (i < 0 || k + getBytes.Length - 1 >= FBuf.Length) {
+                if (i < 0 || i + getBytes.Length - 1 >= FBuf.Length) {
                     i = -1;
                     break;
                 }
@@ -263,7 +263,7 @@ namespace ReplaceBytes {
             for (; ; )
             {
                 FindIndex = Array.IndexOf(ByteArray, TargetByte[0], Fi);
-                if (FindIndex < 0 || Fi + TargetByte.Length - 1 >= ByteArray.Length) {
+                if (FindIndex < 0 || FindIndex + TargetByte.Length - 1 >= ByteArray.Length) {
                     FindIndex = -1;
                     break;
                 }

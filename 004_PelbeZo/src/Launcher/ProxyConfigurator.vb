@@ -138,13 +138,13 @@ Public Class ProxyConfigurator
                     ApplySessionOption(ProxyType.Proxy, proxyHost & ":" & proxyPort, "")
                 Case 4
                     Dim url As String = "http://www.yahoo.co.jp/"
-                    Dim autoProxy As v
+                    Dim autoProxy As HAccess.GET_ProxyPacUrl
                     Dim pacString As String = ""
-                    autoProxy = New v()
+                    autoProxy = New HAccess.GET_ProxyPacUrl()
                     ' Any failure of the lookup is swallowed and leaves pacString empty, which
                     ' falls back to None below.
                     Try
-                        pacString = autoProxy.aky(url, "")
+                        pacString = autoProxy.GetProxyForUrlUsingPac(url, "")
                     Catch
                     End Try
                     If pacString <> "" Then

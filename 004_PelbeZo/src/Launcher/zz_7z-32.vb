@@ -20,7 +20,6 @@ Public Class BrowserEmulationSetter
         ' characters are compared; for example, "11.0.9600" gives "11", falls to Case Else and
         ' writes 8888.
         Dim ver As String = version.Substring(0, 2)
-        Dim settings As ac
         Dim exePath As String
         Select Case ver
 
@@ -37,7 +36,6 @@ Public Class BrowserEmulationSetter
         End Select
 
         keyPath = ""
-        settings = New ac()
         Try
             keyPath = "SOFTWARE\Microsoft\Internet Explorer\MAIN\FeatureControl\FEATURE_BROWSER_EMULATION"
         Catch

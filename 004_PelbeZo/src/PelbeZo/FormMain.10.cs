@@ -6,8 +6,6 @@ using System;
 using System.Drawing;
 using System.Windows.Forms;
 using System.ServiceModel;
-using MoveWindow;
-using PelbeZo.API;
 
 namespace PelbeZo
 {

@@ -175,19 +175,5 @@ namespace PelbeZo
 
 
 
-        /// <summary>
-        /// 使用中のリソースをすべてクリーンアップします。
-        /// </summary>
-        /// <param name="disposing">マネージ リソースが破棄される場合 true、破棄されない場合は false です。</param>
-        protected override void Dispose(bool disposing)
-        {
-            // components may be null when the designer added nothing that needs disposal.
-            // base.Dispose runs either way, so the base form still releases its own resources.
-            if (disposing && (components != null))
-            {
-                components.Dispose();
-            }
-            base.Dispose(disposing);
-        }
     }
 }
