@@ -1,8 +1,8 @@
-Namespace Launcher
+Namespace PelbeZo
 ''' <summary>
 ''' PelbeZoが対応するオーサリングソフトの概要を示すクラスです。
 ''' </summary>
-Public Class CadProductCatalog
+Public Class SoftContents
 
     ''' <summary>非公開定数 - BELRETO21 Ver6</summary>
     Private Shared ReadOnly NameV6 As String = "BELRETO21 Ver6"
@@ -17,12 +17,18 @@ Public Class CadProductCatalog
     ''' <summary>非公開定数 - expot</summary>
     Private Shared ReadOnly NameExpot As String = "expot"
     ''' <summary>
-    ''' ArchiCAD 15 has a name, key and code but is left out of the three lists. Only
-    ''' GetVersionOptions knows it, and FindProductIndex returns -1 for it.
+    ''' ArchiCAD 15, like V6, LT, expot and ArchiCAD 16 and 17, has a name, key and code but is
+    ''' left out of the three lists. Only GetVersionOptions knows it, and Check returns -1 for it.
     ''' </summary>
     Private Shared ReadOnly NameArchiCad16 As String = "ArchiCAD 16 64bit"
     Private Shared ReadOnly NameArchiCad15 As String = "ArchiCAD 15"
     Private Shared ReadOnly NameArchiCad17 As String = "ArchiCAD 17"
+    ''' <summary>非公開定数 - BELRETO10, BELRETO11, ArchiCAD 23 to 25</summary>
+    Private Shared ReadOnly NameRc10 As String = "BELRETO10"
+    Private Shared ReadOnly NameRc11 As String = "BELRETO11"
+    Private Shared ReadOnly NameArchiCad23 As String = "ArchiCAD 23"
+    Private Shared ReadOnly NameArchiCad24 As String = "ArchiCAD 24"
+    Private Shared ReadOnly NameArchiCad25 As String = "ArchiCAD 25"
 
     ''' <summary>非公開定数 - BELRETO21 Ver6の正式レジストリキー</summary>
     Private Shared ReadOnly KeyV6 As String = "BELRETO21.pln.6"
@@ -39,6 +45,11 @@ Public Class CadProductCatalog
     Private Shared ReadOnly KeyArchiCad16 As String = "ArchiCAD-64.tpl.16"
     Private Shared ReadOnly KeyArchiCad15 As String = "ArchiCAD.tpl.15"
     Private Shared ReadOnly KeyArchiCad17 As String = "ArchiCAD-64.tpl.17"
+    Private Shared ReadOnly KeyRc10 As String = "BELRETO.pln.10"
+    Private Shared ReadOnly KeyRc11 As String = "BELRETO.pln.11"
+    Private Shared ReadOnly KeyArchiCad23 As String = "ArchiCAD-64.tpl.23"
+    Private Shared ReadOnly KeyArchiCad24 As String = "ArchiCAD-64.tpl.24"
+    Private Shared ReadOnly KeyArchiCad25 As String = "ArchiCAD-64.tpl.25"
     ''' <summary>非公開定数 - 略称</summary>
     Private Shared ReadOnly CodeV6 As String = "v6"
     Private Shared ReadOnly CodeV5 As String = "v5"
@@ -49,22 +60,29 @@ Public Class CadProductCatalog
     Private Shared ReadOnly CodeArchiCad16 As String = "ac16"
     Private Shared ReadOnly CodeArchiCad15 As String = "ac15"
     Private Shared ReadOnly CodeArchiCad17 As String = "ac17"
+    Private Shared ReadOnly CodeRc10 As String = "v10"
+    Private Shared ReadOnly CodeRc11 As String = "v11"
+    Private Shared ReadOnly CodeArchiCad23 As String = "ac23"
+    Private Shared ReadOnly CodeArchiCad24 As String = "ac24"
+    Private Shared ReadOnly CodeArchiCad25 As String = "ac25"
 
     ''' <summary>非公開メンバ変数 - 製品名の一覧</summary>
-    Private Shared productNames() As String = {NameV3, NameV4, NameV5, NameV6, NameLt, NameExpot, NameArchiCad16, NameArchiCad17}
+    Private Shared productNames() As String = {NameV3, NameV4, NameV5, NameRc10, NameRc11, NameArchiCad23, NameArchiCad24, NameArchiCad25}
     ''' <summary>非公開メンバ変数 - レジストリキーの一覧</summary>
-    Private Shared registryKeys() As String = {KeyV3, KeyV4, KeyV5, KeyV6, KeyLt, KeyExpot, KeyArchiCad16, KeyArchiCad17}
+    Private Shared registryKeys() As String = {KeyV3, KeyV4, KeyV5, KeyRc10, KeyRc11, KeyArchiCad23, KeyArchiCad24, KeyArchiCad25}
     ''' <summary>非公開メンバ変数 - 略称の一覧</summary>
-    Private Shared shortCodes() As String = {CodeV3, CodeV4, CodeV5, CodeV6, CodeLt, CodeExpot, CodeArchiCad16, CodeArchiCad17}
+    Private Shared shortCodes() As String = {CodeV3, CodeV4, CodeV5, CodeRc10, CodeRc11, CodeArchiCad23, CodeArchiCad24, CodeArchiCad25}
 
     ''' <summary>
     ''' 製品名を返します。
     ''' </summary>
     ''' <param name="a">値を取得したい製品の要素番号です。</param>
     ''' <returns>製品名</returns>
-    Public Shared Function GetProductName(ByVal a As Integer) As String
+    Public Shared Function SOFTNAME(ByVal a As Integer) As String
         ' The name, key and code lists are read with the same index, so they must keep the same
-        ' order and length: V3, V4, V5, V6, LT, expot, AC16, AC17. An index outside 0 to 7 throws.
+        ' order and length: V3, V4, V5, BELRETO10, BELRETO11, AC23, AC24, AC25. An index outside
+        ' 0 to 7 throws.
+
         Return productNames(a)
     End Function
 
@@ -73,7 +91,7 @@ Public Class CadProductCatalog
     ''' </summary>
     ''' <param name="a">値を取得したい製品の要素番号です。</param>
     ''' <returns>レジストリキー</returns>
-    Public Shared Function GetRegistryKey(ByVal a As Integer) As String
+    Public Shared Function SOFTREGKEY(ByVal a As Integer) As String
         Return registryKeys(a)
     End Function
 
@@ -82,7 +100,7 @@ Public Class CadProductCatalog
     ''' </summary>
     ''' <param name="a">値を取得したい製品の要素番号です。</param>
     ''' <returns>略称</returns>
-    Public Shared Function GetShortCode(ByVal a As Integer) As String
+    Public Shared Function SOFTAPICODE(ByVal a As Integer) As String
         Return shortCodes(a)
     End Function
 
@@ -90,10 +108,13 @@ Public Class CadProductCatalog
     ''' PelbeZoが対応するオーサリングソフトの数を返します。
     ''' </summary>
     ''' <returns>対応するオーサリングソフトの数</returns>
-    Public Function ProductCount() As Integer
-        ' Counts only the listed products, so ArchiCAD 15 is not included.
+    Public ReadOnly Property Count() As Integer
+        Get
+            ' Counts only the listed products, so ArchiCAD 15 is not included.
+
         Return productNames.Length
-    End Function
+        End Get
+    End Property
 
     ''' <summary>
     ''' メインカテゴリーに対応するサブカテゴリーの一覧を返します。
@@ -168,7 +189,7 @@ Public Class CadProductCatalog
     ''' </summary>
     ''' <param name="maincategory">オーサリングソフトのカテゴリ名を指定します。</param>
     ''' <returns>レジストリエントリが存在する場合は製品のインデックス番号を、存在しない場合は-1を返します。</returns>
-    Public Function FindProductIndex(ByVal maincategory As String) As Integer
+    Public Function Check(ByVal maincategory As String) As Integer
 
         ' IndexOf uses exact, case-sensitive equality, so the name must match a listed product
         ' name character for character.

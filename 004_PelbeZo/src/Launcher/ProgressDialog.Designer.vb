@@ -1,4 +1,4 @@
-Namespace Launcher
+Namespace PelbeZo
     <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
     Partial Class ProgressDialog
         Inherits System.Windows.Forms.Form
@@ -21,7 +21,7 @@ Namespace Launcher
         Friend WithEvents BackgroundWorker As System.ComponentModel.BackgroundWorker
         Friend WithEvents LabelDataSize As System.Windows.Forms.Label
         Friend WithEvents LabelName As System.Windows.Forms.Label
-        Friend WithEvents CancelAsyncButton As System.Windows.Forms.Button
+        Public WithEvents cancelAsyncButton As System.Windows.Forms.Button
         Friend WithEvents MessageLabel As System.Windows.Forms.Label
         Friend WithEvents ProgressBar As System.Windows.Forms.ProgressBar
 

@@ -1,6 +1,6 @@
 Imports System.ComponentModel
 
-Namespace Launcher
+Namespace PelbeZo
     Public Class ProgressDialog
 
         Private _argument As Object = Nothing
@@ -100,7 +100,7 @@ Namespace Launcher
 
 
         '''ファイルの名称
-        Public Property NameText() As String
+        Public Property PF_NAME() As String
             Get
                 Return Me.LabelNameText
             End Get
@@ -116,7 +116,7 @@ Namespace Launcher
 
 
         '''ファイルの容量
-        Public Property DataSizeText() As String
+        Public Property DATA_SIZE() As String
             Get
                 Return Me.LabelDataSizeText
             End Get

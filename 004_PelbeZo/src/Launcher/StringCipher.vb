@@ -1,11 +1,11 @@
 Imports System.Security.Cryptography
 Imports System.Text
 
-Namespace Launcher
+Namespace PelbeZo
 '' @summary 文字列の暗号化・複号化を行うためのクラス
 '' @version 1.0.0
 
-Public Class StringCipher
+Public Class CodeSettings
     'パスワードキー(適宜変更)
     Private strPasswordKey As String = "PASSPHRASE_PLACEHOLDER"
 
@@ -91,7 +91,7 @@ Public Class StringCipher
     '概要：パスワードを元にＡＥＳ複号化文字列を生成
     '引数：A_str: 複号化したい文字列
     '戻値：A_str を複号化した文字列（失敗時は "" を返す）
-    Public Function Decrypt(ByVal A_str As String) As String
+    Public Function DecryptString(ByVal A_str As String) As String
         Dim strDecrypted As String = ""
 
         If Trim(A_str) = "" Then Return strDecrypted
@@ -138,8 +138,34 @@ Public Class StringCipher
 
     End Function
 
+    'DecryptLine() の結果：キー番号が一覧にあれば True
+    Private blnKeynoResult As Boolean = False
+    Public ReadOnly Property keyno_result() As Boolean
+        Get
+            Return (blnKeynoResult)
+        End Get
+    End Property
+
+    '++++++++++++++++++++++++++++++++++++++++++++++++++++++++
+    'DecryptLine（）
+    '概要：キー一覧ファイルを一行ずつ複号化し、キー番号が一覧にあるか調べる
+    '引数：keyFilePath: キー一覧ファイルのパス, keyNo: 確認したいキー番号
+    '戻値：なし（結果は keyno_result、ファイルが読めない時は例外）
+    Public Sub DecryptLine(ByVal keyFilePath As String, ByVal keyNo As String)
+        blnKeynoResult = False
+        For Each strLine As String In IO.File.ReadAllLines(keyFilePath)
+            ' A blank or undecryptable line gives "", which matches no key number.
+            If keyNo <> "" AndAlso DecryptString(strLine) = keyNo Then
+
+                blnKeynoResult = True
+                Exit For
+            End If
+        Next
+    End Sub
+
     '++++++++++++++++++++++++++++++++++++++++++++++++++++++++
     'DeriveKeyAndIv（）
+
     '概要：文字列から暗号、復号化に必要なキーを生成
     '引数：
     '     argPassword ：暗号キー文字列（Encrypt、Decrypt関数で設定した暗号キーに相当）

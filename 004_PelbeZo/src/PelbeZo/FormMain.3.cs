@@ -227,7 +227,7 @@ namespace PelbeZo
 			softname = @"archicad";
 		}
 		string uri = Config.HAPI_UPDATEURL + softname + "&version=" + version;
-		XDocument xdoc = null;
+		XElement xdoc = null;
 		DradevoAPI hapi = new DradevoAPI();
 		try
 		{

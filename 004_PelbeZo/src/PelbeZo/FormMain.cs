@@ -21,7 +21,47 @@ namespace PelbeZo
     // メインフォーム
     public partial class FormMain : Form
     {
+        // 実行ファイルのフォルダ
+        public static string AppPath = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location);
+        // 使用ソフト・物件管理・プレゼンのインストール先とプレゼンのバージョン (Install_Check)
+        private string rcpath = "";
+        private string mngpath = "";
+        private string _RPpath = "";
+        private string _RPVer = "";
+        // 更新データのグループ名 (listView_Data)
+        private string[] groupname = new string[] { "新機能", "システム", "ライブラリ", "テンプレート", "テクスチャ", "オリジナル", "ViewSTYLE", "物件管理", "その他", "ArchiCAD" };
+        private Color lv_itemStand_fontcolor = Color.Black;
+        private Color lv_itemlc_fontcolor = Color.Gray;
+        // ヘッダードラッグ開始位置
+        private Point mousePoint;
+        private ProgressDialog pd;
+        private ListViewItemComparer listViewItemSorter;
+        private Point MenuLocationPoint;
+        private Point TopMenuLocationPoint;
+        // 新着マークを付ける日数
+        private const int NewIconDays = 14;
+        private bool _RC11Buy_flg;
+        private bool _OBAN11Buy_flg;
+        private bool NormelorCaduser_flg;
+        private DateTime NewsRSS_LastUpdatedTime;
+        private System.Collections.Generic.IEnumerable<System.ServiceModel.Syndication.SyndicationItem> _items;
+        private Label[] label_newsTitles;
+        // ニュースフィード
+        private string rssurl_belreto;
+        private string rssurl_education;
+        private string rssurl_other;
+        private string rssurl_syokusai;
+        private string rssurl_explat;
+        private string rssurl_seminar;
+
+        public FormMain()
+        {
+            InitializeComponent();
+        }
+
+
         // 「無償アップグレード最新ID」取得
+
         private void GetPRDCTSHistory_and_view() {
 
             // ListViewクリア

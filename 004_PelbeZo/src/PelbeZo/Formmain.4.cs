@@ -7,6 +7,7 @@ using System.Drawing;
 using System.IO;
 using System.Threading;
 using System.Windows.Forms;
+using Update;
 
 namespace PelbeZo
 {
