@@ -10,7 +10,7 @@ here=$(cd "$(dirname "$0")" && pwd)
 mkdir -p "$1"
 dir=$(cd "$1" && pwd)
 product=$2
-exe=${3:-$here/../../004_PelbeZo/src/bin/Debug/net48/PelbeZo.exe}
+exe=${3:-$here/../../004_PelbeZo/src/bin/PelbeZo/Debug/net48/PelbeZo.exe}
 cad="$dir/$product"
 mng="$dir/RIK物件管理システム"
 presen="$dir/PRESEN"
