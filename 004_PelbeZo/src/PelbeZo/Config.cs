@@ -692,6 +692,69 @@ namespace PelbeZo
 			}
 		}
 
+		// 講習履歴URL（講習の購入と受講）
+		public static string HAPI_KOUSYUHSTRYURL
+		{
+			get
+			{
+				return "https://www.member-portal.example/my/api/v2/kousyu.xml?contract=premiumSupport";
+			}
+		}
+
+		//ニュースフィードURL（BELRETO）
+		public static string RSSURL_BELRETO
+		{
+			get
+			{
+				return "http://www.member-portal.example/rss/belreto.xml";
+			}
+		}
+
+		//ニュースフィードURL（教育）
+		public static string RSSURL_EDUCATION
+		{
+			get
+			{
+				return "http://www.member-portal.example/rss/education.xml";
+			}
+		}
+
+		//ニュースフィードURL（その他）
+		public static string RSSURL_OTHER
+		{
+			get
+			{
+				return "http://www.member-portal.example/rss/other.xml";
+			}
+		}
+
+		//ニュースフィードURL（植栽）
+		public static string RSSURL_SYOKUSAI
+		{
+			get
+			{
+				return "http://www.member-portal.example/rss/syokusai.xml";
+			}
+		}
+
+		//ニュースフィードURL（EX-PLAT）
+		public static string RSSURL_EXPLAT
+		{
+			get
+			{
+				return "http://www.member-portal.example/rss/explat.xml";
+			}
+		}
+
+		//ニュースフィードURL（講習・セミナー）
+		public static string RSSURL_SEMINAR
+		{
+			get
+			{
+				return "http://www.member-portal.example/rss/seminar.xml";
+			}
+		}
+
 		//サイバーサポートダウンロードページURL（Update オリジナル）
 		public static string HAPI_UPDATEURL
 		{

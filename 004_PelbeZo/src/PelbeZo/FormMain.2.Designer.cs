@@ -23,6 +23,7 @@ namespace PelbeZo
 			this.label_newsTitle01.TabIndex = 3;
 			this.label_newsTitle01.Text = "○○○○\r\n×××××××××××××××××××××";
 			this.label_newsTitle01.UseMnemonic = false;
+			this.label_newsTitle01.Click += new System.EventHandler(this.newsItem_Click);
 			// 
 			// pictureBox_newsbanner01
 			// 
@@ -776,6 +777,16 @@ namespace PelbeZo
 			this.comboBox_shiten.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList;
 			this.comboBox_shiten.Font = new System.Drawing.Font("メイリオ", 10.2F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(128)));
 			this.comboBox_shiten.FormattingEnabled = true;
+			this.comboBox_shiten.Items.AddRange(new object[] {
+			"全て",
+			"仙台",
+			"東京",
+			"名古屋",
+			"大阪",
+			"広島",
+			"福岡",
+			"E&G青山",
+			"E&G大阪"});
 			this.comboBox_shiten.Location = new System.Drawing.Point(854, 14);
 			this.comboBox_shiten.Name = "comboBox_shiten";
 			this.comboBox_shiten.Size = new System.Drawing.Size(189, 29);

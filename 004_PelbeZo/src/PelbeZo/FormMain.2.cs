@@ -413,9 +413,7 @@ namespace PelbeZo
 
         private void SetUpListViewColumns()
         {
-            // Each call adds another ColumnClick subscription, so clicking a header sorts once per
-            // subscription.
-            this.listView_Data.ColumnClick += new ColumnClickEventHandler(this.listView_Data_ColumnClick);
+            // The designer wires ColumnClick, so a header click sorts once.
             this.listViewItemSorter = new ListViewItemComparer();
             // Column indexes map to ColumnModes entries: 0 and 1 compare as strings, 2 as an
             // integer size and 3 as a date, so the list opens newest first by column 3.
@@ -540,7 +538,9 @@ namespace PelbeZo
         private void listView_Data_ColumnClick(object sender, ColumnClickEventArgs e)
         {
             // Only the column changes, and Order is left as it is, so the new column sorts in the
-            // current direction, which starts as Descending.
+            // current direction, which starts as Descending. The seminar list installs its own
+            // comparer in listViewItemSorter, so the data list's comparer is taken back first.
+            this.listViewItemSorter = (ListViewItemComparer)this.listView_Data.ListViewItemSorter;
             this.listViewItemSorter.Column = e.Column;
             this.listView_Data.Sort();
         }

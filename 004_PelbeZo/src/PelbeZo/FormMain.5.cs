@@ -195,6 +195,57 @@ namespace PelbeZo
             }
             catch{}
         }
+
+        /// <summary>
+        /// Fills the six news slots in order: title, date, the New badge for an item published
+        /// within NewIconDays days, and the image named by the item's enclosure. The title and the
+        /// image carry the item's first link in Tag for newsItem_Click. Slots past the last item
+        /// are hidden.
+        /// </summary>
+        private void Set_item_Control(IEnumerable<SyndicationItem> items)
+        {
+            Label[] dates = { label_newsDate01, label_newsDate02, label_newsDate03, label_newsDate04, label_newsDate05, label_newsDate06 };
+            Label[] news = { label_new01, label_new02, label_new03, label_new04, label_new05, label_new06 };
+            PictureBox[] images = { pictureBox_newsImg01, pictureBox_newsImg02, pictureBox_newsImg03, pictureBox_newsImg04, pictureBox_newsImg05, pictureBox_newsImg06 };
+            List<SyndicationItem> list = items.ToList();
+            for (int i = 0; i < label_newsTitles.Length; i++)
+            {
+                bool shown = i < list.Count;
+                label_newsTitles[i].Visible = dates[i].Visible = images[i].Visible = shown;
+                news[i].Visible = shown && list[i].PublishDate > DateTimeOffset.Now.AddDays(-NewIconDays);
+                if (!shown)
+                    continue;
+                label_newsTitles[i].Text = list[i].Title.Text;
+                dates[i].Text = list[i].PublishDate.ToString("yyyy年M月d日");
+                label_newsTitles[i].Tag = images[i].Tag = list[i].Links.Count > 0 ? list[i].Links[0].Uri.ToString() : "";
+                SyndicationLink image = list[i].Links.FirstOrDefault(l => l.RelationshipType == "enclosure");
+                images[i].ImageLocation = image == null ? null : image.Uri.ToString();
+            }
+        }
+
+        /// <summary>
+        /// EX-PLAT items fill the same six slots as the other categories.
+        /// </summary>
+        private void Set_explatitem_Control(IEnumerable<SyndicationItem> items)
+        {
+            Set_item_Control(items);
+        }
+
+        //ニュースのタイトル・画像クリック
+        private void newsItem_Click(object sender, EventArgs e)
+        {
+            label_link_Click(Convert.ToString(((Control)sender).Tag), panel_News.Name, "お知らせ");
+        }
+
+        //バナー
+        private void pictureBox_newsbanner01_Click(object sender, EventArgs e)
+        {
+            label_link_Click("http://www.exterior-hub.example/", panel_News.Name, "エクスプラット");
+        }
+        private void pictureBox_newsbanner02_Click(object sender, EventArgs e)
+        {
+            label_link_Click("http://www.landscape-hub.example/", panel_News.Name, "ガーデンプラット");
+        }
         #endregion
 
         #region 困ったとき
@@ -399,14 +450,12 @@ namespace PelbeZo
             catch { }
         }
         /// <summary>
-        /// Attaches listView_Seminar_ColumnClick to ColumnClick and installs a new
-        /// ListViewItemComparer that starts on column 2. Its ComparerMode array has three entries,
-        /// one per column, each left at the enum's default value.
+        /// Installs a new ListViewItemComparer that starts on column 2 (the designer wires
+        /// listView_Seminar_ColumnClick). Its ComparerMode array has three entries, one per
+        /// column, each left at the enum's default value.
         /// </summary>
         private void Seminar_ListViewColumns()
         {
-            //ListViewの項目がクリックされたときに実行するメソッドを追加
-            this.listView_Seminar.ColumnClick += new ColumnClickEventHandler(listView_Seminar_ColumnClick);
             //自分で作成したIComparerインターフェイスを実装したクラスのインスタンスを作成
             this.listViewItemSorter = new ListViewItemComparer();
             //ListViewのリストビューアイテムソーターを、作成したインスタンスにする

@@ -650,6 +650,7 @@ namespace PelbeZo
             this.radioButton_category05.TabIndex = 57;
             this.radioButton_category05.Text = " エクスプラット ";
             this.radioButton_category05.UseVisualStyleBackColor = false;
+            this.radioButton_category05.CheckedChanged += new System.EventHandler(this.radioButton_category_CheckedChanged);
             this.radioButton_category05.Visible = false;
 
             this.radioButton_category04.Appearance = System.Windows.Forms.Appearance.Button;
@@ -664,6 +665,7 @@ namespace PelbeZo
             this.radioButton_category04.TabIndex = 56;
             this.radioButton_category04.Text = "　 植栽提案　 ";
             this.radioButton_category04.UseVisualStyleBackColor = false;
+            this.radioButton_category04.CheckedChanged += new System.EventHandler(this.radioButton_category_CheckedChanged);
             this.radioButton_category04.Visible = false;
 
             this.pictureBox_newsbanner02.BackColor = System.Drawing.Color.White;
@@ -749,6 +751,7 @@ namespace PelbeZo
             this.radioButton_category03.TabIndex = 48;
             this.radioButton_category03.Text = "　ノヴァニュース　";
             this.radioButton_category03.UseVisualStyleBackColor = false;
+            this.radioButton_category03.CheckedChanged += new System.EventHandler(this.radioButton_category_CheckedChanged);
 
             this.radioButton_category02.Appearance = System.Windows.Forms.Appearance.Button;
             this.radioButton_category02.AutoSize = true;
@@ -762,6 +765,7 @@ namespace PelbeZo
             this.radioButton_category02.TabIndex = 47;
             this.radioButton_category02.Text = " 　 　教育　　  ";
             this.radioButton_category02.UseVisualStyleBackColor = false;
+            this.radioButton_category02.CheckedChanged += new System.EventHandler(this.radioButton_category_CheckedChanged);
 
             this.radioButton_category01.Appearance = System.Windows.Forms.Appearance.Button;
             this.radioButton_category01.AutoSize = true;
@@ -775,6 +779,7 @@ namespace PelbeZo
             this.radioButton_category01.TabIndex = 46;
             this.radioButton_category01.Text = "　　BELRETO　　";
             this.radioButton_category01.UseVisualStyleBackColor = false;
+            this.radioButton_category01.CheckedChanged += new System.EventHandler(this.radioButton_category_CheckedChanged);
 
             this.radioButton_categoryAll.Appearance = System.Windows.Forms.Appearance.Button;
             this.radioButton_categoryAll.AutoSize = true;
@@ -788,6 +793,7 @@ namespace PelbeZo
             this.radioButton_categoryAll.TabIndex = 45;
             this.radioButton_categoryAll.Text = "　　　全て　　　";
             this.radioButton_categoryAll.UseVisualStyleBackColor = false;
+            this.radioButton_categoryAll.CheckedChanged += new System.EventHandler(this.radioButton_category_CheckedChanged);
 
             this.pictureBox_newsImg06.BackColor = System.Drawing.Color.White;
             this.pictureBox_newsImg06.Cursor = System.Windows.Forms.Cursors.Hand;
@@ -797,6 +803,7 @@ namespace PelbeZo
             this.pictureBox_newsImg06.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom;
             this.pictureBox_newsImg06.TabIndex = 43;
             this.pictureBox_newsImg06.TabStop = false;
+            this.pictureBox_newsImg06.Click += new System.EventHandler(this.newsItem_Click);
 
             this.label_newsDate06.AutoSize = true;
             this.label_newsDate06.Font = new System.Drawing.Font("メイリオ", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(128)));
@@ -815,6 +822,7 @@ namespace PelbeZo
             this.label_newsTitle06.TabIndex = 41;
             this.label_newsTitle06.Text = "○○○○\r\n×××××××××××××××××××××";
             this.label_newsTitle06.UseMnemonic = false;
+            this.label_newsTitle06.Click += new System.EventHandler(this.newsItem_Click);
 
             this.pictureBox_newsImg04.BackColor = System.Drawing.Color.White;
             this.pictureBox_newsImg04.Cursor = System.Windows.Forms.Cursors.Hand;
@@ -824,6 +832,7 @@ namespace PelbeZo
             this.pictureBox_newsImg04.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom;
             this.pictureBox_newsImg04.TabIndex = 40;
             this.pictureBox_newsImg04.TabStop = false;
+            this.pictureBox_newsImg04.Click += new System.EventHandler(this.newsItem_Click);
 
             this.label_newsDate04.AutoSize = true;
             this.label_newsDate04.Font = new System.Drawing.Font("メイリオ", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(128)));
@@ -842,6 +851,7 @@ namespace PelbeZo
             this.label_newsTitle04.TabIndex = 38;
             this.label_newsTitle04.Text = "○○○○\r\n×××××××××××××××××××××";
             this.label_newsTitle04.UseMnemonic = false;
+            this.label_newsTitle04.Click += new System.EventHandler(this.newsItem_Click);
 
             this.pictureBox_newsImg02.BackColor = System.Drawing.Color.White;
             this.pictureBox_newsImg02.Cursor = System.Windows.Forms.Cursors.Hand;
@@ -851,6 +861,7 @@ namespace PelbeZo
             this.pictureBox_newsImg02.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom;
             this.pictureBox_newsImg02.TabIndex = 37;
             this.pictureBox_newsImg02.TabStop = false;
+            this.pictureBox_newsImg02.Click += new System.EventHandler(this.newsItem_Click);
 
             this.label_newsDate02.AutoSize = true;
             this.label_newsDate02.Font = new System.Drawing.Font("メイリオ", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(128)));
@@ -869,6 +880,7 @@ namespace PelbeZo
             this.label_newsTitle02.TabIndex = 35;
             this.label_newsTitle02.Text = "○○○○\r\n×××××××××××××××××××××";
             this.label_newsTitle02.UseMnemonic = false;
+            this.label_newsTitle02.Click += new System.EventHandler(this.newsItem_Click);
 
             this.pictureBox_newsImg05.BackColor = System.Drawing.Color.White;
             this.pictureBox_newsImg05.Cursor = System.Windows.Forms.Cursors.Hand;
@@ -878,6 +890,7 @@ namespace PelbeZo
             this.pictureBox_newsImg05.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom;
             this.pictureBox_newsImg05.TabIndex = 34;
             this.pictureBox_newsImg05.TabStop = false;
+            this.pictureBox_newsImg05.Click += new System.EventHandler(this.newsItem_Click);
 
             this.label_newsDate05.AutoSize = true;
             this.label_newsDate05.Font = new System.Drawing.Font("メイリオ", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(128)));
@@ -896,6 +909,7 @@ namespace PelbeZo
             this.label_newsTitle05.TabIndex = 32;
             this.label_newsTitle05.Text = "○○○○\r\n×××××××××××××××××××××";
             this.label_newsTitle05.UseMnemonic = false;
+            this.label_newsTitle05.Click += new System.EventHandler(this.newsItem_Click);
 
             this.pictureBox_newsImg03.BackColor = System.Drawing.Color.White;
             this.pictureBox_newsImg03.Cursor = System.Windows.Forms.Cursors.Hand;
@@ -905,6 +919,7 @@ namespace PelbeZo
             this.pictureBox_newsImg03.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom;
             this.pictureBox_newsImg03.TabIndex = 31;
             this.pictureBox_newsImg03.TabStop = false;
+            this.pictureBox_newsImg03.Click += new System.EventHandler(this.newsItem_Click);
 
             this.label_newsDate03.AutoSize = true;
             this.label_newsDate03.Font = new System.Drawing.Font("メイリオ", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(128)));
@@ -923,6 +938,7 @@ namespace PelbeZo
             this.label_newsTitle03.TabIndex = 29;
             this.label_newsTitle03.Text = "○○○○\r\n×××××××××××××××××××××";
             this.label_newsTitle03.UseMnemonic = false;
+            this.label_newsTitle03.Click += new System.EventHandler(this.newsItem_Click);
 
             this.pictureBox_newsImg01.BackColor = System.Drawing.Color.White;
             this.pictureBox_newsImg01.Cursor = System.Windows.Forms.Cursors.Hand;
@@ -932,6 +948,7 @@ namespace PelbeZo
             this.pictureBox_newsImg01.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom;
             this.pictureBox_newsImg01.TabIndex = 28;
             this.pictureBox_newsImg01.TabStop = false;
+            this.pictureBox_newsImg01.Click += new System.EventHandler(this.newsItem_Click);
 
             this.label_newsDate01.AutoSize = true;
             this.label_newsDate01.Font = new System.Drawing.Font("メイリオ", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(128)));

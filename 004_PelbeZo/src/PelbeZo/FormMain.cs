@@ -59,6 +59,79 @@ namespace PelbeZo
             InitializeComponent();
         }
 
+        /// <summary>
+        /// Sets up what the screens read before any click, in the order of the older edition's
+        /// start: fixed positions and feed addresses, the header labels, the browser mode, the
+        /// account and its contract checks, the menus, both histories and the data list's sorting.
+        /// The newest news time is read from the feeds last, because TopMenuDesign, which opens
+        /// the home screen, compares it with the stored click time for the unread marker.
+        /// </summary>
+        private void FormMain_Load(object sender, EventArgs e)
+        {
+            // 見出しの位置（戻る矢印の右／ホーム）とニュース欄
+            MenuLocationPoint = new Point(PictureBox_BackArrow.Right, Label_Menu.Top);
+            TopMenuLocationPoint = Label_Menu.Location;
+            label_newsTitles = new Label[] { label_newsTitle01, label_newsTitle02, label_newsTitle03, label_newsTitle04, label_newsTitle05, label_newsTitle06 };
+            rssurl_belreto = Config.RSSURL_BELRETO;
+            rssurl_education = Config.RSSURL_EDUCATION;
+            rssurl_other = Config.RSSURL_OTHER;
+            rssurl_syokusai = Config.RSSURL_SYOKUSAI;
+            rssurl_explat = Config.RSSURL_EXPLAT;
+            rssurl_seminar = Config.RSSURL_SEMINAR;
+
+            label_testmode.Visible = !string.IsNullOrEmpty(Config.testdir);
+            Label_SystemVer.Text = label_Sver.Text = "Ver" + System.Reflection.Assembly.GetExecutingAssembly().GetName().Version.ToString(3);
+            Label_LastUpdate.Text = Config.lastupdate == "" ? "" : "最終アップデート：" + Config.lastupdate;
+
+            // IE11で表示
+            new BrowserEmulation().EmulationRegSet(System.IO.Path.GetFileName(Application.ExecutablePath), 11);
+
+            // クレデンシャル取得（失敗はlabel_smsgに表示済み）
+            try
+            {
+                UserCredential();
+            }
+            catch (Exception)
+            {
+            }
+            Support_EndChk(true);
+            ZenlalorCredential();
+            if (Config.zenlalor_auth)
+            {
+                Zenlalor_EndChk(true);
+            }
+            label_ZenlalorView(Config.zenlalor_auth);
+            NormelorOrAcUser();
+
+            //購入履歴と講習会履歴を取得と表示
+            GetPRDCTSHistory_and_view();
+            GetKOUSYUHistory_and_view();
+
+            SetUpListViewColumns();
+
+            // 全てのお知らせのうち最新の日時
+            NewsRSS_LastUpdatedTime = new[] { NormelorCaduser_flg ? rssurl_belreto : null, rssurl_education, rssurl_other, rssurl_syokusai }
+                .Where(url => url != null).Select(url => Get_RSSfeeditems(url, 1)).Where(items => items != null)
+                .SelectMany(items => items).Select(item => item.PublishDate.LocalDateTime).DefaultIfEmpty().Max();
+            TopMenuDesign();
+        }
+
+        /// <summary>
+        /// Runs the usage reports once the window is on screen, because each waits on the network.
+        /// Like the failures inside each report, an exception ends them without a message.
+        /// </summary>
+        private void FormMain_Shown(object sender, EventArgs e)
+        {
+            try
+            {
+                Get_VsUselist_upload();
+                use_objlist_upload();
+            }
+            catch (Exception)
+            {
+            }
+        }
+
 
         // 「無償アップグレード最新ID」取得
 
@@ -685,6 +758,70 @@ namespace PelbeZo
         }
 
 
+
+        /// <summary>
+        /// Fetches the course history like GetPRDCTSHistory_and_view fetches purchases: each
+        /// purchased course in listViewKousyu01 (purchase date, expiry, sessions left on site and in
+        /// a showroom), each attended course in listViewKousyu02. A course with sessions left that
+        /// expires within 30 days shows label_kousyuzan, whose Tag holds the fewest days left for
+        /// button_History_Click to hand to FormKousyuLimit.
+        /// </summary>
+        private void GetKOUSYUHistory_and_view()
+        {
+            listViewKousyu01.Items.Clear();
+            listViewKousyu02.Items.Clear();
+            label_kousyuzan.Visible = false;
+
+            if (string.IsNullOrEmpty(Config.userid) || string.IsNullOrEmpty(Config.userpw)) return;
+
+            XElement xmlTree = null;
+            try
+            {
+                xmlTree = new DradevoAPI().Get_WebRestXML(Config.HAPI_KOUSYUHSTRYURL);
+            }
+            catch
+            {
+                return;
+            }
+
+            // 日付はyyyy/MM/dd、読めない値はそのまま
+            Func<string, string> ymd = s => { DateTime d; return DateTime.TryParse(s, out d) ? d.ToString("yyyy/MM/dd") : s; };
+            int zanday = -1;
+            foreach (XElement course in xmlTree.Elements("courses").Elements("course"))
+            {
+                ListViewItem item = new ListViewItem("");
+                item.SubItems.Add(ymd(course.Element("purchaseDate").Value));
+                item.SubItems.Add(ymd(course.Element("expirationDate").Value));
+                item.SubItems.Add(course.Element("remainingOnsite").Value);
+                item.SubItems.Add(course.Element("remainingShowroom").Value);
+                listViewKousyu01.Items.Add(item);
+
+                int onsite, showroom, days;
+                DateTime limit;
+                int.TryParse(course.Element("remainingOnsite").Value, out onsite);
+                int.TryParse(course.Element("remainingShowroom").Value, out showroom);
+                if (onsite + showroom > 0 && DateTime.TryParse(course.Element("expirationDate").Value, out limit))
+                {
+                    days = (limit.Date - DateTime.Today).Days;
+                    if (days >= 0 && days <= 30 && (zanday < 0 || days < zanday)) zanday = days;
+                }
+            }
+            foreach (XElement attendance in xmlTree.Elements("attendances").Elements("attendance"))
+            {
+                ListViewItem item = new ListViewItem("");
+                item.SubItems.Add(ymd(attendance.Element("attendedDate").Value));
+                item.SubItems.Add(attendance.Element("courseName").Value);
+                listViewKousyu02.Items.Add(item);
+            }
+
+            // 受講期限が近い講習
+            if (zanday >= 0)
+            {
+                label_kousyuzan.Text = "期限が残り" + zanday + "日の講習があります。";
+                label_kousyuzan.Tag = zanday;
+                label_kousyuzan.Visible = true;
+            }
+        }
 
         // システムプランクレデンシャル処理
         private void ZenlalorCredential()

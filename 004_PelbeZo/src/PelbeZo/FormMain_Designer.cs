@@ -763,6 +763,7 @@ namespace PelbeZo {
 			this.button_RC11Manual.TabIndex = 305;
 			this.button_RC11Manual.Text = "BELRETO11 マニュアル";
 			this.button_RC11Manual.UseVisualStyleBackColor = false;
+			this.button_RC11Manual.Click += new System.EventHandler(this.button_RC11Manual_Click);
 			// 
 			// FormMain
 			// 
