@@ -6,9 +6,6 @@
  */
 using System;
 using System.IO;
-using Xunit;
-
-[assembly: CollectionBehavior(DisableTestParallelization = true)]
 
 static class Sandbox
 {
