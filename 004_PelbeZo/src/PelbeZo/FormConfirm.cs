@@ -1,11 +1,16 @@
 /*
  * Shows a fixed-size, centred dialog with one label and two buttons. The constructor builds and
- * wires the controls through InitializeComponent, and the cancel button closes the form.
+ * wires the controls through InitializeComponent, and the cancel button closes the form. The run
+ * button updates the program to the newest version; the start shows this form when ver.txt is
+ * newer than the program.
  */
 using System;
 using System.ComponentModel;
+using System.Diagnostics;
 using System.Drawing;
+using System.IO;
 using System.Windows.Forms;
+using Update;
 
 namespace PelbeZo
 {
@@ -29,8 +34,31 @@ namespace PelbeZo
       		  // gets control back at this point.
       		  Close();
         }
+        /// <summary>
+        /// Downloads the new version into DL, extracts it into tmp and starts Update.exe, which
+        /// copies it over the program folder; the start then ends instead of opening FormMain.
+        /// </summary>
         private void ButtonSysUpdate_Click(object sender, EventArgs e)
         {
+            string dldir = FormMain.AppPath + "\\" + Config.DLDIR, tmpdir = FormMain.AppPath + "\\" + Config.TMPDIR;
+            try
+            {
+                // 更新ファイルフォルダ・解凍先フォルダを作り直す
+                if (Directory.Exists(dldir)) Directory.Delete(dldir, true);
+                if (Directory.Exists(tmpdir)) Directory.Delete(tmpdir, true);
+                Directory.CreateDirectory(dldir);
+                Directory.CreateDirectory(tmpdir);
+                Program.Download(Config.DLURL, dldir + "\\" + Config.DLFILE);
+                Zip.ZipExtractArchive(dldir + "\\" + Config.DLFILE, tmpdir);
+                Process.Start(FormMain.AppPath + "\\" + Config.UPDATESYSNAME);
+            }
+            catch (Exception ex)
+            {
+                MessageBox.Show(ex.Message, "アップデートエラー", MessageBoxButtons.OK, MessageBoxIcon.Error);
+                Close();
+                return;
+            }
+            DialogResult = DialogResult.OK;
         }
 
         protected override void Dispose(bool disposing)
