@@ -117,7 +117,12 @@ namespace PelbeZo
 		{
 			return;
 		}
+		DataChk_View(softver);
+	}
 
+	// 契約確認後の最新データ一覧と削除 (button_DataChk_Click の続き)
+	private void DataChk_View(int softver)
+	{
 		if (Config.zenlalor_auth)
 		{
 			Zenlalor_EndChk(true);
@@ -1180,7 +1185,7 @@ namespace PelbeZo
 	}
 
 	/// <summary>
-	/// GetFullPath resolves ".." segments before the comparison. The single added backslash means
+	/// GetFullPath resolves ".." segments before the comparison. The single added separator means
 	/// the prefix test needs a separator, so "C:\rc2\x" does not count as under "C:\rc". The base
 	/// folder itself is not counted as under itself, case is ignored, and any exception from
 	/// GetFullPath (null, empty or invalid path) returns false, so the caller skips that file.
@@ -1189,7 +1194,7 @@ namespace PelbeZo
 	{
 		try
 		{
-			string root = Path.GetFullPath(basedir).TrimEnd('\\', '/') + @"\";
+			string root = Path.GetFullPath(basedir).TrimEnd('\\', '/') + Path.DirectorySeparatorChar;
 			string full = Path.GetFullPath(target);
 			return full.StartsWith(root, StringComparison.OrdinalIgnoreCase);
 		}

@@ -553,7 +553,7 @@ namespace PelbeZo
                                     FileSystem.MoveDirectory(directories[k], installDir + "\\ﾃｸｽﾁｬｰ", overwrite: true);
                                     continue;
                                 }
-                                int separatorIndex = directories[k].LastIndexOf("\\");
+                                int separatorIndex = directories[k].LastIndexOf(Path.DirectorySeparatorChar);
                                 if (separatorIndex != -1)
                                 {
                                     FileSystem.MoveDirectory(directories[k], installDir + directories[k].Substring(separatorIndex), overwrite: true);
@@ -608,8 +608,8 @@ namespace PelbeZo
             {
                 return true;
             }
-            string fullBase = Path.GetFullPath(baseDir).TrimEnd('\\') + "\\";
-            string fullPath = Path.GetFullPath(path).TrimEnd('\\') + "\\";
+            string fullBase = Path.GetFullPath(baseDir).TrimEnd('\\') + Path.DirectorySeparatorChar;
+            string fullPath = Path.GetFullPath(path).TrimEnd('\\') + Path.DirectorySeparatorChar;
             return fullPath.StartsWith(fullBase, StringComparison.OrdinalIgnoreCase);
         }
 
