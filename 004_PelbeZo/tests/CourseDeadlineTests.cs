@@ -1,0 +1,27 @@
+using System.Windows.Forms;
+using Xunit;
+using static PelbeZo.Tests.TestHelpers;
+
+namespace PelbeZo.Tests
+{
+    public class CourseDeadlineTests
+    {
+        [Fact]
+        public void HistoryPageShowsTheDaysLeftFromTheCourseHistory()
+        {
+            using (var main = new FormMain())
+            {
+                main.Show();
+                // What the course history fetch leaves on the home page when a course is near its end.
+                var zan = Get<Label>(main, "label_kousyuzan");
+                zan.Tag = 12;
+                zan.Visible = true;
+                string shown = null;
+                using (OnNextDialog(f => shown = Get<Label>(f, "label_kigen").Text))
+                    Click(main, "button_History");
+                Assert.Equal("講習受講期限まであと12日です。", shown);
+                Assert.Equal(1, Get<TabControl>(main, "tabControlHistory").SelectedIndex);
+            }
+        }
+    }
+}
