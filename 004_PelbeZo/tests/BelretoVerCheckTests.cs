@@ -16,14 +16,12 @@ namespace PelbeZo.Tests
         [InlineData(2025, false)]
         public void UpdaterIsOfferedWhenTheInstalledProgramIsOlderThanTheDateFile(int year, bool offered)
         {
-            var dir = Path.Combine(Path.GetTempPath(), "pelbezo-belreto-" + Guid.NewGuid());
+            var dir = Temp();
             var exe = Path.Combine(dir, "BELRETO.exe");
-            var key = SoftContents.SOFTREGKEY(3);
-            Directory.CreateDirectory(dir);
             File.WriteAllText(exe, "");
             File.SetLastWriteTime(exe, new DateTime(year, 1, 1));
             // As the installer registers it; RegGetValue drops the first character of a path without a drive letter.
-            Registry.ClassesRoot.CreateSubKey(key + "\\" + Config.RC10SHELLREGKEY).SetValue("", "\"/" + exe + "\",0");
+            Registry.ClassesRoot.CreateSubKey(SoftContents.SOFTREGKEY(3) + "\\" + Config.RC10SHELLREGKEY).SetValue("", "\"/" + exe + "\",0");
             Config.usesoft = SoftContents.SOFTNAME(3);
             try
             {
@@ -31,11 +29,11 @@ namespace PelbeZo.Tests
                 using (var main = new FormMain())
                 using (var fv = new FormBELRETOVerCheck())
                 {
-                    main.Show();
+                    Dialogs.During(main.Show);
                     bool shown = !offered;
                     string text = null;
                     fv.GmChk = false;
-                    using (OnNextDialog(f => { shown = fv.GroupBox_DL.Visible; text = fv.Label.Text; }))
+                    using (new Dialogs(f => { shown = fv.GroupBox_DL.Visible; text = fv.Label.Text; }))
                         fv.ShowDialog(main);
                     Assert.Equal(offered, shown);
                     Assert.Equal(!offered, text == "このコンピュータにインストールされているRIKCADは最新です。");
@@ -44,7 +42,6 @@ namespace PelbeZo.Tests
             finally
             {
                 Config.usesoft = "";
-                Registry.ClassesRoot.DeleteSubKeyTree(key);
                 Directory.Delete(dir, true);
             }
         }
@@ -55,10 +52,10 @@ namespace PelbeZo.Tests
         {
             using (var main = new FormMain())
             {
-                main.Show();
+                Dialogs.During(main.Show);
                 bool shown = false;
-                using (OnNextDialog(f => shown = ((FormBELRETOVerCheck)f).GroupBox_DL.Visible))
-                    Raise(Get<LinkLabel>(main, "linkLabelGMDL"), "OnLinkClicked", new LinkLabelLinkClickedEventArgs(null));
+                Dialogs.During(() => Raise(Get<LinkLabel>(main, "linkLabelGMDL"), "OnLinkClicked", new LinkLabelLinkClickedEventArgs(null)),
+                    f => shown = ((FormBELRETOVerCheck)f).GroupBox_DL.Visible);
                 Assert.True(shown);
             }
         }

@@ -11,14 +11,13 @@ namespace PelbeZo.Tests
         {
             using (var main = new FormMain())
             {
-                main.Show();
+                Dialogs.During(main.Show);
                 // What the course history fetch leaves on the home page when a course is near its end.
                 var zan = Get<Label>(main, "label_kousyuzan");
                 zan.Tag = 12;
                 zan.Visible = true;
                 string shown = null;
-                using (OnNextDialog(f => shown = Get<Label>(f, "label_kigen").Text))
-                    Click(main, "button_History");
+                Dialogs.During(() => Click(main, "button_History"), f => shown = Get<Label>(f, "label_kigen").Text);
                 Assert.Equal("講習受講期限まであと12日です。", shown);
                 Assert.Equal(1, Get<TabControl>(main, "tabControlHistory").SelectedIndex);
             }

@@ -1,8 +1,7 @@
-using System;
-using System.Collections.Generic;
 using System.Linq;
 using System.Windows.Forms;
 using Xunit;
+using static PelbeZo.Tests.TestHelpers;
 
 namespace PelbeZo.Tests
 {
@@ -15,20 +14,19 @@ namespace PelbeZo.Tests
         public void OneHeaderClickSortsTheDataListOnce(bool seminarSortedBefore)
         {
             using (new Portal())
+            using (new Dialogs())
+            using (FormMain f = new FormMain())
             {
-                List<Tuple<Form, string>> dialogs;
-                using (FormMain f = Ui.Open(out dialogs))
-                {
-                    ListView list = Ui.Get<ListView>(f, "listView_Data");
-                    foreach (string name in new[] { "b", "c", "a" })
-                        list.Items.Add(new ListViewItem(new[] { name, "システム", "1KB", "2024/01/01" }));
-                    if (seminarSortedBefore)
-                        Ui.Raise(Ui.Get<ListView>(f, "listView_Seminar"), "OnColumnClick", new ColumnClickEventArgs(1));
+                f.Show();
+                ListView list = Get<ListView>(f, "listView_Data");
+                foreach (string name in new[] { "b", "c", "a" })
+                    list.Items.Add(new ListViewItem(new[] { name, "システム", "1KB", "2024/01/01" }));
+                if (seminarSortedBefore)
+                    Raise(Get<ListView>(f, "listView_Seminar"), "OnColumnClick", new ColumnClickEventArgs(1));
 
-                    // A new column keeps the descending order the list opens with.
-                    Ui.Raise(list, "OnColumnClick", new ColumnClickEventArgs(0));
-                    Assert.Equal(new[] { "c", "b", "a" }, list.Items.Cast<ListViewItem>().Select(i => i.Text));
-                }
+                // A new column keeps the descending order the list opens with.
+                Raise(list, "OnColumnClick", new ColumnClickEventArgs(0));
+                Assert.Equal(new[] { "c", "b", "a" }, list.Items.Cast<ListViewItem>().Select(i => i.Text));
             }
         }
     }

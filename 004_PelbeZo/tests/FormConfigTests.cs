@@ -1,9 +1,9 @@
 using System;
-using System.Collections.Generic;
 using System.Linq;
 using System.Windows.Forms;
 using Microsoft.Win32;
 using Xunit;
+using static PelbeZo.Tests.TestHelpers;
 
 namespace PelbeZo.Tests
 {
@@ -12,34 +12,22 @@ namespace PelbeZo.Tests
         [Fact]
         public void SavesTheSettingsAndShowsThemAgainButRefusesAMissingSoftwareOrFolder()
         {
-            string dir = PortalFixture.Install("BELRETO11"), rc = dir + "/BELRETO11";
-            var saved = Snapshot(Config.SYSREGKEY);
-            var run = Snapshot(Config.AUTORUNREGKEY);
-            Restore(Config.SYSREGKEY, new Dictionary<string, object>());
-            var form = new FormMain();
+            Registry.CurrentUser.DeleteSubKeyTree(Config.SYSREGKEY, false);
             string[] shown = null;
-            bool busy = false;
             Action<FormConfig> step = null;
-            // Opens the settings as the menu button does, lets edit fill them in, and presses OK.
-            Action<Action<FormConfig>> settings = edit =>
-            {
-                step = edit;
-                busy = false;
-                PortalFixture.Call(form, "button_Sysconfig_Click", null, EventArgs.Empty);
-            };
             try
             {
-                using (var dialogs = new Dialogs(f =>
+                using (var cad = new Cad("BELRETO11"))
+                using (var dialogs = new Dialogs(f => { if (f is FormConfig c) { step(c); c.ButtonOK.PerformClick(); } }))
+                using (var form = new FormMain())
                 {
-                    if (!(f is FormConfig c)) return false;
-                    if (!busy && !Application.OpenForms.Cast<Form>().Any(o => o.Visible && o.GetType().Name == "MessageBoxForm"))
+                    string dir = cad.Dir, rc = dir + "/BELRETO11";
+                    // Opens the settings as the menu button does, lets edit fill them in, and presses OK.
+                    Action<Action<FormConfig>> settings = edit =>
                     {
-                        busy = true;
-                        c.BeginInvoke((Action)(() => { step(c); c.ButtonOK.PerformClick(); }));
-                    }
-                    return true;
-                }))
-                {
+                        step = edit;
+                        Call(form, "button_Sysconfig_Click", null, EventArgs.Empty);
+                    };
                     form.Show();
                     settings(c => c.ComboBoxUseSoft.Text = "BELRETO10");
                     settings(c => { c.ComboBoxUseSoft.Text = "BELRETO11"; c.RadioButtonInstlTrgtMANUAL.Checked = true; c.TextBoxInstlTrgt.Text = dir + "/missing"; });
@@ -79,28 +67,7 @@ namespace PelbeZo.Tests
             }
             finally
             {
-                form.Dispose();
-                Restore(Config.SYSREGKEY, saved);
-                Restore(Config.AUTORUNREGKEY, run);
                 Config.installtargettype = (int)INSTTAGTTYPE.AUTO;
-                PortalFixture.Uninstall(dir, "BELRETO11");
-            }
-        }
-
-        static Dictionary<string, object> Snapshot(string path)
-        {
-            using (var key = Registry.CurrentUser.CreateSubKey(path))
-                return key.GetValueNames().ToDictionary(n => n, n => key.GetValue(n));
-        }
-
-        static void Restore(string path, Dictionary<string, object> values)
-        {
-            using (var key = Registry.CurrentUser.CreateSubKey(path))
-            {
-                foreach (string n in key.GetValueNames())
-                    key.DeleteValue(n);
-                foreach (var v in values)
-                    key.SetValue(v.Key, v.Value);
             }
         }
     }

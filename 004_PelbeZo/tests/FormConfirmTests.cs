@@ -6,15 +6,8 @@ using Xunit;
 
 namespace PelbeZo.Tests
 {
-	public class FormConfirmTests : IClassFixture<Portal>
+	public class FormConfirmTests
 	{
-		readonly Portal portal;
-
-		public FormConfirmTests(Portal portal)
-		{
-			this.portal = portal;
-		}
-
 		[Fact]
 		public void UpdateFetchesThePackageExtractsItIntoTmpAndStartsUpdateExe()
 		{
@@ -25,13 +18,11 @@ namespace PelbeZo.Tests
 			File.Copy(appPath + "/Update.exe", dir + "/Update.exe");
 			File.WriteAllText(dir + "/PelbeZo.exe", "#!/bin/sh\ncd \"$(dirname \"$0\")\" && echo \"$@\" > args && mv args restarted.txt\n");
 			Process.Start("chmod", "+x \"" + dir + "/PelbeZo.exe\"").WaitForExit();
-			Config.connecttype = (int)PROXYSET.MANUAL;
-			Config.padress = "127.0.0.1";
-			Config.pport = portal.Port.ToString();
-			Config.testdir = "";
 			FormMain.AppPath = dir;
 			try
 			{
+				using (new Portal())
+				using (new Dialogs())
 				using (FormConfirm form = new FormConfirm())
 				{
 					form.Show();

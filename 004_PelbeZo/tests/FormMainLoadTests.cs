@@ -1,7 +1,7 @@
 using System;
-using System.Collections.Generic;
 using System.Windows.Forms;
 using Xunit;
+using static PelbeZo.Tests.TestHelpers;
 
 namespace PelbeZo.Tests
 {
@@ -11,19 +11,18 @@ namespace PelbeZo.Tests
         public void LoadShowsTheAccountAndAnEndedSupportContractRefusesTheDataCheck()
         {
             using (new Portal())
-            using (new CadInstall(4))
+            using (new Cad("BELRETO11"))
+            using (FormMain f = new FormMain())
             {
-                List<Tuple<Form, string>> dialogs;
-                using (FormMain f = Ui.Open(out dialogs))
-                {
-                    Assert.Equal("デモ工務店", Ui.Get<Label>(f, "label_companyName").Text);
-                    Assert.Equal("demo01", Ui.Get<Label>(f, "label_supportId").Text);
-                    Assert.Contains(dialogs, d => d.Item1 is FormDeadlineMsg);
+                Config.usesoft = "BELRETO11";
+                var dialogs = Dialogs.During(f.Show);
+                Assert.Equal("デモ工務店", Get<Label>(f, "label_companyName").Text);
+                Assert.Equal("demo01", Get<Label>(f, "label_supportId").Text);
+                Assert.Contains(dialogs.Forms, d => d is FormDeadlineMsg);
 
-                    var check = Ui.Closing(() => Ui.Raise(Ui.Get<Button>(f, "button_DataChk"), "OnClick", EventArgs.Empty));
-                    Assert.Contains("『プレミアムサポート』の期限がきれています。", Assert.Single(check).Item2);
-                    Assert.Empty(Ui.Get<ListView>(f, "listView_Data").Items);
-                }
+                var check = Dialogs.During(() => Raise(Get<Button>(f, "button_DataChk"), "OnClick", EventArgs.Empty));
+                Assert.Contains("『プレミアムサポート』の期限がきれています。", Assert.Single(check.Texts));
+                Assert.Empty(Get<ListView>(f, "listView_Data").Items);
             }
         }
     }

@@ -13,16 +13,17 @@ namespace PelbeZo.Tests
         {
             using (var main = new FormMain())
             {
-                main.Show();
+                Dialogs.During(main.Show);
                 var started = Opener("http://tools.example/lisencemng-tool/LicenseManager-Tool-JPN.exe");
                 Color during = Color.Empty;
-                using (OnNextDialog(f =>
+                Dialogs.During(() => Click(main, "Button_Keyup"), f =>
                 {
-                    during = Get<Panel>(main, "panel_Autoup").BackColor;
-                    using (OnNextDialog(error => { }))
-                        Raise(((FormDongleUpdate)f).button_UpdateToolDL, "OnClick", EventArgs.Empty);
-                }))
-                    Click(main, "Button_Keyup");
+                    if (f is FormDongleUpdate d)
+                    {
+                        during = Get<Panel>(main, "panel_Autoup").BackColor;
+                        Raise(d.button_UpdateToolDL, "OnClick", EventArgs.Empty);
+                    }
+                });
                 Assert.True(started());
                 Assert.Equal(Color.Silver, during);
                 Assert.Equal(SystemColors.Control, Get<Panel>(main, "panel_Autoup").BackColor);

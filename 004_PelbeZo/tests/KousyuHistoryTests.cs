@@ -1,8 +1,8 @@
 using System;
-using System.Collections.Generic;
 using System.Linq;
 using System.Windows.Forms;
 using Xunit;
+using static PelbeZo.Tests.TestHelpers;
 
 namespace PelbeZo.Tests
 {
@@ -18,20 +18,20 @@ namespace PelbeZo.Tests
                 portal.Edit("users.json", "\"courses\": []", "\"courses\": [{\"purchaseDate\": \"2025-04-01\", \"expirationDate\": \"" + in10 + "\", \"remainingOnsite\": \"1\", \"remainingShowroom\": \"0\"}, " +
                     "{\"purchaseDate\": \"2025-06-01\", \"expirationDate\": \"" + in5 + "\", \"remainingOnsite\": \"0\", \"remainingShowroom\": \"0\"}]");
                 portal.Edit("users.json", "\"attendances\": []", "\"attendances\": [{\"attendedDate\": \"2025-05-20\", \"courseName\": \"ショールーム講習\"}]");
-                List<Tuple<Form, string>> dialogs;
-                using (FormMain f = Ui.Open(out dialogs))
+                using (FormMain f = new FormMain())
                 {
-                    var courses = Ui.Get<ListView>(f, "listViewKousyu01").Items.Cast<ListViewItem>().ToList();
+                    Dialogs.During(f.Show);
+                    var courses = Get<ListView>(f, "listViewKousyu01").Items.Cast<ListViewItem>().ToList();
                     Assert.Equal(2, courses.Count);
                     Assert.Equal(new[] { "", "2025/04/01", DateTime.Today.AddDays(10).ToString("yyyy/MM/dd"), "1", "0" }, courses[0].SubItems.Cast<ListViewItem.ListViewSubItem>().Select(s => s.Text));
-                    ListViewItem attended = Assert.Single(Ui.Get<ListView>(f, "listViewKousyu02").Items.Cast<ListViewItem>());
+                    ListViewItem attended = Assert.Single(Get<ListView>(f, "listViewKousyu02").Items.Cast<ListViewItem>());
                     Assert.Equal(new[] { "", "2025/05/20", "ショールーム講習" }, attended.SubItems.Cast<ListViewItem.ListViewSubItem>().Select(s => s.Text));
 
-                    Label zan = Ui.Get<Label>(f, "label_kousyuzan");
+                    Label zan = Get<Label>(f, "label_kousyuzan");
                     Assert.True(zan.Visible);
                     Assert.Equal("期限が残り10日の講習があります。", zan.Text);
-                    var history = Ui.Closing(() => Ui.Raise(Ui.Get<Button>(f, "button_History"), "OnClick", EventArgs.Empty));
-                    Assert.Equal("10", ((FormKousyuLimit)Assert.Single(history).Item1).zanday);
+                    var history = Dialogs.During(() => Raise(Get<Button>(f, "button_History"), "OnClick", EventArgs.Empty));
+                    Assert.Equal("10", ((FormKousyuLimit)Assert.Single(history.Forms)).zanday);
                 }
             }
         }

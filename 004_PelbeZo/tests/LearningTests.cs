@@ -10,6 +10,7 @@ namespace PelbeZo.Tests
         [Fact]
         public void VideoListOpensTheChosenVideoAndHandsOnAManualDownload()
         {
+            using (new Dialogs())
             using (var main = new FormMain())
             {
                 main.Show();
@@ -21,13 +22,11 @@ namespace PelbeZo.Tests
                 Assert.True(list.Visible);
                 Assert.Equal(-538, list.AutoScrollPosition.Y);
                 string movie = null;
-                using (OnNextDialog(f => movie = f.GetType().Name + " " + ((FormMovie)f).movieurl))
-                    Click(main, "pb_Rendering01");
+                Dialogs.During(() => Click(main, "pb_Rendering01"), f => movie = f.GetType().Name + " " + ((FormMovie)f).movieurl);
                 Assert.Equal("FormMovie https://player.vimeo.com/video/199111455", movie);
                 // The manual is handed to the desktop, which downloads it from the file host.
                 var started = Opener("http://www.rikcorp.example/premiummovie/manual/Manual_Tatemono.zip");
-                using (OnNextDialog(error => { }))
-                    Click(main, "btManualDL_Tatemono");
+                Click(main, "btManualDL_Tatemono");
                 Assert.True(started());
             }
         }

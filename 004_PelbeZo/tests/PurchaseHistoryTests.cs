@@ -1,8 +1,8 @@
 using System;
-using System.IO;
 using System.Linq;
 using System.Windows.Forms;
 using Xunit;
+using static PelbeZo.Tests.TestHelpers;
 
 namespace PelbeZo.Tests
 {
@@ -11,47 +11,39 @@ namespace PelbeZo.Tests
         [Fact]
         public void PurchasesFillTheListsAndButtonsAndOpenTheHistory()
         {
-            var form = new FormMain();
-            try
+            using (var portal = new Portal())
+            using (new Dialogs())
+            using (var form = new FormMain())
             {
-                using (var portal = new PortalFixture())
-                using (new Dialogs())
+                Config.usesoft = "BELRETO11";
+                form.Show();
+                // After a sign-in: the customer's products, the menus they open, the history.
+                Action signIn = () =>
                 {
-                    Config.usesoft = "BELRETO11";
-                    form.Show();
-                    // After a sign-in: the customer's products, the menus they open, the history.
-                    Action signIn = () =>
-                    {
-                        PortalFixture.Call(form, "UserCredential");
-                        PortalFixture.Call(form, "NormelorOrAcUser");
-                        PortalFixture.Call(form, "GetPRDCTSHistory_and_view");
-                    };
-                    var history = PortalFixture.Find<Button>(form, "button_History");
-                    var belreto = PortalFixture.Find<ListView>(form, "listViewBELRETO");
-                    var irodori = PortalFixture.Find<Button>(form, "button_irdDL04");
-                    signIn();
-                    Assert.Empty(belreto.Items);
-                    Assert.Equal("製品案内を見る", irodori.Text);
-                    Assert.False(history.Visible);
+                    Call(form, "UserCredential");
+                    Call(form, "NormelorOrAcUser");
+                    Call(form, "GetPRDCTSHistory_and_view");
+                };
+                var history = Get<Button>(form, "button_History");
+                var belreto = Get<ListView>(form, "listViewBELRETO");
+                var irodori = Get<Button>(form, "button_irdDL04");
+                signIn();
+                Assert.Empty(belreto.Items);
+                Assert.Equal("製品案内を見る", irodori.Text);
+                Assert.False(history.Visible);
 
-                    // Purchases only a test adds, in its own copy of the portal's data.
-                    string users = portal.Data + "/users.json";
-                    File.WriteAllText(users, File.ReadAllText(users).Replace("\"purchases\": []", "\"purchases\": [" +
-                        "{\"productId\": \"1\", \"productName\": \"BELRETO21\", \"version\": \"11\", \"rental\": \"0\", \"versionUpDate\": \"2024-04-01\"}," +
-                        "{\"productId\": \"9\", \"productName\": \"彩～いろどり～ 新緑編\", \"rental\": \"0\", \"deliveryDate\": \"2023-05-10\", \"serialNo\": \"SN-0001\"}]"));
-                    signIn();
-                    Assert.Equal(new[] { "", "2024/04", "11", "最新バージョン" }, belreto.Items.Cast<ListViewItem>().Single().SubItems.Cast<ListViewItem.ListViewSubItem>().Select(s => s.Text));
-                    Assert.Equal(new[] { "ダウンロード", "SN-0001", "2023/05" }, new[] { irodori.Text,
-                        PortalFixture.Find<TextBox>(form, "textBox_irdCR04").Text, PortalFixture.Find<Label>(form, "label_knyu04").Text });
-                    Assert.True(history.Visible);
-                    history.PerformClick();
-                    Assert.Equal("履歴", PortalFixture.Find<Label>(form, "Label_Menu").Text);
-                    Assert.False(PortalFixture.Find<Panel>(form, "panel_Home").Visible);
-                }
-            }
-            finally
-            {
-                form.Dispose();
+                // Purchases only a test adds, in its own copy of the portal's data.
+                portal.Edit("users.json", "\"purchases\": []", "\"purchases\": [" +
+                    "{\"productId\": \"1\", \"productName\": \"BELRETO21\", \"version\": \"11\", \"rental\": \"0\", \"versionUpDate\": \"2024-04-01\"}," +
+                    "{\"productId\": \"9\", \"productName\": \"彩～いろどり～ 新緑編\", \"rental\": \"0\", \"deliveryDate\": \"2023-05-10\", \"serialNo\": \"SN-0001\"}]");
+                signIn();
+                Assert.Equal(new[] { "", "2024/04", "11", "最新バージョン" }, belreto.Items.Cast<ListViewItem>().Single().SubItems.Cast<ListViewItem.ListViewSubItem>().Select(s => s.Text));
+                Assert.Equal(new[] { "ダウンロード", "SN-0001", "2023/05" }, new[] { irodori.Text,
+                    Get<TextBox>(form, "textBox_irdCR04").Text, Get<Label>(form, "label_knyu04").Text });
+                Assert.True(history.Visible);
+                history.PerformClick();
+                Assert.Equal("履歴", Get<Label>(form, "Label_Menu").Text);
+                Assert.False(Get<Panel>(form, "panel_Home").Visible);
             }
         }
     }

@@ -7,7 +7,6 @@ public class SoftContentsTests
     [Fact]
     public void CheckFindsARegisteredProductAndNotOneThatIsNotInstalled()
     {
-        Assert.NotNull(Sandbox.Dir);
         using (Registry.ClassesRoot.CreateSubKey(@"ArchiCAD-64.tpl.25\DefaultIcon")) { }
         try
         {

@@ -9,22 +9,8 @@ namespace PelbeZo.Tests
 {
 	// Program.Start against the portal stand-in, with the settings saved in the registry as
 	// FormConfig and FormSupportIdPw save them.
-	public class StartTests : IClassFixture<Portal>, System.IDisposable
+	public class StartTests
 	{
-		readonly Portal portal;
-
-		public StartTests(Portal portal)
-		{
-			this.portal = portal;
-			Save(portal.Port.ToString());
-		}
-
-		public void Dispose()
-		{
-			Registry.CurrentUser.DeleteSubKeyTree(Config.SYSREGKEY, false);
-			Registry.CurrentUser.DeleteSubKeyTree(Config.USERREGKEY, false);
-		}
-
 		static void Save(string port)
 		{
 			using (RegistryKey k = Registry.CurrentUser.CreateSubKey(Config.SYSREGKEY))
@@ -38,41 +24,49 @@ namespace PelbeZo.Tests
 		[Fact]
 		public void ReadsTheSavedSettingsAndGoesStraightOnWhenNothingIsNewer()
 		{
-			using (RegistryKey k = Registry.CurrentUser.CreateSubKey(Config.SYSREGKEY))
+			using (Portal portal = new Portal())
 			{
-				k.SetValue(Config.S_INSTTAGTTYPE, (int)INSTTAGTTYPE.MANUAL);
-				k.SetValue(Config.S_INSTTAGTADDRESS, "/tmp/belreto");
+				Save(portal.Port.ToString());
+				using (RegistryKey k = Registry.CurrentUser.CreateSubKey(Config.SYSREGKEY))
+				{
+					k.SetValue(Config.S_INSTTAGTTYPE, (int)INSTTAGTTYPE.MANUAL);
+					k.SetValue(Config.S_INSTTAGTADDRESS, "/tmp/belreto");
+				}
+				using (RegistryKey k = Registry.CurrentUser.CreateSubKey(Config.USERREGKEY))
+				{
+					k.SetValue(Config.U_USERID, "demo01");
+					k.SetValue(Config.U_USERPW, "encrypted");
+				}
+				using (Dialogs dialogs = new Dialogs())
+				{
+					Assert.True(Program.Start(""));
+					Assert.False(Program.Start("-autorun"));
+					Assert.Empty(dialogs.Titles);
+				}
+				Assert.Equal((int)PROXYSET.MANUAL, Config.connecttype);
+				Assert.Equal(portal.Port.ToString(), Config.pport);
+				Assert.Equal((int)INSTTAGTTYPE.MANUAL, Config.installtargettype);
+				Assert.Equal("/tmp/belreto", Config.installtargetAddress);
+				Assert.Equal("demo01", Config.userid);
+				Assert.Equal("encrypted", Config.userpw);
+				Assert.Equal("", Config.testdir);
 			}
-			using (RegistryKey k = Registry.CurrentUser.CreateSubKey(Config.USERREGKEY))
-			{
-				k.SetValue(Config.U_USERID, "demo01");
-				k.SetValue(Config.U_USERPW, "encrypted");
-			}
-			using (Dialogs dialogs = new Dialogs())
-			{
-				Assert.True(Program.Start(""));
-				Assert.False(Program.Start("-autorun"));
-				Assert.Empty(dialogs.Titles);
-			}
-			Assert.Equal((int)PROXYSET.MANUAL, Config.connecttype);
-			Assert.Equal(portal.Port.ToString(), Config.pport);
-			Assert.Equal((int)INSTTAGTTYPE.MANUAL, Config.installtargettype);
-			Assert.Equal("/tmp/belreto", Config.installtargetAddress);
-			Assert.Equal("demo01", Config.userid);
-			Assert.Equal("encrypted", Config.userpw);
-			Assert.Equal("", Config.testdir);
 		}
 
 		[Fact]
 		public void TestWordChecksTheTestFolderWhereANewerVersionOffersFormConfirm()
 		{
-			File.WriteAllText(portal.Data + "/files/www.member-portal.example/pelbezo/dev_test/ver.txt", "1.0.0.1");
-			using (Dialogs dialogs = new Dialogs())
+			using (Portal portal = new Portal())
 			{
-				Assert.True(Program.Start("-test"));
-				Assert.Equal(new[] { "FormConfirm" }, dialogs.Titles);
+				Save(portal.Port.ToString());
+				File.WriteAllText(portal.Data + "/files/www.member-portal.example/pelbezo/dev_test/ver.txt", "1.0.0.1");
+				using (Dialogs dialogs = new Dialogs())
+				{
+					Assert.True(Program.Start("-test"));
+					Assert.Equal(new[] { "FormConfirm" }, dialogs.Titles);
+				}
+				Assert.Equal("dev_test/", Config.testdir);
 			}
-			Assert.Equal("dev_test/", Config.testdir);
 		}
 
 		[Fact]
@@ -94,9 +88,13 @@ namespace PelbeZo.Tests
 		[Fact]
 		public void FormMainOpensOnItsHomeScreen()
 		{
+			using (Portal portal = new Portal())
 			using (FormMain form = new FormMain())
 			{
-				form.Show();
+				// A BELRETO customer's, whose menu the home screen shows.
+				portal.Edit("users.json", "\"purchases\": []", "\"purchases\": [{\"productId\": \"1\"}]");
+				Config.usesoft = "BELRETO11";
+				Dialogs.During(form.Show);
 				foreach (string name in new[] { "panel_Home", "Button_Autoup", "Button_News", "Button_Inquiry", "button_Study", "button_History", "button_products", "Button_Config" })
 				{
 					Assert.True(form.Controls.Find(name, true)[0].Visible, name);

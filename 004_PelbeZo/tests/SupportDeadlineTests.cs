@@ -14,19 +14,22 @@ namespace PelbeZo.Tests
         {
             using (var main = new FormMain())
             {
-                main.Show();
+                Dialogs.During(main.Show);
                 Config.support_endDate = DateTime.Today.AddDays(30).ToString("yyyy-MM-dd");
                 string msg = null, page = null;
                 bool offered = false;
-                using (OnNextDialog(f =>
+                Dialogs.During(() => Assert.True((bool)Call(main, "Support_EndChk", true)), f =>
                 {
+                    if (!(f is FormDeadlineMsg))
+                    {
+                        page = f.GetType().Name + " " + Get<string>(f, "url");
+                        return;
+                    }
                     msg = Get<Label>(f, "labelMSG").Text;
                     var req = Get<Button>(f, "buttonReq");
                     offered = req.Visible;
-                    using (OnNextDialog(b => page = b.GetType().Name + " " + Get<string>(b, "url")))
-                        Raise(req, "OnClick", EventArgs.Empty);
-                }))
-                    Assert.True((bool)Call(main, "Support_EndChk", true));
+                    Raise(req, "OnClick", EventArgs.Empty);
+                });
                 Assert.Contains("ご契約残り期間は　30日　です。", msg);
                 Assert.True(offered);
                 Assert.Equal("FormBrowser02 http://products.example/keizoku_form/", page);
@@ -38,12 +41,12 @@ namespace PelbeZo.Tests
         {
             using (var main = new FormMain())
             {
-                main.Show();
+                Dialogs.During(main.Show);
                 Config.support_endDate = DateTime.Today.AddDays(-1).ToString("yyyy-MM-dd");
                 string msg = null;
                 bool offered = true;
-                using (OnNextDialog(f => { msg = Get<Label>(f, "labelMSG").Text; offered = Get<Button>(f, "buttonReq").Visible; }))
-                    Assert.False((bool)Call(main, "Support_EndChk", true));
+                Dialogs.During(() => Assert.False((bool)Call(main, "Support_EndChk", true)),
+                    f => { msg = Get<Label>(f, "labelMSG").Text; offered = Get<Button>(f, "buttonReq").Visible; });
                 Assert.StartsWith("『プレミアムサポート』の期限がきれています。", msg);
                 Assert.False(offered);
             }

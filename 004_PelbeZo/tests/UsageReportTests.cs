@@ -3,6 +3,7 @@ using System.IO;
 using System.Linq;
 using Microsoft.Win32;
 using Xunit;
+using static PelbeZo.Tests.TestHelpers;
 
 namespace PelbeZo.Tests
 {
@@ -21,15 +22,21 @@ namespace PelbeZo.Tests
             File.SetLastWriteTime(temp + "/viewstyle.rvsm", new DateTime(2024, 3, 31));
             File.WriteAllText(common + "/BELRETO11 object usage.txt", "used objects");
             string log = "V8_VsUsdLstDate20240331GetDate" + DateTime.Now.ToString("yyyyMMdd") + "_IDdemo01.log";
-            Registry.CurrentUser.CreateSubKey(Config.SYSREGKEY).Close();
+            // Nothing uploaded yet.
+            using (var key = Registry.CurrentUser.CreateSubKey(Config.SYSREGKEY))
+            {
+                key.DeleteValue("UseViewSTYLEdate", false);
+                key.DeleteValue("UseObjList", false);
+            }
             try
             {
-                using (var portal = new PortalFixture(null, 21))
+                using (var portal = new Portal(21))
+                using (new Dialogs())
                 {
                     Config.usesoft = "BELRETO11";
                     var form = new FormMain();
-                    PortalFixture.Call(form, "Get_VsUselist_upload");
-                    PortalFixture.Call(form, "use_objlist_upload");
+                    Call(form, "Get_VsUselist_upload");
+                    Call(form, "use_objlist_upload");
                     form.Dispose();
                     Assert.True(File.Exists(portal.Uploads + "/" + log));
                     Assert.Equal("used objects", File.ReadAllText(Directory.GetFiles(portal.Uploads, "20240401_BELRETO11_demo01_*_objectusage.txt").Single()));
@@ -39,11 +46,6 @@ namespace PelbeZo.Tests
             }
             finally
             {
-                using (var key = Registry.CurrentUser.CreateSubKey(Config.SYSREGKEY))
-                {
-                    key.DeleteValue("UseViewSTYLEdate", false);
-                    key.DeleteValue("UseObjList", false);
-                }
                 File.Delete(temp + "/viewstyle.rvsm");
                 File.Delete(temp + "/" + log);
                 if (!hadTemp)
