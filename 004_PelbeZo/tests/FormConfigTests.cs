@@ -54,6 +54,16 @@ namespace PelbeZo.Tests
                             Config.S_USESOFT, Config.S_INSTTAGTTYPE, Config.S_INSTTAGTADDRESS, Config.S_PLNBACKUP }.Select(n => key.GetValue(n)));
                     Assert.EndsWith(" -autorun", (string)Registry.CurrentUser.OpenSubKey(Config.AUTORUNREGKEY).GetValue(Config.RIKSYS_AUTORUN));
 
+                    // The next start reads them back.
+                    Config.connecttype = Config.installtargettype = 1;
+                    Config.padress = Config.pport = Config.pusername = Config.ppassword = Config.usesoft = Config.installtargetAddress = "";
+                    Config.preq = Config.plnbackup = Config.pcrun = false;
+                    Program.LoadConfig();
+                    Assert.Equal(new object[] { 3, "proxy.example", "8080", true, "puser", "ppass", "BELRETO11", 2, rc, true, true },
+                        new object[] { Config.connecttype, Config.padress, Config.pport, Config.preq, Config.pusername, Config.ppassword,
+                            Config.usesoft, Config.installtargettype, Config.installtargetAddress, Config.plnbackup, Config.pcrun });
+
+
                     // Opened again, the form shows what was saved.
                     settings(c =>
                     {
