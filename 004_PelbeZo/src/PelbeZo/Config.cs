@@ -784,6 +784,15 @@ namespace PelbeZo
 			}
 		}
 
+		//サンプル施工例一覧（1行に1件、施工例フォルダのURL。画像は image/work01_n.jpg）
+		public static string SAMPLEWORK_LISTURL
+		{
+			get
+			{
+				return "http://files.cad-host.example/works/sample/worklist.txt";
+			}
+		}
+
 		//在庫実積バラバラ用フォルダ用ユーザー
 		public static string USEDOBJ_USER
 		{

@@ -687,7 +687,7 @@ namespace PelbeZo
 
 
         // システムプランクレデンシャル処理
-        private void ZenlalorCredential()
+        internal static void ZenlalorCredential()
         {
             //////// システムプラン　契約チェック部 //////////
 
