@@ -1,0 +1,45 @@
+using System.Linq;
+using System.Windows.Forms;
+using Xunit;
+
+namespace PelbeZo.Tests
+{
+    public class FormWorkThumbnailTests
+    {
+        [Fact]
+        public void PagesThroughTheListAndHandsTheDetailTheClickedIndex()
+        {
+            // 45 works: pages of 20, 20 and 5. Their images are not served: blank thumbnails.
+            string list = string.Concat(Enumerable.Range(0, 45).Select(i => "http://127.0.0.1:9/w" + i + "/\r\n"));
+            using (LocalProxy proxy = new LocalProxy(list))
+            using (FormWorkThumbnail f = new FormWorkThumbnail())
+            {
+                f.Show();
+                Label page = TestHelpers.Get<Label>(f, "label_page");
+                Assert.Contains(proxy.Requests, r => r.Contains(Config.SAMPLEWORK_LISTURL));
+                Assert.Equal(45, FormWorkThumbnail.workid.Count);
+                Assert.Equal("1 / 3", page.Text);
+
+                TestHelpers.Click(f, "button_next");
+                Assert.Equal("2 / 3", page.Text);
+
+                FormWorkDetail detail = null;
+                int index = -1;
+                Dialogs.During(() => TestHelpers.Raise(f.Controls.Find("pictureBox_work03", true).Single(), "OnClick", System.EventArgs.Empty), d =>
+                {
+                    detail = (FormWorkDetail)d;
+                    index = detail.pictureindex;
+                    detail.pictureindex = 41;   // as if stepped on to work 42
+                    TestHelpers.Click(detail, "Button_close");
+                });
+                Assert.Equal(22, index);
+                Assert.Equal(45, detail.allworksu);
+                Assert.True(detail.sample_flg);
+                // The page the detail reports (41 / 20 + 1) is shown, with its five works.
+                Assert.Equal("3 / 3", page.Text);
+                Assert.Equal(new object[] { 40, 41, 42, 43, 44 }, TestHelpers.Get<FlowLayoutPanel>(f, "flowLayoutPanel_works").Controls.Cast<Control>().Select(c => c.Tag));
+                Assert.False(TestHelpers.Get<Button>(f, "button_next").Enabled);
+            }
+        }
+    }
+}
