@@ -824,7 +824,7 @@ namespace PelbeZo
         }
 
         // システムプランクレデンシャル処理
-        private void ZenlalorCredential()
+        internal static void ZenlalorCredential()
         {
             //////// システムプラン　契約チェック部 //////////
 
