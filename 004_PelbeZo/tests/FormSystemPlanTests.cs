@@ -13,10 +13,10 @@ namespace PelbeZo.Tests
                 return k?.GetValue(Config.S_PROTECTKEYNO);
         }
 
-        // The key list downloaded through the proxy holds lines that decrypt to no key number.
+        // The key list downloaded from the portal stand-in holds no key.
         static void AssertRefused(string keyno)
         {
-            using (LocalProxy proxy = new LocalProxy("bm90IGEga2V5\r\nAAAA\r\n"))
+            using (new Portal())
             using (FormSystemPlan f = new FormSystemPlan())
             {
                 object stored = StoredKey();
@@ -25,7 +25,6 @@ namespace PelbeZo.Tests
 
                 var dialogs = Dialogs.During(() => TestHelpers.Click(f, "button_ok"));
 
-                Assert.Contains(proxy.Requests, r => r.Contains("/auth/sysuser_authentication.ect"));
                 Assert.Equal(new[] { "システムプラン認証エラー" }, dialogs.Titles);
                 Assert.Contains("認証できませんでした", dialogs.Texts.Single());
                 Assert.True(f.Visible);

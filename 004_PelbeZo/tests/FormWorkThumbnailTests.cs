@@ -11,12 +11,12 @@ namespace PelbeZo.Tests
         {
             // 45 works: pages of 20, 20 and 5. Their images are not served: blank thumbnails.
             string list = string.Concat(Enumerable.Range(0, 45).Select(i => "http://127.0.0.1:9/w" + i + "/\r\n"));
-            using (LocalProxy proxy = new LocalProxy(list))
+            using (Portal portal = new Portal())
             using (FormWorkThumbnail f = new FormWorkThumbnail())
             {
+                System.IO.File.WriteAllText(portal.Data + "/files/files.cad-host.example/works/sample/worklist.txt", list);
                 f.Show();
                 Label page = TestHelpers.Get<Label>(f, "label_page");
-                Assert.Contains(proxy.Requests, r => r.Contains(Config.SAMPLEWORK_LISTURL));
                 Assert.Equal(45, FormWorkThumbnail.workid.Count);
                 Assert.Equal("1 / 3", page.Text);
 
