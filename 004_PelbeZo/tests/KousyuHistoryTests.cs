@@ -30,8 +30,13 @@ namespace PelbeZo.Tests
                     Label zan = Get<Label>(f, "label_kousyuzan");
                     Assert.True(zan.Visible);
                     Assert.Equal("期限が残り10日の講習があります。", zan.Text);
-                    var history = Dialogs.During(() => Raise(Get<Button>(f, "button_History"), "OnClick", EventArgs.Empty));
+                    // The history page hands the remaining days to FormKousyuLimit, which shows them.
+                    string shown = null;
+                    var history = Dialogs.During(() => Raise(Get<Button>(f, "button_History"), "OnClick", EventArgs.Empty), d => shown = Get<Label>(d, "label_kigen").Text);
                     Assert.Equal("10", ((FormKousyuLimit)Assert.Single(history.Forms)).zanday);
+                    Assert.Equal("講習受講期限まであと10日です。", shown);
+                    Assert.Equal(1, Get<TabControl>(f, "tabControlHistory").SelectedIndex);
+
                 }
             }
         }
