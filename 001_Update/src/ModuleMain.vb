@@ -38,7 +38,7 @@ Module ModuleMain
 
 
         '業務システム
-        Dim MainSystem As String = tgtdir + "\" + MAINSYSNAME
+        Dim MainSystem As String = System.IO.Path.Combine(tgtdir, MAINSYSNAME)
 
         '起動中だったら通知して落とす
         If Process.GetProcessesByName(PROCSSNAME).Length > 0 Then
@@ -153,7 +153,7 @@ Module ModuleMain
             '展開完了
             Dim ExecObj As System.Diagnostics.Process
             ' The updater stays running until the restarted main program exits.
-            ExecObj = System.Diagnostics.Process.Start(tgtdir + "\" + MAINSYSNAME, "1")
+            ExecObj = System.Diagnostics.Process.Start(MainSystem, "1")
             ExecObj.WaitForExit()
 
         Catch ex As Exception

@@ -23,16 +23,19 @@ Public Class UpdateTests
         Directory.Delete(dir, True)
     End Sub
 
-    ''' <summary>Writes a PelbeZo.exe into folder that saves the arguments it got to argsFile.</summary>
+    ''' <summary>Writes a PelbeZo.exe into folder that saves the folder it runs from and the arguments it got to argsFile.</summary>
     Private Shared Sub MakeStandIn(ByVal folder As String, ByVal argsFile As String)
         Dim ab As AssemblyBuilder = AppDomain.CurrentDomain.DefineDynamicAssembly(New AssemblyName("PelbeZo"), AssemblyBuilderAccess.Save, folder)
         Dim tb As TypeBuilder = ab.DefineDynamicModule("PelbeZo", "PelbeZo.exe").DefineType("Program")
         Dim main As MethodBuilder = tb.DefineMethod("Main", MethodAttributes.Public Or MethodAttributes.Static, Nothing, {GetType(String())})
         Dim il As ILGenerator = main.GetILGenerator()
         il.Emit(OpCodes.Ldstr, argsFile)
+        il.Emit(OpCodes.Call, GetType(AppDomain).GetProperty("CurrentDomain").GetGetMethod())
+        il.Emit(OpCodes.Callvirt, GetType(AppDomain).GetProperty("BaseDirectory").GetGetMethod())
         il.Emit(OpCodes.Ldstr, " ")
         il.Emit(OpCodes.Ldarg_0)
         il.Emit(OpCodes.Call, GetType(String).GetMethod("Join", {GetType(String), GetType(String())}))
+        il.Emit(OpCodes.Call, GetType(String).GetMethod("Concat", {GetType(String), GetType(String)}))
         il.Emit(OpCodes.Call, GetType(File).GetMethod("WriteAllText", {GetType(String), GetType(String)}))
         il.Emit(OpCodes.Ret)
         tb.CreateType()
@@ -62,7 +65,8 @@ Public Class UpdateTests
         Assert.False(Directory.Exists(dir & "\backup"))
         Assert.False(Directory.Exists(dir & "\DL"))
         Assert.False(Directory.Exists(dir & "\tmp"))
-        Assert.Equal("1", File.ReadAllText(dir & "\args.txt"))
+        ' Restarted from its own folder, where it finds its DLLs.
+        Assert.Equal(Path.Combine(dir, "1"), File.ReadAllText(dir & "\args.txt"))
     End Sub
 
     <Fact>
