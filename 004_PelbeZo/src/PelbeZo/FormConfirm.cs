@@ -50,7 +50,7 @@ namespace PelbeZo
                 Directory.CreateDirectory(tmpdir);
                 Program.Download(Config.DLURL, dldir + "\\" + Config.DLFILE);
                 Zip.ZipExtractArchive(dldir + "\\" + Config.DLFILE, tmpdir);
-                Process.Start(FormMain.AppPath + "\\" + Config.UPDATESYSNAME);
+                Process.Start(Path.Combine(FormMain.AppPath, Config.UPDATESYSNAME));
             }
             catch (Exception ex)
             {
