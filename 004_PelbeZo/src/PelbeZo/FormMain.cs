@@ -86,6 +86,10 @@ namespace PelbeZo
             // IE11で表示
             new BrowserEmulation().EmulationRegSet(System.IO.Path.GetFileName(Application.ExecutablePath), 11);
 
+            // 設定画面の注意書き：使用ソフトは未設定の間だけ、保守IDはUserCredentialの失敗時だけ
+            label_cofigSoftmsg.Visible = string.IsNullOrEmpty(Config.usesoft);
+            label_smsg.Text = "";
+
             // クレデンシャル取得（失敗はlabel_smsgに表示済み）
             try
             {
