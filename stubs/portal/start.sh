@@ -8,8 +8,9 @@ set -e
 state=${PORTAL_STATE:-/tmp/pelbezo-portal}
 mkdir -p "$state"
 if [ ! -f "$state/ca.pem" ]; then
+  # A subject of its own for each CA: Mono's store names its files after the subject.
   openssl req -x509 -newkey rsa:2048 -nodes -keyout "$state/ca.key" -out "$state/ca.pem" \
-    -days 3650 -subj "/CN=PelbeZo portal stand-in CA" 2>/dev/null
+    -days 3650 -subj "/CN=PelbeZo portal stand-in CA $(date +%s%N)" 2>/dev/null
 fi
 cert-sync --quiet --user "$state/ca.pem"
 # The usage reports go to this FTP host (FormMain.6.cs).
