@@ -12,7 +12,6 @@ namespace PelbeZo.Tests
         [Fact]
         public void SavesTheSettingsAndShowsThemAgainButRefusesAMissingSoftwareOrFolder()
         {
-            Registry.CurrentUser.DeleteSubKeyTree(Config.SYSREGKEY, false);
             string[] shown = null;
             Action<FormConfig> step = null;
             try

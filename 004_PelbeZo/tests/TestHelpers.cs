@@ -176,8 +176,8 @@ namespace PelbeZo.Tests
         }
     }
 
-    // Each test starts with Config as the program starts, and leaves the registry keys that the program
-    // and the CAD stand-in write as it found them: values put back, keys it made removed.
+    // Each test starts with Config as the program starts and without the registry keys that the program
+    // and the CAD stand-in write, and leaves them as it found them: values put back, keys it made removed.
     sealed class FreshStartAttribute : Xunit.Sdk.BeforeAfterTestAttribute
     {
         List<Action> restore;
@@ -188,8 +188,11 @@ namespace PelbeZo.Tests
                 f.SetValue(null, f.FieldType.IsValueType ? Activator.CreateInstance(f.FieldType) : null);
             typeof(Config).TypeInitializer.Invoke(null, null);
             var keys = new[] { Config.SYSREGKEY, Config.USERREGKEY, Config.AUTORUNREGKEY, @"SOFTWARE\Microsoft\Internet Explorer\MAIN\FeatureControl\FEATURE_BROWSER_EMULATION" }
-                .Select(k => Keep(Registry.CurrentUser, k)).Concat(new[] { Config.MNGREGKEY, Config.RPREGKEY }.Select(k => Keep(Registry.LocalMachine, k)));
-            restore = keys.Concat(Enumerable.Range(0, new SoftContents().Count).Select(i => Keep(Registry.ClassesRoot, SoftContents.SOFTREGKEY(i)))).ToList();
+                .Select(k => Tuple.Create(Registry.CurrentUser, k)).Concat(new[] { Config.MNGREGKEY, Config.RPREGKEY }.Select(k => Tuple.Create(Registry.LocalMachine, k)))
+                .Concat(Enumerable.Range(0, new SoftContents().Count).Select(i => Tuple.Create(Registry.ClassesRoot, SoftContents.SOFTREGKEY(i)))).ToList();
+            // All are read before any is taken away, as one key may lie inside another.
+            restore = keys.Select(k => Keep(k.Item1, k.Item2)).ToList();
+            keys.ForEach(k => k.Item1.DeleteSubKeyTree(k.Item2, false));
         }
 
         public override void After(MethodInfo test) => restore.ForEach(r => r());
@@ -207,8 +210,6 @@ namespace PelbeZo.Tests
             var saved = Read(root, path);
             return () =>
             {
-                if (Read(root, path).SequenceEqual(saved))
-                    return;
                 root.DeleteSubKeyTree(path, false);
                 foreach (var v in saved)
                     using (var k = root.CreateSubKey(v.Item1))
