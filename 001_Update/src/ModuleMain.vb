@@ -82,6 +82,7 @@ Module ModuleMain
                                         "エラー", _
                                         MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Application.Exit()
+                Exit Sub
             End Try
         Next
 
@@ -106,6 +107,7 @@ Module ModuleMain
                                         "エラー", _
                                         MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Application.Exit()
+                Exit Sub
             End Try
         Next
 
