@@ -97,10 +97,10 @@ Public Class GET_ProxyPacUrl
             ( _
             <MarshalAs(UnmanagedType.VBByRefStr)> ByRef pwszUserAgent As String, _
             ByVal dwAccessType As Integer, ByVal pwszProxyName As Integer, _
-            ByVal pwszProxyBypass As Integer, ByVal dwFlags As Long) As Integer
+            ByVal pwszProxyBypass As Integer, ByVal dwFlags As Integer) As Integer
 
     Private Declare Function WinHttpCloseHandle Lib "winhttp.dll" _
-            (ByRef hInternet As Integer) _
+            (ByVal hInternet As Integer) _
             As Boolean
 
 

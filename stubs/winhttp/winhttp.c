@@ -101,15 +101,15 @@ static char *http_get(const char *url)
     return body;
 }
 
-int WinHttpOpen(const char *userAgent, int accessType, int proxyName, int proxyBypass, long flags)
+int WinHttpOpen(const char *userAgent, int accessType, int proxyName, int proxyBypass, int flags)
 {
     (void)userAgent; (void)accessType; (void)proxyName; (void)proxyBypass; (void)flags;
     return ++sessions;
 }
 
-int WinHttpCloseHandle(int *handle)
+int WinHttpCloseHandle(int handle)
 {
-    return *handle != 0;
+    return handle != 0;
 }
 
 int WinHttpGetIEProxyConfigForCurrentUser(IE_PROXY_CONFIG *config)

@@ -82,7 +82,7 @@ namespace PelbeZo
 
 		[DllImport("winhttp.dll")]
 		private static extern bool WinHttpCloseHandle(
-			  ref Int32 hInternet);
+			  Int32 hInternet);
 
 		/// <summary>
 		/// Declared as Int32 because the native function returns a BOOL, so any nonzero result
@@ -194,7 +194,7 @@ namespace PelbeZo
 			{
 				try
 				{
-					WinHttpCloseHandle(ref sessionHandle);
+					WinHttpCloseHandle(sessionHandle);
 				}
 				catch (Exception ex)
 				{
