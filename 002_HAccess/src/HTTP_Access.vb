@@ -581,9 +581,9 @@ Public Class HTTP_Access
 
                 Case 4
 
-                    ' The script decides the proxy per destination. The proxy found for this fixed
-                    ' address is used for every request, whatever _uri is.
-                    Dim destinationURL As String = "http://www.yahoo.co.jp/"
+                    ' The script decides the proxy per destination, so the lookup uses the
+                    ' address of this request.
+                    Dim destinationURL As String = _webreq.RequestUri.AbsoluteUri
 
                     Dim walkPAC As New GET_ProxyPacUrl
 

@@ -385,9 +385,9 @@ namespace PelbeZo
 						break;
 					//Pac指定
 					case 4:
-						// The PAC script is evaluated for this fixed destination, not for the URI
-						// of the request being built.
-						string destinationUrl = "http://www.vendor-site.example/";
+						// The PAC script decides the proxy per destination, so the lookup uses the
+						// URI of the request being built.
+						string destinationUrl = _webreq.RequestUri.AbsoluteUri;
 						string entireUrl; 
 						GET_ProxyPacUrl get_Proxy_PacUrl = new GET_ProxyPacUrl();
 
