@@ -78,6 +78,10 @@ Public Class AppPathResolver
             key = DirectCast(r.GetValue(""), String)
             r.Close()
 
+            If key Is Nothing Then
+                Return returnString
+            End If
+
         Catch ex As System.Exception
             ' Rewrapping keeps only the message. The original exception type and stack trace are
             ' not carried over.
@@ -85,6 +89,9 @@ Public Class AppPathResolver
         End Try
 
         'パス部分を文字列として取得
+        If InStr(1, key, "EXE", CompareMethod.Text) = 0 Then
+            Return returnString
+        End If
         app2 = key.Substring(0, InStr(1, key, "EXE", CompareMethod.Text) + 2)
         app2 = app2.Replace("""", "")
 

@@ -1,8 +1,9 @@
 /*
  * Reads the default value of a registry key in a hive chosen by number and trims it to an
  * executable path or that executable's folder. regkey must be set before GetVaule is called.
- * GetVaule returns an empty string when the key is missing, or when the value is null or has four
- * characters or fewer. Errors are rethrown as new exceptions that keep only the message.
+ * GetVaule returns an empty string when the key is missing, or when the value is null, has four
+ * characters or fewer or names no .exe. Errors are rethrown as new exceptions that keep only the
+ * message.
  */
 using System;
 using System.IO;
@@ -59,7 +60,7 @@ namespace PelbeZo {
 			} catch( Exception e ) {
 				throw new Exception( e.Message );
 			}
-			if( regval != null && regval.Length > 4 ) {
+			if( regval != null && regval.Length > 4 && regval.IndexOf( ".exe", StringComparison.OrdinalIgnoreCase ) >= 0 ) {
 				string exepath = null;
 				// Cuts the text just after the first ".exe", matched case-insensitively. For
 				// example, "\"C:\\P\\app.exe\" \"%1\"" becomes "\"C:\\P\\app.exe", and removing
