@@ -206,6 +206,8 @@ Public Class SoftContents
             If r Is Nothing Then
 
                 index = -1
+            Else
+                r.Close()
 
             End If
 
