@@ -118,6 +118,7 @@ Partial Public Class MainForm
                 rkey = Registry.CurrentUser.CreateSubKey(AppSettings.AppUserRegistryPath)
                 AppSettings.InstallPath = DateTime.Now.ToString("g")
                 rkey.SetValue(AppSettings.LastUpdateKey, Trim(AppSettings.InstallPath))
+                rkey.Close()
                 TitleLabel.Text = "最終アップデート：" & AppSettings.InstallPath
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "最終更新日時の設定", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -305,7 +306,7 @@ Partial Public Class MainForm
                 Dim nameDelegate As IntStringFactory = New IntStringFactory(AddressOf GetItemText)
                 Dim itemName As String = CStr(ResultsListView.Invoke(nameDelegate, i))
 
-                Dim currentbytes As Integer = 0
+                Dim currentbytes As Long = 0
                 Dim currentProgress As Integer = 0
 
                 Try

@@ -274,7 +274,7 @@ namespace PelbeZo
                 httpAccess.Cusername = Config.BASIC_USERNAME;
                 httpAccess.Cpassword = Config.BASIC_PW;
 
-                int d_sum = 0;
+                long d_sum = 0;
                 int progressrate = 0;
                 using (Stream resStream = httpAccess.GetResponseStream())
                 {

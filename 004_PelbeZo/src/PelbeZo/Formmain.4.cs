@@ -429,7 +429,7 @@ namespace PelbeZo
                 groups[downloadCount - 1] = listView_Data.Invoke(subTextGetter, i, 1).ToString();
                 L_ItemValue textGetter = item_value;
                 string itemName = listView_Data.Invoke(textGetter, i).ToString();
-                int received = 0;
+                long received = 0;
                 int percent = 0;
                 try
                 {
