@@ -37,7 +37,8 @@ Public Class MouseForwardingWindow
         AddHandler a.HandleCreated, AddressOf WebBrowser_HandleCreated
         AddHandler a.HandleDestroyed, AddressOf WebBrowser_HandleDestroyed
         ' Reading Handle creates the control's window if it does not exist yet.
-        AssignHandle(a.Handle)
+        Dim browserHandle As IntPtr = a.Handle
+        If Handle = IntPtr.Zero Then AssignHandle(browserHandle)
     End Sub
 
     ''' <summary>
