@@ -31,13 +31,15 @@ public class ProgressDialogTests
         {
             pd.BeginInvoke(new Action(pd.cancelAsyncButton.PerformClick));
             while (!((BackgroundWorker)s).CancellationPending) Thread.Sleep(10);
+            Thread.Sleep(200);
             e.Cancel = true;
             ended.Set();
         };
         using (pd = new ProgressDialog("", work))
         {
             Assert.Equal(DialogResult.Cancel, pd.ShowDialog());
-            Assert.True(ended.Wait(5000));
+            // The dialog waits for the work to end.
+            Assert.True(ended.IsSet);
         }
     }
 

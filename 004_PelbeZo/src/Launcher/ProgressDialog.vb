@@ -33,6 +33,9 @@ Namespace PelbeZo
 
             'キャンセルボタンを設定する
             Me.CancelButton = Me.CancelAsyncButton
+            ' CancelButton gives the button DialogResult Cancel, which would close the dialog before
+            ' the work ends; RunWorkerCompleted closes it instead.
+            Me.CancelAsyncButton.DialogResult = Windows.Forms.DialogResult.None
 
             'ラベルを消す
             Me.MessageLabel.Text = ""
@@ -144,9 +147,6 @@ Namespace PelbeZo
 
         'キャンセルボタンが押された場合
         Private Sub cancelAsyncButton_Click(ByVal sender As Object, ByVal e As EventArgs)
-
-            '応答なし表示を見せない
-            Me.DialogResult = Windows.Forms.DialogResult.Cancel
 
             'キャンセルボタンを無効にする
             Me.CancelAsyncButton.Enabled = False
