@@ -82,7 +82,7 @@ Public Class SplashForm
 
             'スプラッシュ表示完了まで待つ
             If autoMRE IsNot Nothing Then
-                ' Blocks until the splash has first activated. Without this wait, Hide could run
+                ' Blocks until the splash has first been shown. Without this wait, Hide could run
                 ' before ShowFm creates the form, find it Nothing, and leave a splash with nothing
                 ' to close it.
                 autoMRE.WaitOne()
@@ -95,7 +95,7 @@ Public Class SplashForm
                 If (autoSplashFm.InvokeRequired = True) Then
                     ' The form belongs to the splash thread, so Close is marshalled there. Closing
                     ' ends that thread's Application.Run loop.
-                    autoSplashFm.Invoke(New MethodInvoker(AddressOf HideFm))
+                    autoSplashFm.BeginInvoke(New MethodInvoker(AddressOf autoSplashFm.Close))
                 Else
                     HideFm()
                 End If
@@ -104,7 +104,7 @@ Public Class SplashForm
             'オーナーをアクティブ化
             If autoOWFm IsNot Nothing Then
                 If (autoOWFm.InvokeRequired = True) Then
-                    autoOWFm.Invoke(New MethodInvoker(AddressOf ActivateOWFm))
+                    autoOWFm.BeginInvoke(New MethodInvoker(AddressOf autoOWFm.Activate))
                 Else
                     ActivateOWFm()
                 End If
@@ -124,7 +124,7 @@ Public Class SplashForm
 
         'メインフォームの表示完了判定用
         AddHandler autoSplashFm.Click, AddressOf OnSplashClick
-        AddHandler autoSplashFm.Activated, AddressOf OnAutoSplashActivated
+        AddHandler autoSplashFm.Shown, AddressOf OnAutoSplashActivated
         ' Returns only when the form closes, and the thread then ends.
         Application.Run(autoSplashFm)
     End Sub
@@ -153,10 +153,10 @@ Public Class SplashForm
         Hide()
     End Sub
 
-    'イベント(スプラッシュがアクティブになった場合)
+    'イベント(スプラッシュが表示された場合)
     Private Shared Sub OnAutoSplashActivated(ByVal sender As Object, ByVal e As EventArgs)
-        ' Removed after the first activation so the event is signalled once.
-        RemoveHandler autoSplashFm.Activated, AddressOf OnAutoSplashActivated
+        ' Removed after the first showing so the event is signalled once.
+        RemoveHandler autoSplashFm.Shown, AddressOf OnAutoSplashActivated
 
         '待ちオブジェクトをシグナル状態にする
         If autoMRE IsNot Nothing Then
