@@ -147,7 +147,7 @@ Public Class UnicodeEscapeDecoder
                         ' those calls change nothing.
                         result = result.Replace("\u" & mymatch.Groups("Code").Value, ChrW(r).ToString())
                     Case EscapeKind.HexEntity
-                        result = result.Replace("&#x" & mymatch.Groups("Code").Value & ";", ChrW(r).ToString())
+                        result = result.Replace(mymatch.Value, ChrW(r).ToString())
                     Case EscapeKind.DecimalEntity
                         ' Five decimal digits can reach 99999. Values above 65535 make ChrW throw,
                         ' and that surfaces as the exception rethrown below.
