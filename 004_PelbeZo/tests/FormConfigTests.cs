@@ -46,21 +46,22 @@ namespace PelbeZo.Tests
                         c.TextBoxInstlTrgt.Text = rc;
                         c.CheckBoxPlnFileBackup.Checked = true;
                         c.CheckBoxPCRun.Checked = true;
+                        c.CheckBoxAlltexture.Checked = true;
                     });
                     var key = Registry.CurrentUser.OpenSubKey(Config.SYSREGKEY);
-                    Assert.Equal(new object[] { 3, "proxy.example", "8080", 1, "puser", "ppass", "BELRETO11", 2, rc, 1 },
+                    Assert.Equal(new object[] { 3, "proxy.example", "8080", 1, "puser", "ppass", "BELRETO11", 2, rc, 1, 1 },
                         new[] { Config.P_CONNECTTYPE, Config.P_ADDRESS, Config.P_PORT, Config.P_REQUEST, Config.P_USERNAME, Config.P_PASSWORD,
-                            Config.S_USESOFT, Config.S_INSTTAGTTYPE, Config.S_INSTTAGTADDRESS, Config.S_PLNBACKUP }.Select(n => key.GetValue(n)));
+                            Config.S_USESOFT, Config.S_INSTTAGTTYPE, Config.S_INSTTAGTADDRESS, Config.S_PLNBACKUP, Config.S_ALLTEXTURE }.Select(n => key.GetValue(n)));
                     Assert.EndsWith(" -autorun", (string)Registry.CurrentUser.OpenSubKey(Config.AUTORUNREGKEY).GetValue(Config.RIKSYS_AUTORUN));
 
                     // The next start reads them back.
                     Config.connecttype = Config.installtargettype = 1;
                     Config.padress = Config.pport = Config.pusername = Config.ppassword = Config.usesoft = Config.installtargetAddress = "";
-                    Config.preq = Config.plnbackup = Config.pcrun = false;
+                    Config.preq = Config.plnbackup = Config.pcrun = Config.alltexture = false;
                     Program.LoadConfig();
-                    Assert.Equal(new object[] { 3, "proxy.example", "8080", true, "puser", "ppass", "BELRETO11", 2, rc, true, true },
+                    Assert.Equal(new object[] { 3, "proxy.example", "8080", true, "puser", "ppass", "BELRETO11", 2, rc, true, true, true },
                         new object[] { Config.connecttype, Config.padress, Config.pport, Config.preq, Config.pusername, Config.ppassword,
-                            Config.usesoft, Config.installtargettype, Config.installtargetAddress, Config.plnbackup, Config.pcrun });
+                            Config.usesoft, Config.installtargettype, Config.installtargetAddress, Config.plnbackup, Config.pcrun, Config.alltexture });
 
 
                     // Opened again, the form shows what was saved.

@@ -236,7 +236,7 @@ Public Class UpdateSettingsForm
 
                 '全テクスチャー表示
                 If Me.AllTextureCheck.Checked = True Then
-                    nFlag = 0
+                    nFlag = 1
                     AppSettings.IsUpdating = True
                 Else
                     nFlag = 0

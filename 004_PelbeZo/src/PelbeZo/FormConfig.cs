@@ -435,7 +435,7 @@ namespace PelbeZo
 					{
 						Config.alltexture = false;
 					}
-					value = 0;
+					value = Config.alltexture ? 1 : 0;
 					BasicReg.SetValue(Config.S_ALLTEXTURE, value);
 
                     //update時にRIKCAD最新環境のチェックをするか
