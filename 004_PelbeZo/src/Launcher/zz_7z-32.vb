@@ -17,8 +17,7 @@ Public Class BrowserEmulationSetter
         Dim keyPath As String
         Dim target As Integer
         ' A version string shorter than two characters makes Substring throw. Only the first two
-        ' characters are compared; for example, "11.0.9600" gives "11", falls to Case Else and
-        ' writes 8888.
+        ' characters are compared; for example, "11.0.9600" gives "11" and writes 11001.
         Dim ver As String = version.Substring(0, 2)
         Dim exePath As String
         Select Case ver
@@ -31,6 +30,8 @@ Public Class BrowserEmulationSetter
                 target = 9999
             Case "10"
                 target = 10001
+            Case "11"
+                target = 11001
             Case Else
                 target = 8888
         End Select
