@@ -13,6 +13,6 @@ if [ ! -f "$state/ca.pem" ]; then
     -days 3650 -subj "/CN=PelbeZo portal stand-in CA $(date +%s%N)" 2>/dev/null
 fi
 cert-sync --quiet --user "$state/ca.pem"
-# The usage reports go to this FTP host (FormMain.6.cs).
+# The usage reports go to this FTP host (FormMain.ReportsAndLearning.cs).
 grep -q ' rikcorp\.example$' /etc/hosts || echo '127.0.0.1 rikcorp.example' >> /etc/hosts
 exec python3 "$(dirname "$0")/server.py" --state "$state" "$@"
