@@ -478,7 +478,7 @@ namespace PelbeZo
 		public static string RCSHELLREGKEY
 		{
 			// These are relative subkey paths. The default value of a shell\open\command key is
-			// the launch command line, the kind of text RegGetValue.GetVaule trims down to an
+			// the launch command line, the kind of text RegGetValue.GetValue trims down to an
 			// executable path.
 			get
 			{

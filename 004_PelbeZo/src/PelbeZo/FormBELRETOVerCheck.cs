@@ -110,7 +110,7 @@ namespace PelbeZo
                 {
                     try
                     {
-                        instatllpath = regGetValue.GetVaule(1, true);
+                        instatllpath = regGetValue.GetValue(1, true);
                     }
                     catch(Exception ex)
                     {

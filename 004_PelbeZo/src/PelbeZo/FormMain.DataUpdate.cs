@@ -41,7 +41,7 @@ namespace PelbeZo
             rcpath = "";
             try
             {
-                rcpath = regGetValue.GetVaule(1, true);
+                rcpath = regGetValue.GetValue(1, true);
                 if (string.IsNullOrEmpty(rcpath))
                 {
                     throw new ApplicationException("[使用ソフト]の「" + Config.usesoft + "」はインストールされていません。\r\n[システム設定]にて[使用ソフト]を再確認下さい。");
@@ -59,7 +59,7 @@ namespace PelbeZo
             mngpath = "";
             try
             {
-                mngpath = regGetValue.GetVaule(3, true);
+                mngpath = regGetValue.GetValue(3, true);
             }
             catch (Exception ex2)
             {

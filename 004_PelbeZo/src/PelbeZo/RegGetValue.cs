@@ -1,7 +1,7 @@
 /*
  * Reads the default value of a registry key in a hive chosen by number and trims it to an
- * executable path or that executable's folder. regkey must be set before GetVaule is called.
- * GetVaule returns an empty string when the key is missing, or when the value is null, has four
+ * executable path or that executable's folder. regkey must be set before GetValue is called.
+ * GetValue returns an empty string when the key is missing, or when the value is null, has four
  * characters or fewer or names no .exe. Errors are rethrown as new exceptions that keep only the
  * message.
  */
@@ -30,7 +30,7 @@ namespace PelbeZo {
 		}
 
 		// 指定したフルパスRegからデータ取得
-		public string GetVaule( int root, bool exename_flg ) {
+		public string GetValue( int root, bool exename_flg ) {
 			string val = "";
 			string regval = null;
 			RegistryKey reg = null;
