@@ -174,7 +174,7 @@ Public Class SplashForm
         Dim ver As System.Diagnostics.FileVersionInfo = System.Diagnostics.FileVersionInfo.GetVersionInfo(System.Reflection.Assembly.GetExecutingAssembly().Location)
 
         'バージョンを表示
-        Me.LabelVersion.Text = ver.FileVersion.ToString()
+        Me.LabelVersion.Text = ver.FileVersion
 
     End Sub
 End Class

@@ -33,7 +33,7 @@ namespace PelbeZo
         }
       }
       //最新ver取得し、数値化
-      if (int.TryParse(System.Diagnostics.FileVersionInfo.GetVersionInfo(RCFPath).FileVersion.ToString().Substring(0, 1), out VER) == false) { return; }
+      if (int.TryParse(System.Diagnostics.FileVersionInfo.GetVersionInfo(RCFPath).FileVersion.Substring(0, 1), out VER) == false) { return; }
       //未対応verは動かない
       if (VER <= 3 | VER >= 7) { return; }
       

@@ -38,7 +38,7 @@ namespace PelbeZo {
 
 		public int OpenFolderBrows(bool newf, bool msg,string Description) {
 			FolderBrowserDialog fbd = new FolderBrowserDialog();
-			int result = 0;
+			int result = (int)BROWS.Cancel;
 
 			fbd.SelectedPath = _Path;
 			// 新しいフォーダーボタンの表示フラグ
@@ -52,7 +52,7 @@ namespace PelbeZo {
 			if( fbd.ShowDialog() == DialogResult.OK ) {
 				// The folder browser updates only Path; FileName keeps whatever was set before.
 				_Path = fbd.SelectedPath;
-				result = 1;
+				result = (int)BROWS.Select;
 			}
 			fbd.Dispose();
 
@@ -60,7 +60,7 @@ namespace PelbeZo {
 		}
 
 		public int OpenFileBrows( ) {
-			int result = 0;
+			int result = (int)BROWS.Cancel;
 			OpenFileDialog ofd = new OpenFileDialog();
 
 			ofd.InitialDirectory = _Path;
@@ -72,7 +72,7 @@ namespace PelbeZo {
 				// FileName receives the full chosen path, so a later call opens with that file
 				// preselected.
 				_FileName = ofd.FileName;
-				result = 1;
+				result = (int)BROWS.Select;
 			}
 			ofd.Dispose();
 
@@ -80,7 +80,7 @@ namespace PelbeZo {
 		}
 
 		public int SaveFileBrows( ) {
-			int result = 0;
+			int result = (int)BROWS.Cancel;
 			SaveFileDialog sfd = new SaveFileDialog();
 
 			sfd.InitialDirectory = _Path;
@@ -95,7 +95,7 @@ namespace PelbeZo {
 			if( sfd.ShowDialog() == DialogResult.OK ) {
 
 				_FileName = sfd.FileName;
-				result = 1;
+				result = (int)BROWS.Select;
 			}
 			sfd.Dispose();
 

@@ -51,7 +51,7 @@ namespace PelbeZo
             {
                 throw new ApplicationException(ex.Message);
             }
-            if (Config.installtargettype == 2)
+            if (Config.installtargettype == (int)INSTTAGTTYPE.MANUAL)
             {
                 rcpath = Config.installtargetAddress;
             }
@@ -373,7 +373,6 @@ namespace PelbeZo
         {
             BackgroundWorker backgroundWorker = (BackgroundWorker)sender;
             Invoke(new CallDelegate(SetEnabledTrue));
-            Convert.ToInt32(e.Argument);
             string[] fileNames = null;
             Array.Resize(ref fileNames, 1);
             fileNames[0] = "";
@@ -450,7 +449,7 @@ namespace PelbeZo
                         }
                         fileStream.Write(buffer, 0, read);
                         received += read;
-                        percent = (int)(1.0 * (double)received / (double)dataSize * 100.0);
+                        percent = (int)((double)received / (double)dataSize * 100.0);
                         backgroundWorker.ReportProgress(percent, percent.ToString() + "% 終了しました");
                         if (backgroundWorker.CancellationPending)
                         {
@@ -491,7 +490,7 @@ namespace PelbeZo
             {
                 string installDir = "";
                 string installBase = "";
-                if (Config.installtargettype == 2)
+                if (Config.installtargettype == (int)INSTTAGTTYPE.MANUAL)
                 {
                     rcpath = Config.installtargetAddress;
                 }
@@ -538,7 +537,6 @@ namespace PelbeZo
                 try
                 {
                     string zipPath = AppPath + "\\" + Config.DLDATADIR + "\\" + fileNames[j];
-                    new Zip();
                     if (groups[j] == groupname[2])
                     {
                         Zip.ZipExtractArchive(zipPath, AppPath + "\\" + Config.DLDATADIR);
@@ -585,7 +583,7 @@ namespace PelbeZo
                     {
                         Zip.ZipExtractArchive(zipPath, installDir);
                     }
-                    int installPercent = (int)(1.0 * (double)(j + 1) / (double)(downloadCount - 1) * 100.0);
+                    int installPercent = (int)((double)(j + 1) / (double)(downloadCount - 1) * 100.0);
                     if (j == downloadCount)
                     {
                         Thread.Sleep(1);

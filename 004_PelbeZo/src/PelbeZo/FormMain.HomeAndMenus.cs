@@ -495,7 +495,6 @@ namespace PelbeZo
         {
             if (this.listView_Data.SelectedItems.Count > 0)
             {
-                var index = this.listView_Data.SelectedIndices[0];
                 // The description text for a row is kept in the Tag of its fourth subitem.
                 this.richTextBox_Description.Text = this.listView_Data.SelectedItems[0].SubItems[3].Tag.ToString();
             }
@@ -505,7 +504,6 @@ namespace PelbeZo
         {
             if (this.listView_Data.SelectedItems.Count > 0)
             {
-                var index = this.listView_Data.SelectedIndices[0];
                 this.richTextBox_Description.Text = this.listView_Data.SelectedItems[0].SubItems[3].Tag.ToString();
             }
         }

@@ -208,7 +208,7 @@ namespace PelbeZo
                         iHeightR = iScreenHeight * 2;
                         if (iWidth * 2 < iScreenWidth)
                         {
-                            iWidthR = (int)(iWidth * 2);
+                            iWidthR = iWidth * 2;
                         }
                         else
                         {
