@@ -19,7 +19,7 @@ Namespace PelbeZo
 
 
         '''コンストラクタ
-        Public Sub New(ByVal WhaWindowTitle As String, ByVal dowork As DoWorkEventHandler, ByVal doWorkArgument As Object)
+        Public Sub New(ByVal windowTitle As String, ByVal dowork As DoWorkEventHandler, ByVal doWorkArgument As Object)
             MyBase.New()
 
             'この呼び出しは、Windows フォーム デザイナで必要です。
@@ -29,7 +29,7 @@ Namespace PelbeZo
             _argument = doWorkArgument
 
             'ウィンドウのタイトルを表示する
-            Me.Text = WhaWindowTitle
+            Me.Text = windowTitle
 
             'キャンセルボタンを設定する
             Me.CancelButton = Me.CancelAsyncButton
@@ -71,8 +71,8 @@ Namespace PelbeZo
 
 
         '''コンストラクタ
-        Public Sub New(ByVal WhaWindowTitle As String, ByVal dowork As DoWorkEventHandler)
-            Me.New(WhaWindowTitle, dowork, Nothing)
+        Public Sub New(ByVal windowTitle As String, ByVal dowork As DoWorkEventHandler)
+            Me.New(windowTitle, dowork, Nothing)
 
 
         End Sub

@@ -90,8 +90,8 @@ namespace PelbeZo
 
                 string str = SoftContents.SOFTREGKEY(num);
                 string softname = PelbeZo.SoftContents.SOFTNAME(num);
-                string instatllpath = "";
-                string tlryfullname = "";
+                string installPath = "";
+                string exePath = "";
                 RegGetValue regGetValue = new RegGetValue();
                 if (softname == "BELRETO10")
                 {
@@ -102,15 +102,15 @@ namespace PelbeZo
                     regGetValue.regkey = str + "\\" + Config.RCSHELLREGKEY;
                 }
 
-                if (Config.installtargettype == 2)
+                if (Config.installtargettype == (int)INSTTAGTTYPE.MANUAL)
                 {
-                    instatllpath = Config.installtargetAddress;
+                    installPath = Config.installtargetAddress;
                 }
                 else
                 {
                     try
                     {
-                        instatllpath = regGetValue.GetValue(1, true);
+                        installPath = regGetValue.GetValue(1, true);
                     }
                     catch(Exception ex)
                     {
@@ -118,15 +118,15 @@ namespace PelbeZo
                         return;
                     }
                 }
-                if (instatllpath == "")
+                if (installPath == "")
                 {
                     this.Label.Text = "使用ソフトの" + Config.usesoft + "はインストールされていません。\r\n" +
                                       "環境設定にて使用ソフトを再確認下さい。";
                     return;
                 }
 
-                tlryfullname = instatllpath + "\\BELRETO.exe";
-                if (!File.Exists(tlryfullname))
+                exePath = installPath + "\\BELRETO.exe";
+                if (!File.Exists(exePath))
                 {
                     this.Label.Text = "このコンピュータにインストールされているRIKCADは最新ではありません。";
                     this.GroupBox_DL.Visible = true;
@@ -188,15 +188,15 @@ namespace PelbeZo
                     return;
                 }
 
-                FileInfo fi = new FileInfo(tlryfullname);
-                DateTime targndt;
-                if (DateTime.TryParse(s, out targndt) == false)
+                FileInfo fi = new FileInfo(exePath);
+                DateTime publishedDate;
+                if (DateTime.TryParse(s, out publishedDate) == false)
                 {
                     this.Label.Text = "このコンピュータにインストールされているRIKCADは最新です。";
                 }
                 else
                 {
-                    if (fi.LastWriteTime < targndt)
+                    if (fi.LastWriteTime < publishedDate)
                     {
                         this.GroupBox_DL.Visible = true;
                     }
