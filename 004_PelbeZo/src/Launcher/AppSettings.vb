@@ -15,7 +15,8 @@ Public Class AppSettings
         End Get
         Set(ByVal value As String)
             ' A Nothing passed to a string setter is stored as "". A field never set keeps its
-            ' initial value, which is Nothing here. Only sConfigPath and sInstallPath start as "".
+            ' initial value, which is Nothing here. Only sInstallTargetAddress and sLastUpdate start
+            ' as "".
             If value Is Nothing Then
                 sUpdateFolder = ""
             Else
@@ -23,57 +24,57 @@ Public Class AppSettings
             End If
         End Set
     End Property
-    Public Shared Property ProgramFolder() As String
+    Public Shared Property UseSoft() As String
         Get
-            Return sProgramFolder
+            Return sUseSoft
         End Get
         Set(ByVal value As String)
             If value Is Nothing Then
-                sProgramFolder = ""
+                sUseSoft = ""
             Else
-                sProgramFolder = value
+                sUseSoft = value
             End If
         End Set
     End Property
 
     ''' <summary>
-    ''' Mode starts at 1; RetryCount starts at 0.
+    ''' InstallTargetType starts at 1; ConnectType starts at 0.
     ''' </summary>
-    Public Shared Property Mode() As Integer
+    Public Shared Property InstallTargetType() As Integer
         Get
-            Return iMode
+            Return iInstallTargetType
         End Get
         Set(ByVal value As Integer)
-            iMode = value
+            iInstallTargetType = value
         End Set
     End Property
-    Public Shared Property ConfigPath() As String
+    Public Shared Property InstallTargetAddress() As String
         Get
-            Return sConfigPath
+            Return sInstallTargetAddress
         End Get
         Set(ByVal value As String)
             If value Is Nothing Then
-                sConfigPath = ""
+                sInstallTargetAddress = ""
             Else
-                sConfigPath = value
+                sInstallTargetAddress = value
             End If
 
         End Set
     End Property
-    Public Shared Property IsAutoRunEnabled() As Boolean
+    Public Shared Property PlnBackup() As Boolean
         Get
-            Return bAutoRunEnabledFlag
+            Return bPlnBackupFlag
         End Get
         Set(ByVal value As Boolean)
-            bAutoRunEnabledFlag = value
+            bPlnBackupFlag = value
         End Set
     End Property
-    Public Shared Property IsUpdating() As Boolean
+    Public Shared Property AllTexture() As Boolean
         Get
-            Return bUpdatingFlag
+            Return bAllTextureFlag
         End Get
         Set(ByVal value As Boolean)
-            bUpdatingFlag = value
+            bAllTextureFlag = value
         End Set
     End Property
 
@@ -101,36 +102,12 @@ Public Class AppSettings
             End If
         End Set
     End Property
-    Public Shared Property RetryCount() As Integer
+    Public Shared Property ConnectType() As Integer
         Get
-            Return iRetryCount
+            Return iConnectType
         End Get
         Set(ByVal value As Integer)
-            iRetryCount = value
-        End Set
-    End Property
-    Public Shared Property UserId() As String
-        Get
-            Return sUserId
-        End Get
-        Set(ByVal value As String)
-            If value Is Nothing Then
-                sUserId = ""
-            Else
-                sUserId = value
-            End If
-        End Set
-    End Property
-    Public Shared Property UserPassword() As String
-        Get
-            Return sUserPassword
-        End Get
-        Set(ByVal value As String)
-            If value Is Nothing Then
-                sUserPassword = ""
-            Else
-                sUserPassword = value
-            End If
+            iConnectType = value
         End Set
     End Property
     Public Shared Property ProxyAddress() As String
@@ -157,25 +134,49 @@ Public Class AppSettings
             End If
         End Set
     End Property
-
-    Public Shared Property UseSoftware() As Boolean
+    Public Shared Property ProxyUserName() As String
         Get
-            Return bUseSoftwareFlag
-        End Get
-        Set(ByVal value As Boolean)
-            bUseSoftwareFlag = value
-        End Set
-    End Property
-
-    Public Shared Property InstallPath() As String
-        Get
-            Return sInstallPath
+            Return sProxyUserName
         End Get
         Set(ByVal value As String)
             If value Is Nothing Then
-                sInstallPath = ""
+                sProxyUserName = ""
             Else
-                sInstallPath = value
+                sProxyUserName = value
+            End If
+        End Set
+    End Property
+    Public Shared Property ProxyPassword() As String
+        Get
+            Return sProxyPassword
+        End Get
+        Set(ByVal value As String)
+            If value Is Nothing Then
+                sProxyPassword = ""
+            Else
+                sProxyPassword = value
+            End If
+        End Set
+    End Property
+
+    Public Shared Property ProxyRequest() As Boolean
+        Get
+            Return bProxyRequestFlag
+        End Get
+        Set(ByVal value As Boolean)
+            bProxyRequestFlag = value
+        End Set
+    End Property
+
+    Public Shared Property LastUpdate() As String
+        Get
+            Return sLastUpdate
+        End Get
+        Set(ByVal value As String)
+            If value Is Nothing Then
+                sLastUpdate = ""
+            Else
+                sLastUpdate = value
             End If
         End Set
     End Property
@@ -188,12 +189,12 @@ Public Class AppSettings
             bProxyEnabledFlag = value
         End Set
     End Property
-    Public Shared Property IsOfflineMode() As Boolean
+    Public Shared Property PcRun() As Boolean
         Get
-            Return bOfflineModeFlag
+            Return bPcRunFlag
         End Get
         Set(ByVal value As Boolean)
-            bOfflineModeFlag = value
+            bPcRunFlag = value
         End Set
     End Property
     Public Shared Property IsSilentMode() As Boolean
@@ -438,22 +439,22 @@ Public Class AppSettings
     ''' <summary>
     ''' String fields without an initializer hold Nothing until their setter runs.
     ''' </summary>
-    Private Shared sProgramFolder As String
-    Private Shared iMode As Integer = 1
-    Private Shared sConfigPath As String = ""
-    Private Shared bAutoRunEnabledFlag As Boolean
-    Private Shared bUpdatingFlag As Boolean
+    Private Shared sUseSoft As String
+    Private Shared iInstallTargetType As Integer = 1
+    Private Shared sInstallTargetAddress As String = ""
+    Private Shared bPlnBackupFlag As Boolean
+    Private Shared bAllTextureFlag As Boolean
     Private Shared sServerAddress As String
     Private Shared sServerPort As String
-    Private Shared iRetryCount As Integer
-    Private Shared sUserId As String
-    Private Shared sUserPassword As String
+    Private Shared iConnectType As Integer
     Private Shared sProxyAddress As String
     Private Shared sProxyPort As String
-    Private Shared bUseSoftwareFlag As Boolean
-    Private Shared sInstallPath As String = ""
+    Private Shared sProxyUserName As String
+    Private Shared sProxyPassword As String
+    Private Shared bProxyRequestFlag As Boolean
+    Private Shared sLastUpdate As String = ""
     Private Shared bProxyEnabledFlag As Boolean
-    Private Shared bOfflineModeFlag As Boolean
+    Private Shared bPcRunFlag As Boolean
     Private Shared bSilentModeFlag As Boolean
     Private Shared sSessionKey As String
     Private Shared sLastCheckedVersion As String

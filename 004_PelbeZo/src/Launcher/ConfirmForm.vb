@@ -40,20 +40,20 @@ Public Class ConfirmForm
         ByVal e As System.EventArgs) _
         Handles MyBase.Load
 
-        AppSettings.ProgramFolder = ""
-        AppSettings.Mode = 1
-        AppSettings.ConfigPath = ""
-        AppSettings.IsAutoRunEnabled = True
-        AppSettings.IsUpdating = False
+        AppSettings.UseSoft = ""
+        AppSettings.InstallTargetType = 1
+        AppSettings.InstallTargetAddress = ""
+        AppSettings.PlnBackup = True
+        AppSettings.AllTexture = False
         AppSettings.ServerAddress = ""
         AppSettings.ServerPort = ""
-        AppSettings.RetryCount = 2
-        AppSettings.UserId = ""
-        AppSettings.UserPassword = ""
+        AppSettings.ConnectType = 2
         AppSettings.ProxyAddress = ""
         AppSettings.ProxyPort = ""
-        AppSettings.UseSoftware = False
-        AppSettings.InstallPath = ""
+        AppSettings.ProxyUserName = ""
+        AppSettings.ProxyPassword = ""
+        AppSettings.ProxyRequest = False
+        AppSettings.LastUpdate = ""
 
         '===========================================================================================RegistryKey
         'RIKコンシェルのレジストリから動作設定読み込み
@@ -71,48 +71,48 @@ Public Class ConfirmForm
                             If regkey2 IsNot Nothing Then
                                 sys_regist_exist_flg = True
 
-                                AppSettings.ProgramFolder = DirectCast(regkey2.GetValue(AppSettings.UseSoftKey, ""), String)
-                                AppSettings.Mode = CInt(regkey2.GetValue(AppSettings.InstallTargetTypeKey))
-                                AppSettings.ConfigPath = DirectCast(regkey2.GetValue(AppSettings.InstallTargetAddressKey, ""), String)
+                                AppSettings.UseSoft = DirectCast(regkey2.GetValue(AppSettings.UseSoftKey, ""), String)
+                                AppSettings.InstallTargetType = CInt(regkey2.GetValue(AppSettings.InstallTargetTypeKey))
+                                AppSettings.InstallTargetAddress = DirectCast(regkey2.GetValue(AppSettings.InstallTargetAddressKey, ""), String)
                                 If CInt(regkey2.GetValue(AppSettings.PlnBackupKey)) = 1 Then
-                                    AppSettings.IsAutoRunEnabled = True
+                                    AppSettings.PlnBackup = True
                                 End If
                                 If CInt(regkey2.GetValue(AppSettings.AllTextureKey)) = 1 Then
-                                    AppSettings.IsUpdating = True
+                                    AppSettings.AllTexture = True
                                 End If
-                                AppSettings.RetryCount = CInt(regkey2.GetValue(AppSettings.ConnectTypeKey))
-                                AppSettings.UserId = DirectCast(regkey2.GetValue(AppSettings.AddressKey, ""), String)
-                                AppSettings.UserPassword = DirectCast(regkey2.GetValue(AppSettings.PortKey, ""), String)
-                                AppSettings.ProxyAddress = DirectCast(regkey2.GetValue(AppSettings.UsernameKey, ""), String)
-                                AppSettings.ProxyPort = DirectCast(regkey2.GetValue(AppSettings.PasswordKey, ""), String)
+                                AppSettings.ConnectType = CInt(regkey2.GetValue(AppSettings.ConnectTypeKey))
+                                AppSettings.ProxyAddress = DirectCast(regkey2.GetValue(AppSettings.AddressKey, ""), String)
+                                AppSettings.ProxyPort = DirectCast(regkey2.GetValue(AppSettings.PortKey, ""), String)
+                                AppSettings.ProxyUserName = DirectCast(regkey2.GetValue(AppSettings.UsernameKey, ""), String)
+                                AppSettings.ProxyPassword = DirectCast(regkey2.GetValue(AppSettings.PasswordKey, ""), String)
                                 If CInt(regkey2.GetValue(AppSettings.RequestKey)) = 1 Then
-                                    AppSettings.UseSoftware = True
+                                    AppSettings.ProxyRequest = True
                                 End If
-                                AppSettings.InstallPath = DirectCast(regkey2.GetValue(AppSettings.LastUpdateKey, ""), String)
+                                AppSettings.LastUpdate = DirectCast(regkey2.GetValue(AppSettings.LastUpdateKey, ""), String)
                             End If
                         End Using
                     Catch ex As Exception
                         MessageBox.Show(ex.Message & vbCrLf & vbCrLf, "自動更新レジストリ参照エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End Try
                 Else
-                    AppSettings.ProgramFolder = DirectCast(regkey.GetValue(AppSettings.UseSoftKey, ""), String)
-                    AppSettings.Mode = CInt(regkey.GetValue(AppSettings.InstallTargetTypeKey))
-                    AppSettings.ConfigPath = DirectCast(regkey.GetValue(AppSettings.InstallTargetAddressKey, ""), String)
+                    AppSettings.UseSoft = DirectCast(regkey.GetValue(AppSettings.UseSoftKey, ""), String)
+                    AppSettings.InstallTargetType = CInt(regkey.GetValue(AppSettings.InstallTargetTypeKey))
+                    AppSettings.InstallTargetAddress = DirectCast(regkey.GetValue(AppSettings.InstallTargetAddressKey, ""), String)
                     If CInt(regkey.GetValue(AppSettings.PlnBackupKey)) = 1 Then
-                        AppSettings.IsAutoRunEnabled = True
+                        AppSettings.PlnBackup = True
                     End If
                     If CInt(regkey.GetValue(AppSettings.AllTextureKey)) = 1 Then
-                        AppSettings.IsUpdating = True
+                        AppSettings.AllTexture = True
                     End If
-                    AppSettings.RetryCount = CInt(regkey.GetValue(AppSettings.ConnectTypeKey))
-                    AppSettings.UserId = DirectCast(regkey.GetValue(AppSettings.AddressKey, ""), String)
-                    AppSettings.UserPassword = DirectCast(regkey.GetValue(AppSettings.PortKey, ""), String)
-                    AppSettings.ProxyAddress = DirectCast(regkey.GetValue(AppSettings.UsernameKey, ""), String)
-                    AppSettings.ProxyPort = DirectCast(regkey.GetValue(AppSettings.PasswordKey, ""), String)
+                    AppSettings.ConnectType = CInt(regkey.GetValue(AppSettings.ConnectTypeKey))
+                    AppSettings.ProxyAddress = DirectCast(regkey.GetValue(AppSettings.AddressKey, ""), String)
+                    AppSettings.ProxyPort = DirectCast(regkey.GetValue(AppSettings.PortKey, ""), String)
+                    AppSettings.ProxyUserName = DirectCast(regkey.GetValue(AppSettings.UsernameKey, ""), String)
+                    AppSettings.ProxyPassword = DirectCast(regkey.GetValue(AppSettings.PasswordKey, ""), String)
                     If CInt(regkey.GetValue(AppSettings.RequestKey)) = 1 Then
-                        AppSettings.UseSoftware = True
+                        AppSettings.ProxyRequest = True
                     End If
-                    AppSettings.InstallPath = DirectCast(regkey.GetValue(AppSettings.LastUpdateKey, ""), String)
+                    AppSettings.LastUpdate = DirectCast(regkey.GetValue(AppSettings.LastUpdateKey, ""), String)
                 End If
 
             End Using
@@ -126,31 +126,31 @@ Public Class ConfirmForm
                         Microsoft.Win32.Registry.CurrentUser.CreateSubKey(AppSettings.AppUserRegistryPath)
 
                     '設定値を書き込む
-                    regkey.SetValue(AppSettings.UseSoftKey, Trim(AppSettings.ProgramFolder))
-                    regkey.SetValue(AppSettings.InstallTargetTypeKey, AppSettings.Mode)
-                    regkey.SetValue(AppSettings.InstallTargetAddressKey, Trim(AppSettings.ConfigPath))
-                    If AppSettings.IsAutoRunEnabled = True Then
+                    regkey.SetValue(AppSettings.UseSoftKey, Trim(AppSettings.UseSoft))
+                    regkey.SetValue(AppSettings.InstallTargetTypeKey, AppSettings.InstallTargetType)
+                    regkey.SetValue(AppSettings.InstallTargetAddressKey, Trim(AppSettings.InstallTargetAddress))
+                    If AppSettings.PlnBackup = True Then
                         regkey.SetValue(AppSettings.PlnBackupKey, 1)
                     Else
                         regkey.SetValue(AppSettings.PlnBackupKey, 0)
                     End If
-                    If AppSettings.IsUpdating = True Then
+                    If AppSettings.AllTexture = True Then
                         regkey.SetValue(AppSettings.AllTextureKey, 1)
                     Else
                         regkey.SetValue(AppSettings.AllTextureKey, 0)
                     End If
-                    regkey.SetValue(AppSettings.ConnectTypeKey, AppSettings.RetryCount)
-                    regkey.SetValue(AppSettings.AddressKey, Trim(AppSettings.UserId))
-                    regkey.SetValue(AppSettings.PortKey, Trim(AppSettings.UserPassword))
-                    regkey.SetValue(AppSettings.UsernameKey, Trim(AppSettings.ProxyAddress))
-                    regkey.SetValue(AppSettings.PasswordKey, Trim(AppSettings.ProxyPort))
+                    regkey.SetValue(AppSettings.ConnectTypeKey, AppSettings.ConnectType)
+                    regkey.SetValue(AppSettings.AddressKey, Trim(AppSettings.ProxyAddress))
+                    regkey.SetValue(AppSettings.PortKey, Trim(AppSettings.ProxyPort))
+                    regkey.SetValue(AppSettings.UsernameKey, Trim(AppSettings.ProxyUserName))
+                    regkey.SetValue(AppSettings.PasswordKey, Trim(AppSettings.ProxyPassword))
 
-                    If AppSettings.UseSoftware = True Then
+                    If AppSettings.ProxyRequest = True Then
                         regkey.SetValue(AppSettings.RequestKey, 1)
                     Else
                         regkey.SetValue(AppSettings.RequestKey, 0)
                     End If
-                    regkey.SetValue(AppSettings.LastUpdateKey, AppSettings.InstallPath)
+                    regkey.SetValue(AppSettings.LastUpdateKey, AppSettings.LastUpdate)
                 End Using
             Catch ex As Exception
                 MessageBox.Show(ex.Message & vbCrLf & vbCrLf, "設定書き込みエラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -238,16 +238,16 @@ Public Class ConfirmForm
                 Microsoft.Win32.Registry.CurrentUser.OpenSubKey(AppSettings.RunRegistryPath, False)
 
                 If regkey Is Nothing Then
-                    AppSettings.IsOfflineMode = True
+                    AppSettings.PcRun = True
                 Else
                     Dim pc_start_check As String = DirectCast(regkey.GetValue(AppSettings.RunValueName, ""), String)
                     If pc_start_check = "" Then
-                        AppSettings.IsOfflineMode = False
+                        AppSettings.PcRun = False
                     Else
-                        AppSettings.IsOfflineMode = True
+                        AppSettings.PcRun = True
                     End If
                 End If
-                CheckBoxPcRun.Checked = AppSettings.IsOfflineMode
+                CheckBoxPcRun.Checked = AppSettings.PcRun
             End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message & vbCrLf & vbCrLf, "起動設定取得エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -306,14 +306,14 @@ Public Class ConfirmForm
         Dim oADO3 As New DownloadRequest
         oADO3.hostPath = AppSettings.VersionUrl
         oADO3.saveFilePath = s3
-        oADO3.BasicID = AppSettings.UserId
-        oADO3.BasicPassword = AppSettings.UserPassword
-        oADO3.ProxyAddress = AppSettings.ProxyAddress
-        oADO3.ProxyPort = AppSettings.ProxyPort
+        oADO3.BasicID = AppSettings.ProxyAddress
+        oADO3.BasicPassword = AppSettings.ProxyPort
+        oADO3.ProxyAddress = AppSettings.ProxyUserName
+        oADO3.ProxyPort = AppSettings.ProxyPassword
         oADO3.VersionTag = AppSettings.NewVersionTag
         oADO3.SecretKeyword = AppSettings.SecretKeyword
         Try
-            oADO3.getDownData(AppSettings.RetryCount, AppSettings.UseSoftware, True)
+            oADO3.getDownData(AppSettings.ConnectType, AppSettings.ProxyRequest, True)
         Catch ex As Exception
 
             If Update = "-autorun" Then
@@ -397,10 +397,10 @@ Public Class ConfirmForm
             Dim clsregist As RunRegistry = New RunRegistry
 
             If CheckBoxPcRun.Checked = True Then
-                AppSettings.IsOfflineMode = True
+                AppSettings.PcRun = True
                 clsregist.AddStartupEntry()
             Else
-                AppSettings.IsOfflineMode = False
+                AppSettings.PcRun = False
                 clsregist.RemoveStartupEntry()
             End If
         Catch ex As Exception
@@ -417,14 +417,14 @@ Public Class ConfirmForm
         Dim clsInterMail_SoftVersionCheck As New DownloadRequest
         clsInterMail_SoftVersionCheck.hostPath = AppSettings.PackageUrl
         clsInterMail_SoftVersionCheck.saveFilePath = strMyPath & "\" & AppSettings.DownloadFolderName & "\" & AppSettings.PackageFileName
-        clsInterMail_SoftVersionCheck.BasicID = AppSettings.UserId
-        clsInterMail_SoftVersionCheck.BasicPassword = AppSettings.UserPassword
-        clsInterMail_SoftVersionCheck.ProxyAddress = AppSettings.ProxyAddress
-        clsInterMail_SoftVersionCheck.ProxyPort = AppSettings.ProxyPort
+        clsInterMail_SoftVersionCheck.BasicID = AppSettings.ProxyAddress
+        clsInterMail_SoftVersionCheck.BasicPassword = AppSettings.ProxyPort
+        clsInterMail_SoftVersionCheck.ProxyAddress = AppSettings.ProxyUserName
+        clsInterMail_SoftVersionCheck.ProxyPort = AppSettings.ProxyPassword
         clsInterMail_SoftVersionCheck.VersionTag = AppSettings.NewVersionTag
         clsInterMail_SoftVersionCheck.SecretKeyword = AppSettings.SecretKeyword
         Try
-            clsInterMail_SoftVersionCheck.getDownData(AppSettings.RetryCount, AppSettings.UseSoftware, True)
+            clsInterMail_SoftVersionCheck.getDownData(AppSettings.ConnectType, AppSettings.ProxyRequest, True)
         Catch ex As Exception
             Dim stra As String = ex.Message
             If stra.Contains("408:") = False Then
@@ -491,10 +491,10 @@ Public Class ConfirmForm
             Dim clsregist As RunRegistry = New RunRegistry
 
             If CheckBoxPcRun.Checked = True Then
-                AppSettings.IsOfflineMode = True
+                AppSettings.PcRun = True
                 clsregist.AddStartupEntry()
             Else
-                AppSettings.IsOfflineMode = False
+                AppSettings.PcRun = False
                 clsregist.RemoveStartupEntry()
             End If
         Catch ex As Exception

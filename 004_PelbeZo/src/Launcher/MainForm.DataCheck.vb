@@ -166,7 +166,7 @@ Partial Public Class MainForm
             Version = CadProductCatalog.GetShortCode(VersionIndex)
 
             Dim proType As String = "belreto"
-            If Trim(AppSettings.ProgramFolder).Contains("ArchiCAD") = True Then
+            If Trim(AppSettings.UseSoft).Contains("ArchiCAD") = True Then
                 proType = "archicad"
             End If
             xmlpath1 = "https://portal.example/my/api/updates.xml?product=" & proType & "&version=" & Version
@@ -270,7 +270,7 @@ Partial Public Class MainForm
                     End If
                 End If
                 If install2 = "texture" And Group.Contains("【全テクスチャ】") = True Then
-                    If AppSettings.IsUpdating = False Then
+                    If AppSettings.AllTexture = False Then
                         instFlag = False
                     End If
                 End If

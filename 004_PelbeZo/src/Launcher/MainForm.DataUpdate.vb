@@ -116,10 +116,10 @@ Partial Public Class MainForm
             Try
                 Dim rkey As RegistryKey
                 rkey = Registry.CurrentUser.CreateSubKey(AppSettings.AppUserRegistryPath)
-                AppSettings.InstallPath = DateTime.Now.ToString("g")
-                rkey.SetValue(AppSettings.LastUpdateKey, Trim(AppSettings.InstallPath))
+                AppSettings.LastUpdate = DateTime.Now.ToString("g")
+                rkey.SetValue(AppSettings.LastUpdateKey, Trim(AppSettings.LastUpdate))
                 rkey.Close()
-                TitleLabel.Text = "最終アップデート：" & AppSettings.InstallPath
+                TitleLabel.Text = "最終アップデート：" & AppSettings.LastUpdate
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "最終更新日時の設定", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -128,17 +128,17 @@ Partial Public Class MainForm
         Try
             Dim personal0 As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.LocalApplicationData)
             personal0 &= "\Graphisoft"
-            If Trim(AppSettings.ProgramFolder).Contains("BELRETO") Then
+            If Trim(AppSettings.UseSoft).Contains("BELRETO") Then
                 DeleteDirectory(personal0 & "\BELRETO21 ｷｬｯｼｭ ﾌｫﾙﾀﾞ")
                 DeleteDirectory(personal0 & "\BELRETO21 キャッシュフォルダ")
                 DeleteDirectory(personal0 & "\BELRETO LT ｷｬｯｼｭ ﾌｫﾙﾀﾞ")
                 DeleteDirectory(personal0 & "\BELRETO LT キャッシュフォルダ")
                 DeleteDirectory(personal0 & "\BELRETO-64 キャッシュフォルダ")
             End If
-            If Trim(AppSettings.ProgramFolder).Contains("expot") Then
+            If Trim(AppSettings.UseSoft).Contains("expot") Then
                 DeleteDirectory(personal0 & "\expot キャッシュフォルダ")
             End If
-            If Trim(AppSettings.ProgramFolder).Contains("ArchiCAD") Or Trim(AppSettings.ProgramFolder).Contains("ARCHICAD") Then
+            If Trim(AppSettings.UseSoft).Contains("ArchiCAD") Or Trim(AppSettings.UseSoft).Contains("ARCHICAD") Then
                 DeleteDirectory(personal0 & "\ArchiCAD キャッシュフォルダ")
             End If
 
@@ -263,12 +263,12 @@ Partial Public Class MainForm
         remoteStream = Nothing
         localStream = Nothing
 
-        request = New DownloadRequest(AppSettings.RetryCount, AppSettings.UseSoftware, False)
+        request = New DownloadRequest(AppSettings.ConnectType, AppSettings.ProxyRequest, False)
 
-        request.UserId = AppSettings.UserId
-        request.UserPassword = AppSettings.UserPassword
-        request.ProxyAddress = AppSettings.ProxyAddress
-        request.ProxyPort = AppSettings.ProxyPort
+        request.UserId = AppSettings.ProxyAddress
+        request.UserPassword = AppSettings.ProxyPort
+        request.ProxyAddress = AppSettings.ProxyUserName
+        request.ProxyPort = AppSettings.ProxyPassword
         request.AccountId = AppSettings.ServerAddress
 
         cipher = New StringCipher()
@@ -378,13 +378,13 @@ Partial Public Class MainForm
 
         For p As Integer = 0 To serverlistAy.Length - 1
             workPath = ""
-            If AppSettings.Mode = 2 Then
-                LastKey = AppSettings.ConfigPath
+            If AppSettings.InstallTargetType = 2 Then
+                LastKey = AppSettings.InstallTargetAddress
             End If
             Select Case categorylistAy(p)
                 Case Categories(3)
                     workPath = LastKey & ayfromDB(p)
-                    If AppSettings.IsAutoRunEnabled Then
+                    If AppSettings.PlnBackup Then
                         If File.Exists(LastKey & addAy(p)) Then
                             Try
                                 Dim rikcadprojectfolder As String = Path.GetDirectoryName(LastKey & "\" & addAy(p))
@@ -499,7 +499,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ApplyProductLayout()
-        If AppSettings.ProgramFolder = "" Or AppSettings.ProgramFolder.Contains("ArchiCAD") Then
+        If AppSettings.UseSoft = "" Or AppSettings.UseSoft.Contains("ArchiCAD") Then
             SearchButton.Visible = False
             ReloadButton.Visible = False
             CommandButton4.Visible = False
@@ -509,7 +509,7 @@ Partial Public Class MainForm
             ForwardButton.Location = New Point(-1, 285)
             BackButton.Location = New Point(-1, 345)
         End If
-        If AppSettings.ProgramFolder.Contains("BELRETO") Then
+        If AppSettings.UseSoft.Contains("BELRETO") Then
             SearchButton.Visible = True
             ReloadButton.Visible = True
             CommandButton4.Visible = True

@@ -58,9 +58,9 @@ Partial Public Class MainForm
         ' settings already in place.
         Try
             Dim proxy As New ProxyConfigurator
-            proxy.Host = AppSettings.UserId
-            proxy.Port = AppSettings.UserPassword
-            proxy.Mode = AppSettings.RetryCount
+            proxy.Host = AppSettings.ProxyAddress
+            proxy.Port = AppSettings.ProxyPort
+            proxy.Mode = AppSettings.ConnectType
             proxy.ApplyProxyMode()
 
         Catch ex As Exception
@@ -128,8 +128,8 @@ Partial Public Class MainForm
 
         ' An empty InstallPath leaves the title blank rather than showing the label with nothing
         ' after it.
-        If AppSettings.InstallPath <> "" Then
-            TitleLabel.Text = "最終アップデート：" & AppSettings.InstallPath
+        If AppSettings.LastUpdate <> "" Then
+            TitleLabel.Text = "最終アップデート：" & AppSettings.LastUpdate
         Else
             TitleLabel.Text = ""
         End If
@@ -923,7 +923,7 @@ Partial Public Class MainForm
             ' ProgramFolder, not the path that was searched.
             LastKey = readfile.ResolveExecutablePath(1, True)
             If LastKey = "" Then
-                Throw New ApplicationException("[使用ソフト]の「" & Trim(AppSettings.ProgramFolder) & "」はインストールされていません。" & vbNewLine & _
+                Throw New ApplicationException("[使用ソフト]の「" & Trim(AppSettings.UseSoft) & "」はインストールされていません。" & vbNewLine & _
                   "[環境設定]にて[使用ソフト]を再確認下さい。")
             End If
 
@@ -934,8 +934,8 @@ Partial Public Class MainForm
 
         ' Mode 2 replaces the found path with ConfigPath, but only after the installed check above
         ' has passed.
-        If AppSettings.Mode = 2 Then
-            LastKey = AppSettings.ConfigPath
+        If AppSettings.InstallTargetType = 2 Then
+            LastKey = AppSettings.InstallTargetAddress
         End If
 
         readfile.AppPath = AppSettings.AppRegistryPath
@@ -960,10 +960,10 @@ Partial Public Class MainForm
         ' -1 stands for "not found" until the catalog answers.
         Dim i As Integer = -1
         Try
-            i = blockRead.FindProductIndex(Trim(AppSettings.ProgramFolder))
+            i = blockRead.FindProductIndex(Trim(AppSettings.UseSoft))
             ' Any negative index means the product is not installed.
             If i < 0 Then
-                Throw New ApplicationException("使用ソフトの" & Trim(AppSettings.ProgramFolder) & "はインストールされていません。" & vbNewLine & _
+                Throw New ApplicationException("使用ソフトの" & Trim(AppSettings.UseSoft) & "はインストールされていません。" & vbNewLine & _
                       "環境設定にて使用ソフトを再確認下さい。")
             End If
         Catch ex As Exception

@@ -17,7 +17,7 @@ Public Class UpdateSettingsForm
         End With
 
         'ネットワーク設定
-        Select Case AppSettings.RetryCount
+        Select Case AppSettings.ConnectType
             Case 1
                 Me.DirectConnectRadio.Checked = True
             Case 2
@@ -30,17 +30,17 @@ Public Class UpdateSettingsForm
                 Me.DirectConnectRadio.Checked = True
         End Select
 
-        Me.AddressBox.Text = AppSettings.UserId
-        Me.PortBox.Text = AppSettings.UserPassword
+        Me.AddressBox.Text = AppSettings.ProxyAddress
+        Me.PortBox.Text = AppSettings.ProxyPort
 
-        If AppSettings.UseSoftware = True Then
+        If AppSettings.ProxyRequest = True Then
             Me.ProxyAuthCheck.Checked = True
         Else
             Me.ProxyAuthCheck.Checked = False
         End If
 
-        Me.UserBox.Text = AppSettings.ProxyAddress
-        Me.PasswordBox.Text = AppSettings.ProxyPort
+        Me.UserBox.Text = AppSettings.ProxyUserName
+        Me.PasswordBox.Text = AppSettings.ProxyPassword
 
         If Me.ManualProxyRadio.Checked = True Then
             Me.AddressBox.Enabled = True
@@ -64,24 +64,24 @@ Public Class UpdateSettingsForm
 
         '自動更新設定
 
-        Me.SoftwareCombo.Text = AppSettings.ProgramFolder
+        Me.SoftwareCombo.Text = AppSettings.UseSoft
 
-        If AppSettings.Mode = 1 Then
+        If AppSettings.InstallTargetType = 1 Then
             Me.AutoInstallRadio.Checked = True
         End If
-        If AppSettings.Mode = 2 Then
+        If AppSettings.InstallTargetType = 2 Then
             Me.ManualInstallRadio.Checked = True
         End If
 
-        Me.InstallPathBox.Text = AppSettings.ConfigPath
+        Me.InstallPathBox.Text = AppSettings.InstallTargetAddress
 
-        If AppSettings.IsAutoRunEnabled = True Then
+        If AppSettings.PlnBackup = True Then
             Me.BackupTemplateCheck.Checked = True
         Else
             Me.BackupTemplateCheck.Checked = False
         End If
 
-        If AppSettings.IsUpdating = True Then
+        If AppSettings.AllTexture = True Then
             Me.AllTextureCheck.Checked = True
         Else
             Me.AllTextureCheck.Checked = False
@@ -96,7 +96,7 @@ Public Class UpdateSettingsForm
         End If
 
         'その他設定    
-        If AppSettings.IsOfflineMode = True Then
+        If AppSettings.PcRun = True Then
             Me.StartupCheck.Checked = True
         Else
             Me.StartupCheck.Checked = False
@@ -182,31 +182,31 @@ Public Class UpdateSettingsForm
                     nValue = 4
                 End If
                 regkey.SetValue(AppSettings.ConnectTypeKey, nValue)
-                AppSettings.RetryCount = nValue
+                AppSettings.ConnectType = nValue
 
                 regkey.SetValue(AppSettings.AddressKey, Trim(Me.AddressBox.Text))
                 regkey.SetValue(AppSettings.PortKey, Trim(Me.PortBox.Text))
-                AppSettings.UserId = Trim(Me.AddressBox.Text)
-                AppSettings.UserPassword = Trim(Me.PortBox.Text)
+                AppSettings.ProxyAddress = Trim(Me.AddressBox.Text)
+                AppSettings.ProxyPort = Trim(Me.PortBox.Text)
 
                 nFlag = 0
                 '現在プロキシサーバー認証情報を取得する
                 If Me.ProxyAuthCheck.Checked = True Then
                     nFlag = 1
-                    AppSettings.UseSoftware = True
+                    AppSettings.ProxyRequest = True
                 Else
                     nFlag = 0
-                    AppSettings.UseSoftware = False
+                    AppSettings.ProxyRequest = False
                 End If
                 regkey.SetValue(AppSettings.RequestKey, nFlag)
                 regkey.SetValue(AppSettings.UsernameKey, Trim(Me.UserBox.Text))
                 regkey.SetValue(AppSettings.PasswordKey, Trim(Me.PasswordBox.Text))
-                AppSettings.ProxyAddress = Trim(Me.UserBox.Text)
-                AppSettings.ProxyPort = Trim(Me.PasswordBox.Text)
+                AppSettings.ProxyUserName = Trim(Me.UserBox.Text)
+                AppSettings.ProxyPassword = Trim(Me.PasswordBox.Text)
 
                 'CADの種類
                 regkey.SetValue(AppSettings.UseSoftKey, Trim(Me.SoftwareCombo.Text))
-                AppSettings.ProgramFolder = Trim(Me.SoftwareCombo.Text)
+                AppSettings.UseSoft = Trim(Me.SoftwareCombo.Text)
 
                 '更新ファイル設定
                 'インストール先指定
@@ -217,19 +217,19 @@ Public Class UpdateSettingsForm
                     nValue = 2
                 End If
                 regkey.SetValue(AppSettings.InstallTargetTypeKey, nValue)
-                AppSettings.Mode = nValue
+                AppSettings.InstallTargetType = nValue
 
                 'インストール先指定手動設定
                 regkey.SetValue(AppSettings.InstallTargetAddressKey, Trim(Me.InstallPathBox.Text))
-                AppSettings.ConfigPath = Trim(Me.InstallPathBox.Text)
+                AppSettings.InstallTargetAddress = Trim(Me.InstallPathBox.Text)
 
                 'テンプレートファイル更新時にバックアップを保持する
                 If Me.BackupTemplateCheck.Checked = True Then
                     nFlag = 1
-                    AppSettings.IsAutoRunEnabled = True
+                    AppSettings.PlnBackup = True
                 Else
                     nFlag = 0
-                    AppSettings.IsAutoRunEnabled = False
+                    AppSettings.PlnBackup = False
                 End If
                 regkey.SetValue(AppSettings.PlnBackupKey, nFlag)
 
@@ -237,10 +237,10 @@ Public Class UpdateSettingsForm
                 '全テクスチャー表示
                 If Me.AllTextureCheck.Checked = True Then
                     nFlag = 1
-                    AppSettings.IsUpdating = True
+                    AppSettings.AllTexture = True
                 Else
                     nFlag = 0
-                    AppSettings.IsUpdating = False
+                    AppSettings.AllTexture = False
                 End If
                 regkey.SetValue(AppSettings.AllTextureKey, nFlag)
             End Using
@@ -254,10 +254,10 @@ Public Class UpdateSettingsForm
         Try
             Dim CR As New RunRegistry
             If Me.StartupCheck.Checked = True Then
-                AppSettings.IsOfflineMode = True
+                AppSettings.PcRun = True
                 CR.AddStartupEntry()
             Else
-                AppSettings.IsOfflineMode = False
+                AppSettings.PcRun = False
                 CR.RemoveStartupEntry()
             End If
         Catch ex As Exception
