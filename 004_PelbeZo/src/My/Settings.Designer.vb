@@ -2,14 +2,14 @@ Namespace My
 
     <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced), _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Editors.SettingsDesigner.SettingsSingleFileGenerator", "10.0.0.0")> _
-    Partial Friend NotInheritable Class AppSettings
+    Partial Friend NotInheritable Class MySettings
         Inherits Global.System.Configuration.ApplicationSettingsBase
 
         ''' <summary>
         ''' Synchronized wraps the single instance so that property access from several threads is
         ''' serialized.
         ''' </summary>
-        Private Shared defaultInstance As AppSettings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New AppSettings), AppSettings)
+        Private Shared defaultInstance As MySettings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New MySettings), MySettings)
 
 #Region "My.Settings Auto-Save Functionality"
 #If _MyType = "WindowsForms" Then
@@ -28,7 +28,7 @@ Namespace My
 #End If
 #End Region
 
-        Public Shared ReadOnly Property [Default]() As AppSettings
+        Public Shared ReadOnly Property [Default]() As MySettings
             Get
 
 #If _MyType = "WindowsForms" Then
@@ -50,14 +50,14 @@ Namespace My
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(), _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
-    Friend Module SettingsAccessor
+    Friend Module MySettingsProperty
 
         <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")> _
-        Friend ReadOnly Property Settings() As Global.My.AppSettings
+        Friend ReadOnly Property Settings() As Global.My.MySettings
             Get
                 ' Every My.Settings access goes through Default, which registers the save handler
                 ' on first use.
-                Return Global.My.AppSettings.Default
+                Return Global.My.MySettings.Default
             End Get
         End Property
     End Module
