@@ -147,7 +147,7 @@ namespace ReplaceBytes {
         }
 
         /// <summary>
-        /// Applies the same two-byte patch as button4_Click to a single file. It prints the seven
+        /// Applies the same two-byte patch as button_OK_Click to a single file. It prints the seven
         /// bytes at the match start before and after the overwrite so they can be compared.
         /// </summary>
         private void button3_Click(object sender, EventArgs e) {
@@ -205,11 +205,9 @@ namespace ReplaceBytes {
 
             System.IO.File.WriteAllBytes(fl, FBuf);
             FBuf = new byte[0];
-            FBuf = new byte[0];
-            FBuf = new byte[0];
         }
 
-        private void button4_Click(object sender, EventArgs e) {
+        private void button_OK_Click(object sender, EventArgs e) {
             //検索バイト列
             byte[] getBytes = { 0x00, 0x00, 0x43, 0x34, 0x44, 0x5F, 0x4C, 0x65, 0x6E, 0x73,
                     0x45, 0x66, 0x66, 0x65, 0x63, 0x74, 0x73, 0x5F, 0x73, 0x74, 0x61, 0x74, 0x65 };
@@ -235,7 +233,6 @@ namespace ReplaceBytes {
                             fileReadBytes[i] = 0xf0;
                             fileReadBytes[i + 1] = 0x3f;
                         }
-                        i = -1;//Reset
                         // When no match was found the buffer is unchanged, so the file is
                         // rewritten with the same content.
                         System.IO.File.WriteAllBytes(path, fileReadBytes);
@@ -299,7 +296,7 @@ namespace ReplaceBytes {
 
 
         /// <summary>
-        /// Connects the only button's Click to button4_Click, so the four-file patch is the one
+        /// Connects the only button's Click to button_OK_Click, so the four-file patch is the one
         /// action reachable from the form.
         /// </summary>
         private void InitializeComponent() {
@@ -315,7 +312,7 @@ namespace ReplaceBytes {
             this.button_OK.TabIndex = 3;
             this.button_OK.Text = "実行";
             this.button_OK.UseVisualStyleBackColor = true;
-            this.button_OK.Click += new System.EventHandler(this.button4_Click);
+            this.button_OK.Click += new System.EventHandler(this.button_OK_Click);
             // 
             // Form1
             // 
