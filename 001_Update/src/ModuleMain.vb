@@ -29,10 +29,6 @@ Module ModuleMain
             Exit Sub
         End If
 
-        Dim cArg As String
-        For Each cArg In CmdArgs
-        Next
-
         '更新元のソフトが終了するまでの時間(ms)
         Threading.Thread.Sleep(2000)
 

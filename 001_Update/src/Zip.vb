@@ -32,7 +32,7 @@ Public Class Zip
         '7-Zipが存在する場合、Versionを取得
         Try
             ' The version is only a probe: if the DLL cannot load, the call throws.
-            Dim Xp As UShort = SevenZipGetVersion()
+            SevenZipGetVersion()
 
         Catch
             Throw New ApplicationException("7-zip32が見つかりません。")

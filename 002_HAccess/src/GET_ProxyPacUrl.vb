@@ -120,7 +120,6 @@ Public Class GET_ProxyPacUrl
         Dim HINTERNET As Integer
         Dim WINHTTP_PROXY_INFO As WINHTTP_PROXY_INFO
         Dim WINHTTP_AUTOPROXY_OPTIONS As WINHTTP_AUTOPROXY_OPTIONS
-        Dim ret As String = ""
 
         Try
             ' WinHttpOpen reports failure by returning a zero handle, so only errors in loading or

@@ -60,7 +60,7 @@ Public Class SevenZipExtractor
         Try
             ' The call itself is the probe. If the DLL cannot be loaded, the call throws here, and
             ' the message reports it missing.
-            Dim version As UInt16 = SevenZipGetVersion()
+            SevenZipGetVersion()
 
         Catch
             Throw New ApplicationException("7-zip32が見つかりません。")
