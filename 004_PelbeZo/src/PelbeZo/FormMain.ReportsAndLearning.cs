@@ -143,7 +143,7 @@ namespace PelbeZo {
             {
                 string usexmlpath = "";
 
-                string cpdaypath = "";
+                string lastWriteDay = "";
                 string filename = "";
                 string getUserID = "";
                 // An empty user id is replaced by a placeholder, so every log name has an ID
@@ -181,12 +181,12 @@ namespace PelbeZo {
                                 {
                                     // This is the last-use date reported for this product: the
                                     // newest .r3d file's write date as yyyyMMdd.
-                                    cpdaypath = File.GetLastWriteTime(lastwritefile).ToString("yyyyMMdd");
+                                    lastWriteDay = File.GetLastWriteTime(lastwritefile).ToString("yyyyMMdd");
                                     break;
                                 }
 
                                 //格納場所ファイル名初期化
-                                filename = "V7_VsUsdLstDate" + cpdaypath + "GetDate" + thisday_str + "_ID" + getUserID + ".log";
+                                filename = "V7_VsUsdLstDate" + lastWriteDay + "GetDate" + thisday_str + "_ID" + getUserID + ".log";
                             }
                             else
                             {
@@ -215,10 +215,10 @@ namespace PelbeZo {
                         //.rvsmファイルが存在すれば利用有で日時取得
                         if (File.Exists(usexmlpath + "\\" + v8folderfilename))
                         {
-                            cpdaypath = File.GetLastWriteTime(usexmlpath + "\\" + v8folderfilename).ToString("yyyyMMdd");
+                            lastWriteDay = File.GetLastWriteTime(usexmlpath + "\\" + v8folderfilename).ToString("yyyyMMdd");
 
                             //格納場所ファイル名初期化
-                            filename = "V8_VsUsdLstDate" + cpdaypath + "GetDate" + thisday_str + "_ID" + getUserID + ".log";
+                            filename = "V8_VsUsdLstDate" + lastWriteDay + "GetDate" + thisday_str + "_ID" + getUserID + ".log";
                         }
                         else
                         { // V8利用無の場合
@@ -407,7 +407,7 @@ namespace PelbeZo {
             //公開共通フォルダパス
             string commonAppData = Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData);
 
-            string filename = "";
+            string userPart = "";
 
             // Only a changed marker leads to uploads. The else branch returns without touching the
             // registry.
@@ -416,11 +416,11 @@ namespace PelbeZo {
                 // Without a user id, the remote names carry a placeholder in the user segment.
                 if (Config.userid != "")
                 {
-                    filename = Config.userid;
+                    userPart = Config.userid;
                 }
                 else
                 {
-                    filename = "not-userID";
+                    userPart = "not-userID";
                 }
 
                 // Console output is diagnostic only and has no effect on the flow.
@@ -434,7 +434,7 @@ namespace PelbeZo {
                     // The remote name is joined as marker, product, user, timestamp and kind,
                     // separated by underscores. For example, marker A, product P and user u1 give
                     // A_P_u1_<timestamp>_objectusage.txt.
-                    var tgturi = new Uri("ftp://rikcorp.example/" + useobjgetchk + "_" + SoftContents.SOFTNAME(4) + "_" + filename + "_" + dt_str + "_objectusage.txt");
+                    var tgturi = new Uri("ftp://rikcorp.example/" + useobjgetchk + "_" + SoftContents.SOFTNAME(4) + "_" + userPart + "_" + dt_str + "_objectusage.txt");
                     File_Upload fup = new File_Upload();
 
                     //利用オブジェクト送信元は制限ユーザー
@@ -459,7 +459,7 @@ namespace PelbeZo {
 
                 if (System.IO.File.Exists(filepath))
                 {
-                    var tgturi = new Uri("ftp://rikcorp.example/" + useobjgetchk + "_" + SoftContents.SOFTNAME(4) + "_" + filename + "_" + dt_str + "_materialusage.txt");
+                    var tgturi = new Uri("ftp://rikcorp.example/" + useobjgetchk + "_" + SoftContents.SOFTNAME(4) + "_" + userPart + "_" + dt_str + "_materialusage.txt");
                     File_Upload fup = new File_Upload();
 
                     //利用オブジェクト送信元は制限ユーザー
@@ -479,7 +479,7 @@ namespace PelbeZo {
 
                 if (System.IO.File.Exists(filepath))
                 {
-                    var tgturi = new Uri("ftp://rikcorp.example/" + useobjgetchk + "_" + SoftContents.SOFTNAME(4) + "_" + filename + "_" + dt_str + "_windowusage.txt");
+                    var tgturi = new Uri("ftp://rikcorp.example/" + useobjgetchk + "_" + SoftContents.SOFTNAME(4) + "_" + userPart + "_" + dt_str + "_windowusage.txt");
                     File_Upload fup = new File_Upload();
                     //利用オブジェクト送信元は制限ユーザー
                     fup.Fusername = Config.USEDOBJ_USER;
