@@ -359,12 +359,12 @@ namespace PelbeZo
             return listView_Data.Items[index].Text;
         }
 
-        private void SetEnabledTrue()
+        private void EnableCancelButton()
         {
             pd.cancelAsyncButton.Enabled = true;
         }
 
-        private void SetEnabledFalse()
+        private void DisableCancelButton()
         {
             pd.cancelAsyncButton.Enabled = false;
         }
@@ -372,7 +372,7 @@ namespace PelbeZo
         private void ProgressDialog_DoWork(object sender, DoWorkEventArgs e)
         {
             BackgroundWorker backgroundWorker = (BackgroundWorker)sender;
-            Invoke(new CallDelegate(SetEnabledTrue));
+            Invoke(new CallDelegate(EnableCancelButton));
             string[] fileNames = null;
             Array.Resize(ref fileNames, 1);
             fileNames[0] = "";
@@ -483,7 +483,7 @@ namespace PelbeZo
                 }
             }
             Console.WriteLine(fileNames.Length);
-            Invoke(new CallDelegate(SetEnabledFalse));
+            Invoke(new CallDelegate(DisableCancelButton));
             pd.PF_NAME = "インストール中 . . . . .";
             pd.DATA_SIZE = "";
             for (int j = 0; j <= fileNames.Length - 1; j++)

@@ -1,7 +1,7 @@
 /*
  * Drives the pages of the main window as one part of the partial FormMain class. Each menu button
  * hides panel_Menu and panel_Home, docks its own panel to fill the form and sets the header label.
- * Each tracked link on those panels goes through label_link_Click, which opens the address and
+ * Each tracked link on those panels goes through OpenTrackedLink, which opens the address and
  * then loads an address into webBrowser_Analytics. News categories are read through
  * Get_RSSfeeditems, and the full result is kept in _items so the more link can hand it to
  * FormNewsMore. Seminars are fetched per branch into listView_Seminar, whose first subitem Tag
@@ -234,17 +234,17 @@ namespace PelbeZo
         //ニュースのタイトル・画像クリック
         private void newsItem_Click(object sender, EventArgs e)
         {
-            label_link_Click(Convert.ToString(((Control)sender).Tag), panel_News.Name, "お知らせ");
+            OpenTrackedLink(Convert.ToString(((Control)sender).Tag), panel_News.Name, "お知らせ");
         }
 
         //バナー
         private void pictureBox_newsbanner01_Click(object sender, EventArgs e)
         {
-            label_link_Click("http://www.exterior-hub.example/", panel_News.Name, "エクスプラット");
+            OpenTrackedLink("http://www.exterior-hub.example/", panel_News.Name, "エクスプラット");
         }
         private void pictureBox_newsbanner02_Click(object sender, EventArgs e)
         {
-            label_link_Click("http://www.landscape-hub.example/", panel_News.Name, "ガーデンプラット");
+            OpenTrackedLink("http://www.landscape-hub.example/", panel_News.Name, "ガーデンプラット");
         }
         #endregion
 
@@ -271,9 +271,9 @@ namespace PelbeZo
         //資料請求
         private void button_Inquiry01_Click(object sender, EventArgs e)
         {
-            // The third argument is the medium string. label_link_Click passes it to
+            // The third argument is the medium string. OpenTrackedLink passes it to
             // RIKconURL_Create together with the panel name, so it labels the click.
-            label_link_Click(Config.MATERIALREQUEST_URL, panel_Inquiry.Name, "資料請求");
+            OpenTrackedLink(Config.MATERIALREQUEST_URL, panel_Inquiry.Name, "資料請求");
         }
         //お問合せ（ブラウザ表示）
         private void button_Inquiry02_Click(object sender, EventArgs e)
@@ -292,7 +292,7 @@ namespace PelbeZo
         {
             // Tracked under panel_Inquiry.Name with its own medium label, like the other inquiry
             // links.
-            label_link_Click("http://products.vendor.example/keiei/rikolabo/", panel_Inquiry.Name, "経営支援サイト");
+            OpenTrackedLink("http://products.vendor.example/keiei/rikolabo/", panel_Inquiry.Name, "経営支援サイト");
         }
         //問合せ一覧
         private void button_Inquiry02list_Click(object sender, EventArgs e)
@@ -309,7 +309,7 @@ namespace PelbeZo
         private void button_Inquiry03_Click(object sender, EventArgs e)
         {
             //問い合わせ
-            label_link_Click(Config.INQUIRY_URL, panel_Inquiry.Name, "問合せ");
+            OpenTrackedLink(Config.INQUIRY_URL, panel_Inquiry.Name, "問合せ");
         }
         #endregion
 
@@ -545,11 +545,11 @@ namespace PelbeZo
         {
             // Both drawing-request links pass panel_DS.Name as the panel and differ only in
             // address and medium.
-            label_link_Click("http://www.vendor.example/ds/", panel_DS.Name, "DS図面依頼TOP");
+            OpenTrackedLink("http://www.vendor.example/ds/", panel_DS.Name, "DS図面依頼TOP");
         }
         private void button_DSweb_Click(object sender, EventArgs e)
         {
-            label_link_Click("https://www.vendor.example/ds/toi.html", panel_DS.Name, "DS図面問合せ");
+            OpenTrackedLink("https://www.vendor.example/ds/toi.html", panel_DS.Name, "DS図面問合せ");
         }
         #endregion
 
@@ -587,19 +587,19 @@ namespace PelbeZo
         }
         private void label_CADopeLink_Click(object sender, EventArgs e)
         {
-            label_link_Click("http://www.vendor.example/education/cadope.html", panel_Educate.Name, "CADオペ講座TOP");
+            OpenTrackedLink("http://www.vendor.example/education/cadope.html", panel_Educate.Name, "CADオペ講座TOP");
         }
         private void label_EXkouzaLink_Click(object sender, EventArgs e)
         {
-            label_link_Click("http://www.vendor.example/education/ex-tsushin.html", panel_Educate.Name, "EX通信講座TOP");
+            OpenTrackedLink("http://www.vendor.example/education/ex-tsushin.html", panel_Educate.Name, "EX通信講座TOP");
         }
         private void label_EXjobLink_Click(object sender, EventArgs e)
         {
-            label_link_Click("http://career.example/", panel_Educate.Name, "EXjob");
+            OpenTrackedLink("http://career.example/", panel_Educate.Name, "EXjob");
         }
         private void label_EGLink_Click(object sender, EventArgs e)
         {
-            label_link_Click("http://www.academy.example/", panel_Educate.Name, "EG");
+            OpenTrackedLink("http://www.academy.example/", panel_Educate.Name, "EG");
         }
 
         #endregion
@@ -621,19 +621,19 @@ namespace PelbeZo
         }
         private void label_saiteLink_Click(object sender, EventArgs e)
         {
-            label_link_Click("https://www.proposal.example/", panel_Teian.Name, "Saite360");
+            OpenTrackedLink("https://www.proposal.example/", panel_Teian.Name, "Saite360");
         }
         private void label_GPLink_Click(object sender, EventArgs e)
         {
-            label_link_Click("http://www.landscape-hub.example/", panel_Teian.Name, "ガーデンプラット");
+            OpenTrackedLink("http://www.landscape-hub.example/", panel_Teian.Name, "ガーデンプラット");
         }
         private void label_EPLink_Click(object sender, EventArgs e)
         {
-            label_link_Click("http://www.exterior-hub.example/", panel_Teian.Name, "エクスプラット");
+            OpenTrackedLink("http://www.exterior-hub.example/", panel_Teian.Name, "エクスプラット");
         }
         private void label_IPLink_Click(object sender, EventArgs e)
         {
-            label_link_Click("http://www.catalog-hub.example/", panel_Teian.Name, "アイテムプラット");
+            OpenTrackedLink("http://www.catalog-hub.example/", panel_Teian.Name, "アイテムプラット");
         }
         #endregion
 
@@ -655,11 +655,11 @@ namespace PelbeZo
         }
         private void label_KokyakuLink_Click(object sender, EventArgs e)
         {
-            label_link_Click("http://www.customer-focus.example/", panel_Menu.Name, "顧客志向");
+            OpenTrackedLink("http://www.customer-focus.example/", panel_Menu.Name, "顧客志向");
         }
         private void label_hikari_Click(object sender, EventArgs e)
         {
-            label_link_Click("http://www.vendor.example/news/2015/20151002.pdf", panel_Menu.Name, "光サービス");
+            OpenTrackedLink("http://www.vendor.example/news/2015/20151002.pdf", panel_Menu.Name, "光サービス");
         }
         #endregion
 
@@ -670,7 +670,7 @@ namespace PelbeZo
         /// panelname. Exceptions from either step are swallowed, so no error is shown. If opening
         /// fails, the analytics step is skipped.
         /// </summary>
-        private void label_link_Click(string linkurl, string panelname, string medium)
+        private void OpenTrackedLink(string linkurl, string panelname, string medium)
         {
             try
             {
@@ -679,7 +679,7 @@ namespace PelbeZo
                 ac.URL_ProcessStart(linkurl, panelname);
                 string ranalyticsURL = ac.RIKconURL_Create(medium, panelname);
                  // Navigate starts loading and returns without waiting, unlike the download page,
-                 // so this handler does not block on the analytics request.
+                 // so this helper does not block on the analytics request.
                  webBrowser_Analytics.Navigate(ranalyticsURL);
             }
             catch
@@ -695,7 +695,7 @@ namespace PelbeZo
         /// </summary>
         private void Label_SystemplanLink_Click(object sender, EventArgs e)
         {
-            label_link_Click(Config.SYSTEMPLAN_URL, panel_Config.Name, "システムプラン説明");
+            OpenTrackedLink(Config.SYSTEMPLAN_URL, panel_Config.Name, "システムプラン説明");
         }
         /// <summary>
         /// Also hides panel_Autoup, like the download page.
@@ -751,13 +751,13 @@ namespace PelbeZo
         private void button_toiawase_Click(object sender, EventArgs e)
         {
             //問い合わせ
-            label_link_Click(Config.INQUIRY_URL, panel_Zenlalor.Name, "システムプラン問い合わせ");
+            OpenTrackedLink(Config.INQUIRY_URL, panel_Zenlalor.Name, "システムプラン問い合わせ");
         }
 
         private void label_sysinfo01_Click(object sender, EventArgs e)
         {
             //システムアップ機能
-            label_link_Click("http://www.vendor.example/products/belreto/features_sup.html", panel_Zenlalor.Name, "システムプランシステムアップ機能");
+            OpenTrackedLink("http://www.vendor.example/products/belreto/features_sup.html", panel_Zenlalor.Name, "システムプランシステムアップ機能");
         }
 
         /// <summary>
@@ -767,7 +767,7 @@ namespace PelbeZo
         private void label_sysinfo02_Click(object sender, EventArgs e)
         {
             //システムプラン情報ページ
-            label_link_Click(Config.SYSTEMPLAN_URL, panel_Zenlalor.Name, "システムプラン説明");
+            OpenTrackedLink(Config.SYSTEMPLAN_URL, panel_Zenlalor.Name, "システムプラン説明");
         }
         #endregion
 
@@ -805,7 +805,7 @@ namespace PelbeZo
         private void button_FAQ_Click(object sender, EventArgs e)
         {
             // Process.Start with an address lets the shell open it in the default browser. These
-            // buttons bypass label_link_Click, so nothing is sent to webBrowser_Analytics, and any
+            // buttons bypass OpenTrackedLink, so nothing is sent to webBrowser_Analytics, and any
             // start failure is swallowed.
             try
             {

@@ -1517,9 +1517,9 @@ namespace PelbeZo {
         //RIKデザインサービス 2020.6.26
         void button_rikds_Click(object sender, EventArgs eventArgs)
         {
-            // label_link_Click receives the URL, the inquiry panel's name as the report label, and
+            // OpenTrackedLink receives the URL, the inquiry panel's name as the report label, and
             // the display title.
-            label_link_Click("https://products.rikcorp.example/ds/", panel_Inquiry.Name, "作図代行RIKデザインサービス");
+            OpenTrackedLink("https://products.rikcorp.example/ds/", panel_Inquiry.Name, "作図代行RIKデザインサービス");
         }
         //みどりの就活
         void button_midorisyukatsu_Click(object sender, EventArgs e)
@@ -1527,7 +1527,7 @@ namespace PelbeZo {
             string holijynUrl = "https://jobhunt-portal.example/";
 
             // Same call shape as the other inquiry links, with a different URL and title.
-            label_link_Click(holijynUrl, panel_Inquiry.Name, "みどりの就活");
+            OpenTrackedLink(holijynUrl, panel_Inquiry.Name, "みどりの就活");
         }
         //みどりのキャリア セミナーと20の職業体験授業
         void button_midoricareer_Click(object sender, EventArgs e)
@@ -1535,7 +1535,7 @@ namespace PelbeZo {
             string holijynUrl = "https://career-class.example/";
 
             // Also reported under the inquiry panel's name.
-            label_link_Click(holijynUrl, panel_Inquiry.Name, "みどりのキャリア");
+            OpenTrackedLink(holijynUrl, panel_Inquiry.Name, "みどりのキャリア");
         }
 
         //プレセミナー別ページ飛ばし関数(高速処理)　移転用 2020.9.4

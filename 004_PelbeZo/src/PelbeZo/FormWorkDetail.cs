@@ -151,10 +151,10 @@ namespace PelbeZo
 
         private void FormWorkDetail_Shown(object sender, EventArgs e)
         {
-            pictureBox_image_Shown(_workid);
+            LoadWorkImage(_workid);
         }
 
-        private void pictureBox_image_Shown(string wid)
+        private void LoadWorkImage(string wid)
         {
             pictureBox_image.LoadCompleted += new AsyncCompletedEventHandler(pictureBox_LoadCompleted);
             pictureBox_image.ImageLocation = "";
@@ -248,14 +248,14 @@ namespace PelbeZo
             // The arrows hide at either end, so clicks and keys keep the index within 0 to
             // allworksu - 1.
             _pictureindex++;
-            pictureBox_image_Shown(FormWorkThumbnail.workid[_pictureindex].ToString());
+            LoadWorkImage(FormWorkThumbnail.workid[_pictureindex].ToString());
             backnext_visible();
         }
 
         private void Back_page()
         {
             _pictureindex--;
-            pictureBox_image_Shown(FormWorkThumbnail.workid[_pictureindex].ToString());
+            LoadWorkImage(FormWorkThumbnail.workid[_pictureindex].ToString());
             backnext_visible();
         }
 
