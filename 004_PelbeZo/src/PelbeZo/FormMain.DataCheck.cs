@@ -244,8 +244,8 @@ namespace PelbeZo
 			return;
 		}
 
-		int chk1 = 0;
-		IEnumerable<XElement> qurysoft;
+		int softCount = 0;
+		IEnumerable<XElement> softQuery;
 		try
 		{
 			// Without system-plan authorization only entries whose systemPlanFlag is "0" are kept.
@@ -253,18 +253,18 @@ namespace PelbeZo
 			// query inside this try, so a missing child element throws here and is reported.
 			if (Config.zenlalor_auth)
 			{
-				qurysoft = from res in xdoc.Elements("contents").Elements("content")
+				softQuery = from res in xdoc.Elements("contents").Elements("content")
 						   orderby res.Element("updateFileModifiedAt").Value
 						   select res;
 			}
 			else
 			{
-				qurysoft = from res in xdoc.Elements("contents").Elements("content")
+				softQuery = from res in xdoc.Elements("contents").Elements("content")
 						   where res.Element("systemPlanFlag").Value == @"0"
 						   orderby res.Element("updateFileModifiedAt").Value
 						   select res;
 			}
-			chk1 = qurysoft.Count();
+			softCount = softQuery.Count();
 		}
 		catch (Exception ex)
 		{
@@ -273,9 +273,9 @@ namespace PelbeZo
 		}
 
 		/* presen */
-		int chk2 = 0;
+		int presenCount = 0;
 		string presenvercode = "";
-		IEnumerable<XElement> qurypresen = null;
+		IEnumerable<XElement> presenQuery = null;
 
 		if (!string.IsNullOrEmpty(_RPpath))
 		{
@@ -319,7 +319,7 @@ namespace PelbeZo
 				try
 				{
 					// The query sequences were bound to the first document when they were built,
-					// so replacing xdoc does not change qurysoft.
+					// so replacing xdoc does not change softQuery.
 					xdoc = hapi.Get_WebRestXML(uri);
 				}
 				catch (Exception ex)
@@ -331,18 +331,18 @@ namespace PelbeZo
 				{
 					if (Config.zenlalor_auth)
 					{
-						qurypresen = from res in xdoc.Elements("contents").Elements("content")
+						presenQuery = from res in xdoc.Elements("contents").Elements("content")
 									 orderby res.Element("updateFileModifiedAt").Value
 									 select res;
 					}
 					else
 					{
-						qurypresen = from res in xdoc.Elements("contents").Elements("content")
+						presenQuery = from res in xdoc.Elements("contents").Elements("content")
 									 where res.Element("systemPlanFlag").Value == @"0"
 									 orderby res.Element("updateFileModifiedAt").Value
 									 select res;
 					}
-					chk2 = qurypresen.Count();
+					presenCount = presenQuery.Count();
 				}
 				catch (Exception ex)
 				{
@@ -353,7 +353,7 @@ namespace PelbeZo
 		}
 		// If neither query produced entries, the method returns here, before the deletion step and
 		// the CSV step run.
-		if ((chk1 + chk2) == 0)
+		if ((softCount + presenCount) == 0)
 		{
 			MessageBox.Show(@"最新データはありません。
 ", @"最新データチェック", MessageBoxButtons.OK, MessageBoxIcon.Information);
@@ -361,14 +361,14 @@ namespace PelbeZo
 		}
 
 		/* END */
-		if (chk1 + chk2 > 0)
+		if (softCount + presenCount > 0)
 		{
 			ListViewItem lvi = null;
-			if (chk1 > 0)
+			if (softCount > 0)
 			{
 				// Each foreach enumerates the deferred query again, so the entries are sorted
 				// again on every pass.
-				foreach (XElement dl in qurysoft)
+				foreach (XElement dl in softQuery)
 				{
 					bool addFlg = false;
 					string contentcode = dl.Element("contentTypeCode").Value;
@@ -682,9 +682,9 @@ namespace PelbeZo
 			}
 
 			/* presen */
-			if (chk2 > 0)
+			if (presenCount > 0)
 			{
-				foreach (XElement dl in qurypresen)
+				foreach (XElement dl in presenQuery)
 				{
 					bool addFlg = false;
 					string contentcode = dl.Element("contentTypeCode").Value;
@@ -898,21 +898,21 @@ namespace PelbeZo
 			// failure here stops the method before the CSV step.
 			uri = Config.HAPI_DELETEURL + softname + "&version=" + version;
 			xdoc = hapi.Get_WebRestXML(uri);
-			qurysoft = from res in xdoc.Elements("supersessions").Elements("supersession")
+			softQuery = from res in xdoc.Elements("supersessions").Elements("supersession")
 					   orderby res.Element("supersessionId").Value
 					   select res;
-			delcnt = qurysoft.Count();
+			delcnt = softQuery.Count();
 
 			if (!string.IsNullOrEmpty(presenvercode))
 			{
 				// Runs only when a presentation code was set above.
 				uri = Config.HAPI_DELETEURL + @"presen&version=" + version;
 				xdoc = hapi.Get_WebRestXML(uri);
-				qurypresen = from res in xdoc.Elements("contents").Elements("content")
+				presenQuery = from res in xdoc.Elements("contents").Elements("content")
 							 where res.Element("systemPlanFlag").Value == @"0"
 							 orderby res.Element("updateFileModifiedAt").Value
 							 select res;
-				delcnt2 = qurypresen.Count();
+				delcnt2 = presenQuery.Count();
 			}
 		}
 		catch (Exception ex)
@@ -927,7 +927,7 @@ namespace PelbeZo
 			{
 				// Each pathToRemove is joined to mngpath for object content and to rcpath
 				// otherwise. The entry is skipped when that base is empty.
-				foreach (XElement dl in qurysoft)
+				foreach (XElement dl in softQuery)
 				{
 					string contentcode = dl.Element("contentTypeCode").Value;
 					string delpath = dl.Element("pathToRemove").Value;
@@ -977,7 +977,7 @@ namespace PelbeZo
 
 			if (delcnt2 > 0 & !string.IsNullOrEmpty(_RPpath))
 			{
-				foreach (XElement dl in qurypresen)
+				foreach (XElement dl in presenQuery)
 				{
 					string contentcode = dl.Element("contentTypeCode").Value;
 					string delpath = dl.Element("pathToRemove").Value;
