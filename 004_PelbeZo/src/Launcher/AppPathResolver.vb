@@ -89,10 +89,11 @@ Public Class AppPathResolver
         End Try
 
         'パス部分を文字列として取得
-        If InStr(1, key, "EXE", CompareMethod.Text) = 0 Then
+        Dim exeAt As Integer = InStr(1, key, "EXE", CompareMethod.Text)
+        If exeAt = 0 Then
             Return returnString
         End If
-        app2 = key.Substring(0, InStr(1, key, "EXE", CompareMethod.Text) + 2)
+        app2 = key.Substring(0, exeAt + 2)
         app2 = app2.Replace("""", "")
 
         ' Drops one leading character when the drive colon is not second, such as a space before

@@ -60,12 +60,13 @@ namespace PelbeZo {
 			} catch( Exception e ) {
 				throw new Exception( e.Message );
 			}
-			if( regval != null && regval.Length > 4 && regval.IndexOf( ".exe", StringComparison.OrdinalIgnoreCase ) >= 0 ) {
+			int exeAt = regval?.IndexOf( ".exe", StringComparison.OrdinalIgnoreCase ) ?? -1;
+			if( exeAt >= 0 && regval.Length > 4 ) {
 				string exepath = null;
 				// Cuts the text just after the first ".exe", matched case-insensitively. For
 				// example, "\"C:\\P\\app.exe\" \"%1\"" becomes "\"C:\\P\\app.exe", and removing
 				// quotes gives "C:\\P\\app.exe".
-				exepath = regval.Substring( 0, regval.IndexOf( ".exe", StringComparison.OrdinalIgnoreCase ) + 4 );
+				exepath = regval.Substring( 0, exeAt + 4 );
 				exepath = exepath.Replace( "\"", "" );		// ""を取り外し
 				// A drive path has ':' at index 1; when it is anywhere else, the first character
 				// is dropped.
