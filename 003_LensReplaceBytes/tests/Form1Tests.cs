@@ -58,4 +58,57 @@ public class Form1Tests
         using (var form = new ReplaceBytes.Form1())
             Assert.Equal(-1, find.Invoke(form, new object[] { data, Marker }));
     }
+
+    static void InSceneFolder(Action<ReplaceBytes.Form1> body)
+    {
+        var dir = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())).FullName;
+        var old = Environment.CurrentDirectory;
+        Environment.CurrentDirectory = dir;
+        try
+        {
+            using (var form = new ReplaceBytes.Form1())
+                body(form);
+        }
+        finally
+        {
+            Environment.CurrentDirectory = old;
+            Directory.Delete(dir, true);
+        }
+    }
+
+    static void Press(ReplaceBytes.Form1 form, string handler) =>
+        typeof(ReplaceBytes.Form1).GetMethod(handler, BindingFlags.NonPublic | BindingFlags.Instance).Invoke(form, new object[] { null, EventArgs.Empty });
+
+    [Fact]
+    public void AMarkerAfterAnExtraZeroByteIsFound()
+    {
+        var data = new byte[Marker.Length + 1];
+        Marker.CopyTo(data, 1);
+        InSceneFolder(form =>
+        {
+            Assert.Equal(1, form.FindBytes(data, Marker));
+            File.WriteAllBytes(Scene("夜レンダリング"), data);
+            var output = new StringWriter();
+            var console = Console.Out;
+            Console.SetOut(output);
+            try { Press(form, "button2_Click"); }
+            finally { Console.SetOut(console); }
+            Assert.Equal("True", output.ToString().Trim());
+        });
+    }
+
+    [Fact]
+    public void TheSingleFileButtonsLeaveAFileWithoutTheMarkerAlone()
+    {
+        var plain = new byte[40];
+        plain[0] = 5;
+        InSceneFolder(form =>
+        {
+            File.WriteAllBytes(Scene("夜レンダリング"), plain);
+            Press(form, "button1_Click");
+            Assert.Empty(File.ReadAllBytes(Scene("ReplaceTest")));
+            Press(form, "button3_Click");
+            Assert.Equal(plain, File.ReadAllBytes(Scene("夜レンダリング")));
+        });
+    }
 }

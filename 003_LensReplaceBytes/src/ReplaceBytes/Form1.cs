@@ -38,11 +38,11 @@ namespace ReplaceBytes {
                 changedBytes = ReplaceBytes(bytes
                     , new byte[] { 0x00, 0x00, 0x43, 0x34, 0x44, 0x5F, 0x4C, 0x65, 0x6E, 0x73, 0x45, 0x66, 0x66, 0x65, 0x63, 0x74, 0x73, 0x5F, 0x73, 0x74, 0x61, 0x74, 0x65 }
                     , new byte[] { 0xf0, 0x3f, 0x43, 0x34, 0x44, 0x5F, 0x4C, 0x65, 0x6E, 0x73, 0x45, 0x66, 0x66, 0x65, 0x63, 0x74, 0x73, 0x5F, 0x73, 0x74, 0x61, 0x74, 0x65 }
-                );
+                ) ?? changedBytes;
             }
             catch (Exception ex) {
                 // A failure here is only printed, and changedBytes keeps the empty array it was
-                // given before the try.
+                // given before the try, as it does when the marker is absent.
                 Console.WriteLine(ex.Message);
             }
             Console.WriteLine(changedBytes.Length);
@@ -67,12 +67,10 @@ namespace ReplaceBytes {
                     }
                     matchIndex++;
                 }
-                else if (src[i] == find[0]) {
-                    // A mismatching byte that equals the pattern's first byte starts a new partial
-                    // match of length one instead of zero.
-                    matchIndex = 1;
-                }
                 else {
+                    // A failed partial match resumes one past where it began, so a match that
+                    // overlaps the bytes just compared is still found.
+                    i -= matchIndex;
                     matchIndex = 0;
                 }
 
@@ -125,13 +123,15 @@ namespace ReplaceBytes {
                 while ((data = fs.ReadByte()) > -1) {
                     if (data == getBytes[0]) {
                         isMatch = true;
+                        long next = fs.Position;
 
                         // Once the first byte matches, the following bytes are read straight from
-                        // the stream and compared in order. The outer scan then continues from
-                        // wherever the stream position has reached.
+                        // the stream and compared in order. On a mismatch the outer scan goes back
+                        // to the byte after this first one, so an overlapping marker is not missed.
                         for (int i = 1; i < getBytes.Length; i++) {
                             if (fs.ReadByte() != getBytes[i]) {
                                 isMatch = false;
+                                fs.Position = next;
                                 break;
                             }
                         }
@@ -148,7 +148,8 @@ namespace ReplaceBytes {
 
         /// <summary>
         /// Applies the same two-byte patch as button_OK_Click to a single file. It prints the seven
-        /// bytes at the match start before and after the overwrite so they can be compared.
+        /// bytes at the match start before and after the overwrite so they can be compared. Without
+        /// a marker it prints -1 and leaves the file as it is.
         /// </summary>
         private void button3_Click(object sender, EventArgs e) {
             byte[] getBytes ={ 0x00, 0x00, 0x43, 0x34, 0x44, 0x5F, 0x4C, 0x65, 0x6E, 0x73,
@@ -181,6 +182,9 @@ namespace ReplaceBytes {
             }
 
             Console.WriteLine(i);
+            if (i < 0) {
+                return;
+            }
             Console.WriteLine(String.Format("{0:X2}", FBuf[i]));
             Console.WriteLine(String.Format("{0:X2}", FBuf[i + 1]));
             Console.WriteLine(String.Format("{0:X2}", FBuf[i + 2]));
