@@ -88,7 +88,7 @@ Public Class GET_ProxyPacUrl
     Private fDoAutoProxy As Boolean
 
     Private Declare Function WinHttpGetProxyForUrl Lib "winhttp.dll" _
-            (ByVal hSession As Integer, _
+            (ByVal hSession As IntPtr, _
             <MarshalAs(UnmanagedType.LPWStr)> ByVal lpcwszUrl As String, _
             ByRef autoproxyOptions As WINHTTP_AUTOPROXY_OPTIONS, _
             ByRef proxyInfo As WINHTTP_PROXY_INFO) As Boolean
@@ -97,10 +97,10 @@ Public Class GET_ProxyPacUrl
             ( _
             <MarshalAs(UnmanagedType.VBByRefStr)> ByRef pwszUserAgent As String, _
             ByVal dwAccessType As Integer, ByVal pwszProxyName As Integer, _
-            ByVal pwszProxyBypass As Integer, ByVal dwFlags As Integer) As Integer
+            ByVal pwszProxyBypass As Integer, ByVal dwFlags As Integer) As IntPtr
 
     Private Declare Function WinHttpCloseHandle Lib "winhttp.dll" _
-            (ByVal hInternet As Integer) _
+            (ByVal hInternet As IntPtr) _
             As Boolean
 
 
@@ -117,7 +117,7 @@ Public Class GET_ProxyPacUrl
             ByVal PacUri As String) As String
 
         Dim walkpxy_r As Boolean
-        Dim HINTERNET As Integer
+        Dim HINTERNET As IntPtr
         Dim WINHTTP_PROXY_INFO As WINHTTP_PROXY_INFO
         Dim WINHTTP_AUTOPROXY_OPTIONS As WINHTTP_AUTOPROXY_OPTIONS
 

@@ -600,7 +600,10 @@ Public Class HTTP_Access
 
 
                     If proxystr <> "" Then
-                        Dim wpx As New WebProxy(proxystr)
+                        ' WinHTTP lists the proxies in order of preference, separated by
+                        ' semicolons or spaces: the first is used, and DIRECT means none.
+                        Dim firstProxy As String = proxystr.Split(New Char() {";"c, " "c}, StringSplitOptions.RemoveEmptyEntries)(0)
+                        Dim wpx As WebProxy = If(firstProxy = "DIRECT", New WebProxy(), New WebProxy(firstProxy))
                         _webreq.Proxy = wpx
 
                     Else

@@ -41,7 +41,7 @@ Public Class HTTP_AccessTests
                     Case "/busy"
                         ctx.Response.StatusCode = 408
                     Case "/proxy.pac"
-                        body = "function FindProxyForURL(url, host) { return host == ""pelbezo.invalid"" ? ""PROXY 127.0.0.1:" & port & """ : ""DIRECT""; }"
+                        body = "function FindProxyForURL(url, host) { return host == ""pelbezo.invalid"" ? ""PROXY 127.0.0.1:" & port & "; PROXY 127.0.0.1:9"" : ""DIRECT""; }"
                     Case Else
                         If ctx.Request.Headers("Authorization") = "Basic " & Convert.ToBase64String(Encoding.ASCII.GetBytes("user:pw")) Then
                             body = "本文" & ctx.Request.Url.AbsolutePath

@@ -2,9 +2,10 @@
  * Stand-in for the Windows-only winhttp.dll that GET_ProxyPacUrl (002_HAccess, and its C# copy
  * in 004) calls for proxy mode 4. It exports the four functions declared there, with the
  * structures as Mono marshals them on 64-bit Linux: BOOL and the declared Integers are 4 bytes,
- * strings are UTF-16 pointers, the user agent an ANSI (UTF-8) string. The PAC script named by
- * the configuration URL is fetched (http:// by a plain HTTP GET, anything else read as a file)
- * and evaluated by Debian's pacparser; its "PROXY host:port" entries become the proxy list.
+ * session handles pointer-sized, strings are UTF-16 pointers, the user agent an ANSI (UTF-8)
+ * string. The PAC script named by the configuration URL is fetched (http:// by a plain HTTP GET,
+ * anything else read as a file) and evaluated by Debian's pacparser; its "PROXY host:port"
+ * entries become the proxy list.
  * Linux has no IE proxy settings, so the current user's are reported as none set.
  */
 #include <stdint.h>
@@ -101,13 +102,13 @@ static char *http_get(const char *url)
     return body;
 }
 
-int WinHttpOpen(const char *userAgent, int accessType, int proxyName, int proxyBypass, int flags)
+intptr_t WinHttpOpen(const char *userAgent, int accessType, int proxyName, int proxyBypass, int flags)
 {
     (void)userAgent; (void)accessType; (void)proxyName; (void)proxyBypass; (void)flags;
     return ++sessions;
 }
 
-int WinHttpCloseHandle(int handle)
+int WinHttpCloseHandle(intptr_t handle)
 {
     return handle != 0;
 }
@@ -119,7 +120,7 @@ int WinHttpGetIEProxyConfigForCurrentUser(IE_PROXY_CONFIG *config)
 }
 
 /* Only a configuration URL is looked up; auto-detection (WPAD over DHCP and DNS) finds nothing here. */
-int WinHttpGetProxyForUrl(int session, const wchar16 *url, AUTOPROXY_OPTIONS *options, PROXY_INFO *info)
+int WinHttpGetProxyForUrl(intptr_t session, const wchar16 *url, AUTOPROXY_OPTIONS *options, PROXY_INFO *info)
 {
     char *dest, *pac, *script = NULL, host[256], list[1024] = "", *found, *word;
     const char *h;

@@ -62,18 +62,18 @@ namespace PelbeZo
 
 		[DllImport("winhttp.dll")]
 		private static extern bool WinHttpGetProxyForUrl(
-			int hSession,
+			IntPtr hSession,
 			[MarshalAs(UnmanagedType.LPWStr)]
 			string lpcwszUrl,
 			ref WINHTTP_AUTOPROXY_OPTIONS autoproxyOptions,
 			ref WINHTTP_PROXY_INFO proxyInfo);
 
 		/// <summary>
-		/// Returns zero when the session cannot be opened, which the later sessionHandle &gt; 0
-		/// check relies on.
+		/// Returns a pointer-sized handle, or zero when the session cannot be opened, which the
+		/// later check for zero relies on.
 		/// </summary>
 		[DllImport("winhttp.dll")]
-		private static extern Int32 WinHttpOpen(
+		private static extern IntPtr WinHttpOpen(
 			  string pwszUserAgent,
 			  Int32 dwAccessType,
 			  Int32 pwszProxyName,
@@ -82,7 +82,7 @@ namespace PelbeZo
 
 		[DllImport("winhttp.dll")]
 		private static extern bool WinHttpCloseHandle(
-			  Int32 hInternet);
+			  IntPtr hInternet);
 
 		/// <summary>
 		/// Declared as Int32 because the native function returns a BOOL, so any nonzero result
@@ -121,7 +121,7 @@ namespace PelbeZo
 
 		public string GetProxyForUrlUsingPac(string DestinationUrl, string PacUri)
 		{
-			Int32 sessionHandle = 0;
+			IntPtr sessionHandle = IntPtr.Zero;
 
 			try
 			{
@@ -190,7 +190,7 @@ namespace PelbeZo
 				throw new Exception("プロキシURLの取得エラー:" + ex.Message, ex);
 			}
 
-			if (sessionHandle > 0)
+			if (sessionHandle != IntPtr.Zero)
 			{
 				try
 				{

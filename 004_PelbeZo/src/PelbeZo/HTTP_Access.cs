@@ -411,9 +411,10 @@ namespace PelbeZo
 						// Pac(ファイル名)で直指定されていた場合、使用　_IE内容と一致
 						if (!string.IsNullOrEmpty(entireUrl))
 						{
-							// The string returned by WinHTTP is used directly as the proxy
-							// address.
-							WebProxy myPacProxy = new WebProxy(entireUrl);
+							// WinHTTP lists the proxies in order of preference, separated by
+							// semicolons or spaces: the first is used, and DIRECT means none.
+							string firstProxy = entireUrl.Split(new[] { ';', ' ' }, StringSplitOptions.RemoveEmptyEntries)[0];
+							WebProxy myPacProxy = firstProxy == "DIRECT" ? new WebProxy() : new WebProxy(firstProxy);
 							_webreq.Proxy = myPacProxy;
 						}
 						// 第２段階
