@@ -40,6 +40,13 @@ namespace PelbeZo.Tests
                     list.Items.Cast<ListViewItem>().Select(i => i.Text + ": " + i.Group.Header).OrderBy(s => s));
                 Assert.All(doomed, f => Assert.False(File.Exists(f), f));
                 Assert.True(File.Exists(dir + "/Outside.lcf"));
+
+                // With nothing new on the service the check stops, and the list lays out what it holds again.
+                portal.Edit("updates.json", "\"product\": \"", "\"product\": \"retired-");
+                Call(form, "DataChk_View", new SoftContents().Check("BELRETO11"));
+                Assert.Contains(dialogs.Texts, t => t.Contains("最新データはありません"));
+                list.Items.Add("x");
+                Assert.NotEqual(0, list.Items[0].Bounds.Height);
             }
         }
     }

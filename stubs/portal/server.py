@@ -188,12 +188,9 @@ class Handler(BaseHTTPRequestHandler):
         self.xml([el("contents", items)])
 
     def deletes(self, user, q):
-        fields = ("supersessionId", "contentTypeCode", "pathToRemove", "systemPlanFlag",
-                  "updateFileModifiedAt")
-        # The program reads the presentation product's removals as contents/content.
-        outer, inner = ("contents", "content") if q.get("product") == "presen" else (
-            "supersessions", "supersession")
-        self.xml([el(outer, [el(inner, record(fields, r)) for r in self.matching("deletes.json", q)])])
+        fields = ("supersessionId", "contentTypeCode", "pathToRemove")
+        self.xml([el("supersessions", [el("supersession", record(fields, r))
+                                       for r in self.matching("deletes.json", q)])])
 
     def rss(self, name, q, link):
         try:

@@ -240,6 +240,7 @@ namespace PelbeZo
 		}
 		catch (Exception ex)
 		{
+			listView_Data.EndUpdate();
 			MessageBox.Show(ex.Message, @"エラー", MessageBoxButtons.OK, MessageBoxIcon.Error);
 			return;
 		}
@@ -268,6 +269,7 @@ namespace PelbeZo
 		}
 		catch (Exception ex)
 		{
+			listView_Data.EndUpdate();
 			MessageBox.Show(ex.Message, @"エラー", MessageBoxButtons.OK, MessageBoxIcon.Error);
 			return;
 		}
@@ -324,6 +326,7 @@ namespace PelbeZo
 				}
 				catch (Exception ex)
 				{
+					listView_Data.EndUpdate();
 					MessageBox.Show(ex.Message, @"エラー", MessageBoxButtons.OK, MessageBoxIcon.Error);
 					return;
 				}
@@ -346,6 +349,7 @@ namespace PelbeZo
 				}
 				catch (Exception ex)
 				{
+					listView_Data.EndUpdate();
 					MessageBox.Show(ex.Message, @"エラー", MessageBoxButtons.OK, MessageBoxIcon.Error);
 					return;
 				}
@@ -355,6 +359,7 @@ namespace PelbeZo
 		// the CSV step run.
 		if ((softCount + presenCount) == 0)
 		{
+			listView_Data.EndUpdate();
 			MessageBox.Show(@"最新データはありません。
 ", @"最新データチェック", MessageBoxButtons.OK, MessageBoxIcon.Information);
 			return;
@@ -905,12 +910,11 @@ namespace PelbeZo
 
 			if (!string.IsNullOrEmpty(presenvercode))
 			{
-				// Runs only when a presentation code was set above.
-				uri = Config.HAPI_DELETEURL + @"presen&version=" + version;
+				// Runs only when a presentation code was set above, and asks with that code.
+				uri = Config.HAPI_DELETEURL + @"presen&version=" + presenvercode;
 				xdoc = hapi.Get_WebRestXML(uri);
-				presenQuery = from res in xdoc.Elements("contents").Elements("content")
-							 where res.Element("systemPlanFlag").Value == @"0"
-							 orderby res.Element("updateFileModifiedAt").Value
+				presenQuery = from res in xdoc.Elements("supersessions").Elements("supersession")
+							 orderby res.Element("supersessionId").Value
 							 select res;
 				delcnt2 = presenQuery.Count();
 			}
