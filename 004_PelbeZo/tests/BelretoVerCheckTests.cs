@@ -59,5 +59,26 @@ namespace PelbeZo.Tests
                 Assert.True(shown);
             }
         }
+
+        // The download's next step after the save dialog, into a folder that is not there.
+        [Fact]
+        public void AFailedDownloadIsReportedNotFinished()
+        {
+            using (new Portal())
+            using (var dialogs = new Dialogs())
+            using (var fv = new FormBELRETOVerCheck { GmChk = true })
+            {
+                fv.Show();
+                typeof(FormBELRETOVerCheck).GetField("downloadfilepath", System.Reflection.BindingFlags.NonPublic | System.Reflection.BindingFlags.Instance)
+                    .SetValue(fv, Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"), "BELRETO10JPN-Update.exe"));
+                bool done = false;
+                fv.BackgroundWorker.RunWorkerCompleted += (s, e) => done = true;
+                fv.BackgroundWorker.RunWorkerAsync();
+                while (!done)
+                    Application.DoEvents();
+                Assert.Contains(dialogs.Texts, t => t.Contains("データダウンロード"));
+                Assert.NotEqual("ファイルのダウンロード完了しました。", fv.Label_p.Text);
+            }
+        }
     }
 }

@@ -41,5 +41,19 @@ namespace PelbeZo.Tests
                 Assert.False(TestHelpers.Get<Button>(f, "button_next").Enabled);
             }
         }
+
+        // A work taller than half the screen and narrow is shown at twice its own size.
+        [Fact]
+        public void TheDetailDoublesATallNarrowWork()
+        {
+            int height = Screen.PrimaryScreen.Bounds.Height;
+            using (FormWorkDetail detail = new FormWorkDetail())
+            {
+                PictureBox box = TestHelpers.Get<PictureBox>(detail, "pictureBox_image");
+                box.Image = new System.Drawing.Bitmap(10, height);
+                TestHelpers.Call(detail, "pictureBox_LoadCompleted", box, new System.ComponentModel.AsyncCompletedEventArgs(null, false, null));
+                Assert.Equal(new System.Drawing.Size(20, 2 * height), box.Size);
+            }
+        }
     }
 }

@@ -17,6 +17,9 @@ namespace PelbeZo.Tests
                 Call(main, "TopMenuDesign"); // the home screen
                 Click(main, "button_MoveSeminar");
                 Assert.True(Get<Panel>(main, "panel_MovieLineup").Visible);
+                Call(main, "TopMenuDesign"); // home again hides it
+                Assert.False(Get<Panel>(main, "panel_MovieLineup").Visible);
+                Click(main, "button_MoveSeminar");
                 Click(main, "btnMovie_ParsLvupRC");
                 var list = Get<Panel>(main, "panel_MovieList");
                 Assert.True(list.Visible);

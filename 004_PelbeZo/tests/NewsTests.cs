@@ -39,5 +39,33 @@ namespace PelbeZo.Tests
                 }
             }
         }
+
+        // The home screen marks the news unread when the newest item is not older than the last
+        // click; on a Japanese machine 9 o'clock is written 9:00:00 and 10 o'clock 10:00:00.
+        [Fact]
+        public void TheUnreadMarkFollowsTheTimesNotTheirText()
+        {
+            var culture = System.Threading.Thread.CurrentThread.CurrentCulture;
+            System.Threading.Thread.CurrentThread.CurrentCulture = new System.Globalization.CultureInfo("ja-JP");
+            try
+            {
+                using (new Dialogs())
+                using (FormMain f = new FormMain())
+                {
+                    f.Show();
+                    Config.newsclick_lastDatetime = DateTime.Today.AddHours(10).ToString();
+                    foreach (int hour in new[] { 9, 11 })
+                    {
+                        typeof(FormMain).GetField("NewsRSS_LastUpdatedTime", System.Reflection.BindingFlags.NonPublic | System.Reflection.BindingFlags.Instance).SetValue(f, DateTime.Today.AddHours(hour));
+                        Call(f, "TopMenuDesign");
+                        Assert.Equal(hour > 10, Get<Button>(f, "Button_NewsOLD").Text.Contains("未読"));
+                    }
+                }
+            }
+            finally
+            {
+                System.Threading.Thread.CurrentThread.CurrentCulture = culture;
+            }
+        }
     }
 }

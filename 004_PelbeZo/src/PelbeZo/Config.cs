@@ -1111,11 +1111,12 @@ namespace PelbeZo
 		}
 
 		/// <summary>
-		/// Only _installtargettype, _installtargetAddress and _lastupdate have initializers; the
-		/// other fields start as null, false or 0.
+		/// Only _usesoft, _installtargettype, _installtargetAddress and _lastupdate have
+		/// initializers; the other fields start as null, false or 0. usesoft starts empty, as its
+		/// setter keeps it, so it reads as a string even when the settings could not be loaded.
 		/// </summary>
 		private static string _testdir;
-		private static string _usesoft;
+		private static string _usesoft = "";
 		private static int _installtargettype = 1;
 		private static string _installtargetAddress = "";
 		private static bool _plnbackup;

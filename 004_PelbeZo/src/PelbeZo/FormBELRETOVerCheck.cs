@@ -306,7 +306,8 @@ namespace PelbeZo
             }
             catch
             {
-
+                // Passed on, so that RunWorkerCompleted reports it instead of a finished download.
+                throw;
             }
         }
 

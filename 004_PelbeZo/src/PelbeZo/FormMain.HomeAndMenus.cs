@@ -74,12 +74,12 @@ namespace PelbeZo
             this.panel_PurchaseHistory.Visible = false;
             this.panel_study.Visible = false;
 
-            // The same two panels are hidden a second time; this does no harm, because setting
-            // Visible to false twice leaves the same state.
+            // The movie list is hidden a second time; this does no harm, because setting Visible
+            // to false twice leaves the same state.
             this.panel_MovieSeminar.Visible = false;
             this.panel_MovieList.Visible = false;
 
-            this.panel_MovieSeminar.Visible = false;
+            this.panel_MovieLineup.Visible = false;
             this.panel_MovieList.Visible = false;
 
             this.panel_Products.Visible = false;
@@ -96,11 +96,11 @@ namespace PelbeZo
             // from the button's corner.
             this.pictureBox_chkNews.Parent = Button_News;
 
-            // The two times are compared as culture-formatted strings, not as DateTime values;
-            // Button_News_Click stores DateTime.Now.ToString(), which is the same "G" format. A
-            // result of 0 (equal text) or 1 (feed text sorts later) counts as unread, and a null
-            // stored value also gives 1, so a user with no stored click sees the marker.
-            if (this.NewsRSS_LastUpdatedTime.ToString("G").CompareTo(Config.newsclick_lastDatetime) > -1)
+            // Button_News_Click stores DateTime.Now.ToString(), the culture's "G" format, which is
+            // read back as a time. A feed time at or after the last click counts as unread, and so
+            // does a stored value that is missing or unreadable, so a user with no stored click
+            // sees the marker.
+            if (!DateTime.TryParse(Config.newsclick_lastDatetime, out DateTime lastClick) || this.NewsRSS_LastUpdatedTime >= lastClick)
             {
                 this.Button_NewsOLD.Text = "お知らせ\r\n未読のお知らせがあります！";
                 this.Button_NewsOLD.ForeColor = Color.Yellow;

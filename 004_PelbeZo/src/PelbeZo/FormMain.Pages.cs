@@ -340,6 +340,11 @@ namespace PelbeZo
             }
             HtmlElementCollection collection;
             collection = webBrowser_Download.Document.All;
+            // A page without the sign-in fields, such as an error page, is left as it is.
+            if (collection.GetElementsByName("support_id").Count == 0)
+            {
+                return;
+            }
             // The first element named support_id gets Config.userid. The first element named
             // support_password gets Config.userpw, passed through CodeSettings.DecryptString
             // first. The page's first form is then submitted through InvokeMember, so the user is

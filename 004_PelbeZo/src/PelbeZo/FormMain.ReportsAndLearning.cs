@@ -162,7 +162,7 @@ namespace PelbeZo {
                     if (Config.usesoft == SoftContents.SOFTNAME(3))
                     {
                         //V7利用確認
-                        usexmlpath = "C:\\temp ";
+                        usexmlpath = "C:\\temp";
 
                         // The scan looks at *.r3d files in a fixed folder. They are ordered
                         // newest-first by last write time, so the loop below reads the date from

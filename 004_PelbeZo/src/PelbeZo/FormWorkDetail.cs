@@ -205,7 +205,7 @@ namespace PelbeZo
                     {
                         // Otherwise the height is doubled and the width too if that fits. A
                         // 1000x900 image gives 2000 ≥ 1920, so it becomes 1111x1000.
-                        iHeightR = iScreenHeight * 2;
+                        iHeightR = iHeight * 2;
                         if (iWidth * 2 < iScreenWidth)
                         {
                             iWidthR = iWidth * 2;
