@@ -15,10 +15,7 @@ public class Form1Tests
     [Fact]
     public void ButtonPatchesTheMarkerAndLeavesOtherFilesAlone()
     {
-        var dir = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())).FullName;
-        var old = Environment.CurrentDirectory;
-        Environment.CurrentDirectory = dir;
-        try
+        InSceneFolder(form =>
         {
             var withMarker = new byte[] { 1, 2, 0, 3 };
             var patched = new byte[withMarker.Length + Marker.Length + 1];
@@ -29,24 +26,16 @@ public class Form1Tests
             plain[0] = 5;   // ends in a zero byte, holds no marker
             File.WriteAllBytes(Scene("高速レンダリング"), plain);
 
-            using (var form = new ReplaceBytes.Form1())
-            {
-                form.Show();
-                var button = (Button)typeof(ReplaceBytes.Form1).GetField("button_OK", BindingFlags.NonPublic | BindingFlags.Instance).GetValue(form);
-                button.PerformClick();
-            }
+            form.Show();
+            var button = (Button)typeof(ReplaceBytes.Form1).GetField("button_OK", BindingFlags.NonPublic | BindingFlags.Instance).GetValue(form);
+            button.PerformClick();
 
             var after = File.ReadAllBytes(Scene("夜レンダリング"));
             Assert.Equal(0xF0, after[4]);
             Assert.Equal(0x3F, after[5]);
             Assert.Equal(patched.Length, after.Length);
             Assert.Equal(plain, File.ReadAllBytes(Scene("高速レンダリング")));
-        }
-        finally
-        {
-            Environment.CurrentDirectory = old;
-            Directory.Delete(dir, true);
-        }
+        });
     }
 
     [Fact]

@@ -69,8 +69,7 @@ namespace PelbeZo.Tests
             using (var fv = new FormBELRETOVerCheck { GmChk = true })
             {
                 fv.Show();
-                typeof(FormBELRETOVerCheck).GetField("downloadfilepath", System.Reflection.BindingFlags.NonPublic | System.Reflection.BindingFlags.Instance)
-                    .SetValue(fv, Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"), "BELRETO10JPN-Update.exe"));
+                Set(fv, "downloadfilepath", Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"), "BELRETO10JPN-Update.exe"));
                 bool done = false;
                 fv.BackgroundWorker.RunWorkerCompleted += (s, e) => done = true;
                 fv.BackgroundWorker.RunWorkerAsync();

@@ -56,7 +56,7 @@ namespace PelbeZo.Tests
                     Config.newsclick_lastDatetime = DateTime.Today.AddHours(10).ToString();
                     foreach (int hour in new[] { 9, 11 })
                     {
-                        typeof(FormMain).GetField("NewsRSS_LastUpdatedTime", System.Reflection.BindingFlags.NonPublic | System.Reflection.BindingFlags.Instance).SetValue(f, DateTime.Today.AddHours(hour));
+                        Set(f, "NewsRSS_LastUpdatedTime", DateTime.Today.AddHours(hour));
                         Call(f, "TopMenuDesign");
                         Assert.Equal(hour > 10, Get<Button>(f, "Button_NewsOLD").Text.Contains("未読"));
                     }

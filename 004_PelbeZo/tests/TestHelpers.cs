@@ -38,6 +38,8 @@ namespace PelbeZo.Tests
             return (f != null ? f.GetValue(o) : o.GetType().GetProperty(name, Any)?.GetValue(o)) as T;
         }
 
+        public static void Set(object o, string field, object value) => o.GetType().GetField(field, Any).SetValue(o, value);
+
         public static object Call(object o, string method, params object[] args) =>
             o.GetType().GetMethod(method, Any).Invoke(o, args);
 
